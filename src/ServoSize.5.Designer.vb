@@ -1,0 +1,4 @@
+Partial Class ServoSize
+    Inherits System.Windows.Forms.Form
+
+End Class
