@@ -1,15 +1,6 @@
 Partial Public Class ServoSize
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Set when results must be recalculated. CalcResultValues clears it.
-    ''' </summary>
-    Private Property ResultsDirty As Boolean
-    ''' <summary>
-    ''' Set by the dialogs when inputs change. The next tab change rebuilds the profile.
-    ''' </summary>
-    Private Property ProfileDirty As Boolean
-
 #Region "Load Profile"
 
 #Region "Load Page"
