@@ -3074,7 +3074,7 @@ Partial Class ServoSize
         'DetailsOption4ComboBox
         '
         Me.DetailsOption4ComboBox.DataSource = Me.DriveBindingSourceVoltage
-        Me.DetailsOption4ComboBox.DisplayMember = "voltage"
+        Me.DetailsOption4ComboBox.DisplayMember = "voltage_string"
         Me.DetailsOption4ComboBox.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DetailsOption4ComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.DetailsOption4ComboBox.FormattingEnabled = True
