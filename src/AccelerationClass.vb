@@ -23,7 +23,7 @@ Public Class AccelerationClass
     ''' </summary>
     Private _Valid() As Boolean = {True, True, True, True, True}
 
-    Public Property [Lock](index As Integer) As Boolean
+    Public Property [Lock](index As Integer) As Boolean Implements Wizard.setLock
         Get
             Return _Unlocked(index)
         End Get

@@ -115,7 +115,7 @@ Public Class CrankClass
                 'Torque calculation
                 Profile.Torque(i).TransEfficiency = Transmission.Efficiency
                 Profile.Torque(i).MechEfficiency = Efficiency
-                Profile.Torque(i).Friction = -(pForce + Transmission.AddTorque * Math.Sign(Profile.AngularData(i).Velocity))
+                Profile.Torque(i).Friction = pForce + Transmission.AddTorque * Math.Sign(Profile.AngularData(i).Velocity)
                 Profile.Torque(i).Gravity = -(Load.Mass - Counter.Mass) * Grav * Math.Sin(Load.Incline) * PitchRadius
                 Profile.Torque(i).External = (Profile.ProfileData(i).Torque * Profile.TorqueUnit + Load.Force _
                                               - Counter.Ascending * CInt(Profile.AngularData(i).Velocity > 0.0) _

@@ -19,7 +19,7 @@ Public Class DwellClass
     Private _Lock() As Boolean = {True, True, True, True}
     Private _Valid() As Boolean = {True, True, True, True, True}
 
-    Public Property [Lock](index As Integer) As Boolean
+    Public Property [Lock](index As Integer) As Boolean Implements Wizard.setLock
         Get
             Return _Lock(index)
         End Get

@@ -196,7 +196,7 @@ Module PDFModule
                     CDbl(Project.Profile.RMSTorque).ToString("G4") & vbCrLf & vbCrLf &
                     CDbl(Project.Profile.MaxTorque).ToString("G4") & vbCrLf & vbCrLf &
                     CDbl(Project.Profile.MaxVel).ToString("G4") & vbCrLf & vbCrLf &
-                    Project.Profile(Project.MechNumber = 7).ToString("G4")
+                    Project.Profile.IRatio(Project.MechNumber = 7).ToString("G4")
         End If
 
         Rect = New XRect(235, 175, 115, 125)

@@ -32,6 +32,7 @@ Public Class ProjectClass
     Public Options(2) As Integer
     Public InertiaVals(3) As SumInertiaClass
     Public Cables As New CableClass
+    Public MotorData() As MotorDataClass = {New MotorDataClass}
 
     Public Units(14) As Integer
 

@@ -135,11 +135,11 @@ Partial Public Class ServoSize
 
                 ' Inertia is passed the Boolean result of MechNumber = 7, not the mechanism
                 ' number.
-                lblAppVal16.Text = Project.Profile.Inertia(Project.MechNumber = 7).ToString("G3")
+                lblAppVal16.Text = Project.Profile.IRatio(Project.MechNumber = 7).ToString("G3")
 
                 ' This value is the rotor inertia times the ratio. For example, JRotation 0.0003
                 ' with ratio 5 gives 0.0015 kg*m².
-                lblAppVal17.Text = (Project.JRotation * Project.Profile.Inertia(Project.MechNumber = 7)).ToString("G3") & " kg*m²"
+                lblAppVal17.Text = (Project.JRotation * Project.Profile.IRatio(Project.MechNumber = 7)).ToString("G3") & " kg*m²"
 
             End If
 

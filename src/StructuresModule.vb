@@ -35,6 +35,7 @@ Public Module StructuresModule
         Property Jerk() As Double
 
         Property Valid(ByVal index As Integer) As Boolean
+        Default Property setLock(ByVal index As Integer) As Boolean
         ReadOnly Property AllValid() As Boolean
         ''' <summary>
         ''' PlotData is ByRef, so the caller's list variable can be replaced as well as appended to.

@@ -41,7 +41,7 @@ Public Class TrapezoidClass
         _Valid(4) = True
     End Sub
 
-    Property Lock(index As Integer) As Boolean
+    Property Lock(index As Integer) As Boolean Implements StructuresModule.Wizard.setLock
         Get
             Return _Unlocked(index)
         End Get

@@ -39,7 +39,7 @@ Public Class TriangleClass
 
     'Locked Values
     '--------------------------------------------------------------------------------------------------------------------------------
-    Public Property Lock(ByVal index As Integer) As Boolean
+    Public Property Lock(ByVal index As Integer) As Boolean Implements StructuresModule.Wizard.setLock
         Get
             ' Returns the unlocked flag, so True means the value is free to be derived.
             Return _Unlocked(index)

@@ -135,7 +135,7 @@ Public Class RollFeedClass
 
             'Calculate overall parameters
             Dim Circumference As Double = Math.PI * Diameter / Transmission.GearRatio
-            Dim FrictionTorque As Double = Load.FrictionForce + Load.FrictionCoeff * Load.Mass * (Circumference / (2 * Math.PI))
+            Dim FrictionTorque As Double = (Load.FrictionForce + Load.FrictionCoeff * Load.Mass) * (Circumference / (2 * Math.PI))
             'Calculate torque-speed profile
             For i As Integer = 0 To Profile.ProfileData.Count - 1
                 'Motor

@@ -1,0 +1,5 @@
+''' <summary>
+''' Cable selection, saved in the project file.
+''' </summary>
+Public Class CableClass
+End Class
