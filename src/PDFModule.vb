@@ -8,6 +8,7 @@ Module PDFModule
     Public Sub WritePDF(ByRef Project As ProjectClass, ProfileChart As Chart, LUnit As String, TUnit As String, SUnit As String,
                         TorqueChart As Chart, ByVal MotorDetails As GroupBox, Resistor() As String, LoadDetails() As String, Mechanism As Image)
 
+        If PdfSharp.Fonts.GlobalFontSettings.FontResolver Is Nothing Then PdfSharp.Fonts.GlobalFontSettings.FontResolver = New DejaVuFontResolver
         Dim SaveFileDialog1 As New SaveFileDialog()
         SaveFileDialog1.Filter = "PDF (*.pdf)|*.pdf"
         SaveFileDialog1.FileName = Project.FileName & "Report"
@@ -52,8 +53,8 @@ Module PDFModule
         Dim Layout As New XTextFormatter(Graphics)
         Dim Rect As XRect
         Dim Text As String
-        Dim bmHeader As XImage = My.Resources.Header
-        Dim bmFoot As XImage = My.Resources.Footer
+        Dim bmHeader As XImage = ToXImage(My.Resources.Header)
+        Dim bmFoot As XImage = ToXImage(My.Resources.Footer)
 
         Graphics.DrawImage(bmHeader, 40, 30)
         Graphics.DrawImage(bmFoot, 40, Page.Height.Point - 50)
@@ -65,13 +66,13 @@ Module PDFModule
         ' 40 pt margin on each side.
         Rect = New XRect(40, Page.Height.Point - 35, Page.Width.Point - 80, 20)
         Layout.Alignment = XParagraphAlignment.Left
-        Layout.DrawString(Text, New XFont("Verdana", 8, XFontStyle.Regular), XBrushes.Black, Rect, XStringFormats.TopLeft)
+        Layout.DrawString(Text, New XFont("Verdana", 8, XFontStyleEx.Regular), XBrushes.Black, Rect, XStringFormats.TopLeft)
         Text = "Copyright Ixbeza America, Inc. 2014"
         Layout.Alignment = XParagraphAlignment.Center
-        Layout.DrawString(Text, New XFont("Verdana", 8, XFontStyle.Regular), XBrushes.Black, Rect, XStringFormats.TopLeft)
+        Layout.DrawString(Text, New XFont("Verdana", 8, XFontStyleEx.Regular), XBrushes.Black, Rect, XStringFormats.TopLeft)
         Text = DateTime.Now.ToLongDateString
         Layout.Alignment = XParagraphAlignment.Right
-        Layout.DrawString(Text, New XFont("Verdana", 8, XFontStyle.Regular), XBrushes.Black, Rect, XStringFormats.TopLeft)
+        Layout.DrawString(Text, New XFont("Verdana", 8, XFontStyleEx.Regular), XBrushes.Black, Rect, XStringFormats.TopLeft)
 
         ' PdfSharp allows only one active XGraphics per page, so this one must be disposed before
         ' the page-building subs open their own on the same page.
@@ -84,7 +85,7 @@ Module PDFModule
         Dim Text As String
         Dim Graphics As XGraphics = XGraphics.FromPdfPage(WorkingPage)
         Dim Layout As New XTextFormatter(Graphics)
-        Dim Font As New XFont("Verdana", 10, XFontStyle.Regular)
+        Dim Font As New XFont("Verdana", 10, XFontStyleEx.Regular)
         Dim Pen As New XPen(XColor.FromArgb(0, 0, 0))
 
         'Sized by
@@ -115,9 +116,9 @@ Module PDFModule
         Text = "Servo Drive Sizing Report"
         Rect = New XRect(0, 260, WorkingPage.Width.Point, 100)
         Layout.Alignment = XParagraphAlignment.Center
-        Layout.DrawString(Text, New XFont("Verdana", 18, XFontStyle.Bold), XBrushes.Black, Rect, XStringFormats.TopLeft)
+        Layout.DrawString(Text, New XFont("Verdana", 18, XFontStyleEx.Bold), XBrushes.Black, Rect, XStringFormats.TopLeft)
         ' This underlines the 18 pt title drawn at y = 260.
-        Graphics.DrawLine(Pen, New Point(150, 285), New Point(450, 285))
+        Graphics.DrawLine(Pen, New XPoint(150, 285), New XPoint(450, 285))
 
         'Details of who it is for
         Text = "Customer:  " & Project.UserData.Customer & vbCrLf & _
@@ -143,18 +144,18 @@ Module PDFModule
     Private Sub AddSummaryPage(ByRef Document As PdfDocument, ByRef WorkingPage As PdfPage, Project As ProjectClass, Resistor() As String)
         Dim Rect As XRect
         Dim Text As String
-        Dim SmallFont As New XFont("Verdana", 10, XFontStyle.Regular)
+        Dim SmallFont As New XFont("Verdana", 10, XFontStyleEx.Regular)
         Dim Graphics As XGraphics = XGraphics.FromPdfPage(WorkingPage)
         Dim Layout As New XTextFormatter(Graphics)
         Dim SmallPen As New XPen(XColor.FromArgb(0, 0, 0))
-        Dim Pen As Pen = New Pen(Brushes.Black, 1.0F)
+        Dim Pen As New XPen(XColors.Black, 1.0)
 
         'Page Title
         Text = "Sizing Summary"
         Rect = New XRect(0, 120, WorkingPage.Width.Point, 100)
         Layout.Alignment = XParagraphAlignment.Center
-        Layout.DrawString(Text, New XFont("Verdana", 18, XFontStyle.Bold), XBrushes.Black, Rect, XStringFormats.TopLeft)
-        Graphics.DrawLine(SmallPen, New Point(150, 145), New Point(450, 145))
+        Layout.DrawString(Text, New XFont("Verdana", 18, XFontStyleEx.Bold), XBrushes.Black, Rect, XStringFormats.TopLeft)
+        Graphics.DrawLine(SmallPen, New XPoint(150, 145), New XPoint(450, 145))
 
         'Draw Rouded Rectangle
         Rect = New XRect(110, 170, 365, 125)
@@ -170,7 +171,7 @@ Module PDFModule
         Text = "Application Values"
         Rect = New XRect(110, 155, 365, 15)
         Layout.Alignment = XParagraphAlignment.Center
-        Layout.DrawString(Text, New XFont("Verdana", 12, XFontStyle.Bold), XBrushes.Black, Rect, XStringFormats.TopLeft)
+        Layout.DrawString(Text, New XFont("Verdana", 12, XFontStyleEx.Bold), XBrushes.Black, Rect, XStringFormats.TopLeft)
 
         ' MechNumber 5 is reported in force and m/s with no inertia ratio row. The label, required
         ' and allowable columns must keep the same line breaks so that their rows line up.
@@ -232,7 +233,7 @@ Module PDFModule
         Text = "Regenerative Resistor"
         Rect = New XRect(110, 305, 365, 15)
         Layout.Alignment = XParagraphAlignment.Center
-        Layout.DrawString(Text, New XFont("Verdana", 12, XFontStyle.Bold), XBrushes.Black, Rect, XStringFormats.TopLeft)
+        Layout.DrawString(Text, New XFont("Verdana", 12, XFontStyleEx.Bold), XBrushes.Black, Rect, XStringFormats.TopLeft)
 
         Text = "External Regen Resistor Required: " & vbCrLf & vbCrLf & _
                 "Required Minimum Resistance (Ohms):" & vbCrLf & _
@@ -257,20 +258,20 @@ Module PDFModule
         Dim Text As String
         Dim Graphics As XGraphics = XGraphics.FromPdfPage(WorkingPage)
         Dim Layout As New XTextFormatter(Graphics)
-        Dim SmallFont As New XFont("Verdana", 10, XFontStyle.Regular)
-        Dim LargePen As Pen = New Pen(Brushes.Black, 1.0F)
+        Dim SmallFont As New XFont("Verdana", 10, XFontStyleEx.Regular)
+        Dim LargePen As New XPen(XColors.Black, 1.0)
         Dim SmallPen As New XPen(XColor.FromArgb(0, 0, 0))
 
         Text = "Mechanical Information"
         Rect = New XRect(0, 120, WorkingPage.Width.Point, 100)
         Layout.Alignment = XParagraphAlignment.Center
-        Layout.DrawString(Text, New XFont("Verdana", 18, XFontStyle.Bold), XBrushes.Black, Rect, XStringFormats.TopLeft)
-        Graphics.DrawLine(SmallPen, New Point(150, 145), New Point(450, 145))
+        Layout.DrawString(Text, New XFont("Verdana", 18, XFontStyleEx.Bold), XBrushes.Black, Rect, XStringFormats.TopLeft)
+        Graphics.DrawLine(SmallPen, New XPoint(150, 145), New XPoint(450, 145))
 
         'draw the mechanism image
         Rect = New XRect(99, 159, 402, 202)
         Graphics.DrawRectangle(LargePen, Rect)
-        Graphics.DrawImage(Mechanism, 100, 160, 400, 200)
+        Graphics.DrawImage(ToXImage(Mechanism), 100, 160, 400, 200)
 
         'Draw the rounded boxes
         '-------------------------------------------
@@ -365,15 +366,15 @@ Module PDFModule
         Dim Text As String
         Dim Graphics As XGraphics = XGraphics.FromPdfPage(WorkingPage)
         Dim Layout As New XTextFormatter(Graphics)
-        Dim Font As New XFont("Verdana", 10, XFontStyle.Regular)
+        Dim Font As New XFont("Verdana", 10, XFontStyleEx.Regular)
         Dim Pen As New XPen(XColor.FromArgb(0, 0, 0))
 
         'Add table
         Text = "Move Profile"
         Rect = New XRect(0, 120, WorkingPage.Width.Point, 100)
         Layout.Alignment = XParagraphAlignment.Center
-        Layout.DrawString(Text, New XFont("Verdana", 18, XFontStyle.Bold), XBrushes.Black, Rect, XStringFormats.TopLeft)
-        Graphics.DrawLine(Pen, New Point(150, 145), New Point(450, 145))
+        Layout.DrawString(Text, New XFont("Verdana", 18, XFontStyleEx.Bold), XBrushes.Black, Rect, XStringFormats.TopLeft)
+        Graphics.DrawLine(Pen, New XPoint(150, 145), New XPoint(450, 145))
 
         ' The chart is undocked and given a fixed size so the captured bitmap does not depend on
         ' the window size. Docking is restored to Fill after the capture.
@@ -382,12 +383,12 @@ Module PDFModule
 
         Dim bm As New Bitmap(ProfileChart.Width, ProfileChart.Height)
         ProfileChart.DrawToBitmap(bm, New Rectangle(0, 0, ProfileChart.Width, ProfileChart.Height))
-        Graphics.DrawImage(bm, 110, 160)
+        Graphics.DrawImage(ToXImage(bm), 110, 160)
         ProfileChart.Dock = DockStyle.Fill
 
 
         ' This rule sits under the first table line, which starts at y = 450 in a 10 pt font.
-        Graphics.DrawLine(Pen, New Point(100, 463), New Point(500, 463))
+        Graphics.DrawLine(Pen, New XPoint(100, 463), New XPoint(500, 463))
         ' When the profile comes from a CSV file, the table and its continuation pages are skipped
         ' and only this note is shown.
         If Project.CSVpath.Length > 0 Then
@@ -447,14 +448,14 @@ Module PDFModule
         Dim Text As String
         Dim Graphics As XGraphics = XGraphics.FromPdfPage(WorkingPage)
         Dim Layout As New XTextFormatter(Graphics)
-        Dim Font As New XFont("Verdana", 10, XFontStyle.Regular)
+        Dim Font As New XFont("Verdana", 10, XFontStyleEx.Regular)
         Dim Pen As New XPen(XColor.FromArgb(0, 0, 0))
 
         Text = "Motor Information"
         Rect = New XRect(0, 120, WorkingPage.Width.Point, 100)
         Layout.Alignment = XParagraphAlignment.Center
-        Layout.DrawString(Text, New XFont("Verdana", 18, XFontStyle.Bold), XBrushes.Black, Rect, XStringFormats.TopLeft)
-        Graphics.DrawLine(Pen, New Point(150, 145), New Point(450, 145))
+        Layout.DrawString(Text, New XFont("Verdana", 18, XFontStyleEx.Bold), XBrushes.Black, Rect, XStringFormats.TopLeft)
+        Graphics.DrawLine(Pen, New XPoint(150, 145), New XPoint(450, 145))
 
         If (Project.MechNumber = 5) Then
             Text = "Force/Speed Curve"
@@ -463,15 +464,15 @@ Module PDFModule
         End If
         Rect = New XRect(0, 460, WorkingPage.Width.Point, 100)
         Layout.Alignment = XParagraphAlignment.Center
-        Layout.DrawString(Text, New XFont("Verdana", 18, XFontStyle.Bold), XBrushes.Black, Rect, XStringFormats.TopLeft)
-        Graphics.DrawLine(Pen, New Point(150, 485), New Point(450, 485))
+        Layout.DrawString(Text, New XFont("Verdana", 18, XFontStyleEx.Bold), XBrushes.Black, Rect, XStringFormats.TopLeft)
+        Graphics.DrawLine(Pen, New XPoint(150, 485), New XPoint(450, 485))
 
         'add motor details
         MotorDetails.BackColor = Color.White
         MotorDetails.Text = ""
         Dim bm As New Bitmap(MotorDetails.Width, MotorDetails.Height)
         MotorDetails.DrawToBitmap(bm, New Rectangle(0, 0, MotorDetails.Width, MotorDetails.Height))
-        Graphics.DrawImage(bm, 60, 150)
+        Graphics.DrawImage(ToXImage(bm), 60, 150)
         MotorDetails.Text = "Selected Motor Details"
 
         'add Torque Chart
@@ -480,7 +481,7 @@ Module PDFModule
 
         Dim bm2 As New Bitmap(TorqueChart.Width, TorqueChart.Height)
         TorqueChart.DrawToBitmap(bm2, New Rectangle(0, 0, TorqueChart.Width, TorqueChart.Height))
-        Graphics.DrawImage(bm2, 75, 490)
+        Graphics.DrawImage(ToXImage(bm2), 75, 490)
         TorqueChart.Dock = DockStyle.Fill
 
     End Sub
@@ -495,14 +496,14 @@ Module PDFModule
         Dim Rect As XRect
         Dim Text As String
         Dim Pen As New XPen(XColor.FromArgb(0, 0, 0))
-        Dim Font As New XFont("Verdana", 10, XFontStyle.Regular)
+        Dim Font As New XFont("Verdana", 10, XFontStyleEx.Regular)
 
         'Add table
         Text = "Move Profile Continued"
         Rect = New XRect(0, 120, Page.Width.Point, 100)
         Layout.Alignment = XParagraphAlignment.Center
-        Layout.DrawString(Text, New XFont("Verdana", 18, XFontStyle.Bold), XBrushes.Black, Rect, XStringFormats.TopLeft)
-        Graphics.DrawLine(Pen, New Point(150, 145), New Point(450, 145))
+        Layout.DrawString(Text, New XFont("Verdana", 18, XFontStyleEx.Bold), XBrushes.Black, Rect, XStringFormats.TopLeft)
+        Graphics.DrawLine(Pen, New XPoint(150, 145), New XPoint(450, 145))
 
         Dim TimeText As String = "Time (" & SUnit & ")" & vbCrLf
         Dim PositionText As String = "Position (" & LUnit & ")" & vbCrLf
@@ -524,7 +525,7 @@ Module PDFModule
         End While
 
         ' This rule sits under the header line of the table, which starts at y = 160.
-        Graphics.DrawLine(Pen, New Point(100, 173), New Point(500, 173))
+        Graphics.DrawLine(Pen, New XPoint(100, 173), New XPoint(500, 173))
 
         ' The 575 pt height leaves room for the header plus 45 rows in the 10 pt font.
         Rect = New XRect(100, 160, 100, 575)
@@ -542,5 +543,23 @@ Module PDFModule
         Return (Page)
 
     End Function
+
+    ' PDFsharp 6 takes images only as XImage: through a PNG stream
+    Private Function ToXImage(ByVal Img As Image) As XImage
+        Dim Stream As New System.IO.MemoryStream
+        Img.Save(Stream, System.Drawing.Imaging.ImageFormat.Png)
+        Return XImage.FromStream(Stream)
+    End Function
+
+    ' Away from Windows PDFsharp 6 finds no fonts: every family asked for (Verdana) is served from fonts-dejavu-core
+    Private Class DejaVuFontResolver
+        Implements PdfSharp.Fonts.IFontResolver
+        Public Function ResolveTypeface(ByVal FamilyName As String, ByVal Bold As Boolean, ByVal Italic As Boolean) As PdfSharp.Fonts.FontResolverInfo Implements PdfSharp.Fonts.IFontResolver.ResolveTypeface
+            Return New PdfSharp.Fonts.FontResolverInfo(If(Bold, "DejaVuSans-Bold", "DejaVuSans"))
+        End Function
+        Public Function GetFont(ByVal FaceName As String) As Byte() Implements PdfSharp.Fonts.IFontResolver.GetFont
+            Return System.IO.File.ReadAllBytes("/usr/share/fonts/truetype/dejavu/" & FaceName & ".ttf")
+        End Function
+    End Class
 
 End Module
