@@ -6621,12 +6621,6 @@ Partial Public Class ServoSizeDBDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
-        Public Function FindBymotorsp_id(ByVal motorsp_id As Integer) As DisplayTableRow
-            Return CType(Me.Rows.Find(New Object() {motorsp_id}),DisplayTableRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Public Function NewDisplayTableRow() As DisplayTableRow
             Return CType(Me.NewRow,DisplayTableRow)
         End Function
@@ -6720,9 +6714,6 @@ Partial Public Class ServoSizeDBDataSet
             MyBase.Columns.Add(Me.columnmincost)
             Me.columncostfactor = New Global.System.Data.DataColumn("costfactor", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columncostfactor)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnmotorsp_id}, true))
-            Me.columnmotorsp_id.AllowDBNull = false
-            Me.columnmotorsp_id.Unique = true
             Me.columnmotorcost.DefaultValue = CType(0R,Double)
         End Sub
         
@@ -6767,7 +6758,11 @@ Partial Public Class ServoSizeDBDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Public Property motorsp_id() As Integer
             Get
-                Return CType(Me(Me.tableDisplayTable.motorsp_idColumn),Integer)
+                Try 
+                    Return CType(Me(Me.tableDisplayTable.motorsp_idColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'motorsp_id' in table 'DisplayTable' is DBNull.", e)
+                End Try
             End Get
             Set
                 Me(Me.tableDisplayTable.motorsp_idColumn) = value
