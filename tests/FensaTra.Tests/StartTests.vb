@@ -17,4 +17,5 @@ Public Class StartTests
         Assert.Equal("Acme", settings.Company)
         settings.Reset()
     End Sub
+
 End Class
