@@ -77,7 +77,8 @@ Public Class InertiaCalc
         Next
         cbDensityUnit.SelectedIndex = p.Unit(5)
         cbMassUnit.SelectedIndex = p.Unit(6)
-        cbMaterial.SelectedIndex = p.Material
+        ' A part whose density was never set shows no material, so choosing one sets it.
+        cbMaterial.SelectedIndex = If(p.Density = 0, -1, p.Material)
         tbQuantity.Text = p.Quantity
         tbRatio.Text = p.Ratio
         Loading = False
