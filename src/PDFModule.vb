@@ -544,10 +544,13 @@ Module PDFModule
 
     End Function
 
-    ' PDFsharp 6 takes images only as XImage: through a PNG stream
+    ' PDFsharp 6 takes images only as XImage. A BMP stream keeps the screen's 96 dpi; a PNG saved under Mono has
+    ' none and is drawn at 72 dpi, a third larger than the layout allows.
     Private Function ToXImage(ByVal Img As Image) As XImage
+        Dim Bmp As New Bitmap(Img)
         Dim Stream As New System.IO.MemoryStream
-        Img.Save(Stream, System.Drawing.Imaging.ImageFormat.Png)
+        Bmp.SetResolution(96, 96)
+        Bmp.Save(Stream, System.Drawing.Imaging.ImageFormat.Bmp)
         Return XImage.FromStream(Stream)
     End Function
 
