@@ -472,6 +472,10 @@ Module PDFModule
         MotorDetails.Text = ""
         Dim bm As New Bitmap(MotorDetails.Width, MotorDetails.Height)
         MotorDetails.DrawToBitmap(bm, New Rectangle(0, 0, MotorDetails.Width, MotorDetails.Height))
+        ' Mono's DrawToBitmap leaves out child controls: draw each in place
+        For Each Child As Control In MotorDetails.Controls
+            Child.DrawToBitmap(bm, Child.Bounds)
+        Next
         Graphics.DrawImage(ToXImage(bm), 60, 150)
         MotorDetails.Text = "Selected Motor Details"
 
