@@ -35,6 +35,12 @@ Public Class DatabaseTests
     End Sub
 
     <Fact>
+    Public Sub ProfileReadsTheGearmotorFactors()
+        Dim factors = CType(New ProfileClass().ServoSizeDBData.add_factors.Select("motorsp_id = 10001"), ServoSizeDBDataSet.add_factorsRow())
+        Assert.Equal(0.9, factors(0).efficiency)
+    End Sub
+
+    <Fact>
     Public Sub DisplayTableGivesTheFactors()
         Dim ds As New ServoSizeDBDataSet
         Dim row As ServoSizeDBDataSet.DisplayTableRow = ds.DisplayTable.NewDisplayTableRow
