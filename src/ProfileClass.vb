@@ -73,24 +73,24 @@ Public Class ProfileClass
         End Set
     End Property
 
-    ReadOnly Property RMSTorque()
+    ReadOnly Property RMSTorque() As Double
         Get
             Return _RMST
         End Get
     End Property
 
-    ReadOnly Property MaxTorque()
+    ReadOnly Property MaxTorque() As Double
         Get
             Return _MaxT
         End Get
     End Property
-    ReadOnly Property RMSVel()
+    ReadOnly Property RMSVel() As Double
         Get
             Return _RMSV
         End Get
     End Property
 
-    ReadOnly Property MaxVel()
+    ReadOnly Property MaxVel() As Double
         Get
             Return _MaxV
         End Get

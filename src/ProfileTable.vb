@@ -15,6 +15,7 @@ Public Class ProfileTable
     Private _TableData As New List(Of TableClass)
     Private _Dirty As Boolean = False
     Private _UseCSV As Boolean = False
+    Private _Filling As Boolean = False
 
     ''' <summary>
     ''' Setting the row also refreshes the breakout panel, so assigning the same value again redraws
@@ -123,13 +124,21 @@ Public Class ProfileTable
     Private Sub ProfileTable_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The type strings come from new move instances, so the combo text matches what CellChange
         ' and EnableBreakout compare against.
+        ' Mono's combo editor would look up the empty current cell in the new items and throw.
+        ProfileDataTable.CurrentCell = Nothing
         TypeColumn.Items.Add(New AccelerationClass().TypeString)
         TypeColumn.Items.Add(New DwellClass().TypeString)
         TypeColumn.Items.Add(New TriangleClass().TypeString)
         TypeColumn.Items.Add(New TrapezoidClass().TypeString)
         ' The grid needs the start row plus the placeholder. Growing RowCount fires RowsAdded,
         ' which fills _TableData before SetFirstLine reads item 0.
+        ' Mono may keep rows made before all columns existed, and adds its placeholder row without
+        ' RowsAdded: start from a fresh placeholder and give it its entry.
+        ProfileDataTable.Rows.Clear()
         If ProfileDataTable.RowCount < 2 Then ProfileDataTable.RowCount = 2
+        Do While _TableData.Count < ProfileDataTable.RowCount
+            _TableData.Add(New TableClass(0R, 0R, Nothing, 0R))
+        Loop
         SetFirstLine()
 
     End Sub
@@ -369,6 +378,9 @@ Public Class ProfileTable
 
         ' _TableData is indexed like the grid rows, so every removed row must go at the same index
         ' here. At least two rows are kept so the start row and the placeholder always exist.
+        ' Mono also reports dropping its placeholder row, which never had an entry, and the rows it
+        ' clears while disposing.
+        If Disposing OrElse e.RowIndex >= _TableData.Count Then Exit Sub
         _TableData.RemoveAt(e.RowIndex)
         If ProfileDataTable.RowCount < 2 Then
             ProfileDataTable.RowCount = 2
@@ -401,6 +413,11 @@ Public Class ProfileTable
         End If
     End Sub
 
+    ''' <summary>Mono adds its placeholder rows without RowsAdded; it raises UserAddedRow instead.</summary>
+    Private Sub ProfileDataTable_UserAddedRow(ByVal sender As Object, ByVal e As DataGridViewRowEventArgs) Handles ProfileDataTable.UserAddedRow
+        If _TableData.Count < ProfileDataTable.RowCount Then ProfileDataTable_RowsAdded(sender, New DataGridViewRowsAddedEventArgs(ProfileDataTable.RowCount - 1, 1))
+    End Sub
+
     Private Sub ProfileDataTable_SelectionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProfileDataTable.SelectionChanged
         If ProfileDataTable.SelectedRows.Count = 1 Then
             CurrentRow = ProfileDataTable.SelectedRows.Item(0).Index
@@ -417,6 +434,7 @@ Public Class ProfileTable
     Private Sub ProfileDataTable_CellValueChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ProfileDataTable.CellValueChanged
         ' Only edits made while the grid has focus, or committed by the Leave handler, are
         ' processed. Values written by FillTable do not come back through CellChange.
+        If _Filling Then Exit Sub
         If (ProfileDataTable.ContainsFocus Or _ForceEndEdit) And e.RowIndex >= 0 And e.ColumnIndex >= 0 Then
             CellChange(e.RowIndex, e.ColumnIndex)
         End If
@@ -794,6 +812,8 @@ Public Class ProfileTable
 
     '//-- Updates table values for display
     Private Sub FillTable()
+        ' Mono raises CellValueChanged even for an unchanged value; those writes must not come back.
+        _Filling = True
         CalculateTableData()
         ProfileDataTable.Rows(0).Cells(PositionColumn.Index).Value = _TableData.Item(0).Position
         For i As Integer = 1 To _TableData.Count - 2
@@ -811,6 +831,7 @@ Public Class ProfileTable
             End If
 
         Next
+        _Filling = False
     End Sub
 
     ''' <summary>

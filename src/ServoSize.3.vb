@@ -745,6 +745,8 @@ Partial Public Class ServoSize
         Else
             DriveBindingSource.Filter = "(" & DriveFilter & ") AND mask = 1 "
         End If
+        ' Mono leaves the bound combo unselected after its list changes; .NET shows the first drive.
+        If DetailsDriveComboBox.SelectedIndex < 0 And DetailsDriveComboBox.Items.Count > 0 Then DetailsDriveComboBox.SelectedIndex = 0
 
 
         If DetailsDriveComboBox.Items.Count > 0 Then

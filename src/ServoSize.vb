@@ -167,7 +167,7 @@ Partial Public Class ServoSize
         If Not IsNothing(My.Settings.RecentFiles) Then
             Me.RecentFilesToolStripMenuItem.DropDown.Items.Clear()
             For Each e As String In My.Settings.RecentFiles
-                Dim itm As New ToolStripButton
+                Dim itm As New ToolStripMenuItem ' Mono reports only menu items to DropDownItemClicked
                 itm.Tag = e
                 itm.ToolTipText = e
                 Dim paths As String() = e.Split("\"c)
@@ -255,6 +255,10 @@ Partial Public Class ServoSize
             Me.Model_busTableAdapter.Fill(Me.ServoSizeDBDataSet.model_bus)
             ' This runs only if every Fill above succeeded, since it needs the unit table.
             FunctionsModule.SetUnitStrings(ServoSizeDBDataSet)
+            ' Mono leaves bound combo boxes unselected when their table fills after binding.
+            For Each unitCombo In {cbLoad1, cbLoad2, cbLoad3, cbLoad4, cbLoad5, cbLoad6, cbLoad7, cbLoad10, cbLoad11, cbCounter1, cbCounter2, cbCounter3, cbProfileLength, cbProfileTorque, cbProfileTime}
+                unitCombo.SelectedIndex = 0
+            Next
         Catch ex As Exception
             ' The splash is removed so the message box is not hidden behind it.
             SplashForm.Dispose()

@@ -49,7 +49,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         End Function
 
         Private Function LabelWidth(ax As Axis) As Integer
-            Return ax.Ticks.Max(Function(t) TextWidth(t.ToString("G4")))
+            Return ax.Ticks.DefaultIfEmpty(0).Max(Function(t) TextWidth(t.ToString("G4")))
         End Function
 
         ''' <summary>Places the legends along their edges, splits the rest among the areas from top to bottom

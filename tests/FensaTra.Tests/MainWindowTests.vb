@@ -1,0 +1,244 @@
+Imports System.Reflection
+
+' Mono's X11 driver is not safe for forms on several threads at once: test classes run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>The main window as My.Application creates it, driven through its controls under Xvfb.</summary>
+Public Class MainWindowTests
+    Implements IDisposable
+    ' Captions and texts of the modal boxes the window shows; each is answered with Answer.
+    Private ReadOnly Shown As New List(Of String)
+    Private Answer As DialogResult = DialogResult.No
+    Private ReadOnly Closer As New Timer With {.Interval = 50}
+
+    Private Shared ReadOnly Settings As Global.FensaTra.My.MySettings = Global.FensaTra.My.Settings
+
+    ' A click as the control receives it from the mouse.
+    Private Shared Sub Raise(c As Object, name As String, e As EventArgs)
+        c.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
+        Pump()
+    End Sub
+
+    Public Sub New()
+        Settings.Reset()
+    End Sub
+
+    Private Function Open() As ServoSize
+        AddHandler Closer.Tick, Sub()
+                                    For Each d In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal AndAlso Not x.InvokeRequired).ToList()
+                                        Dim m = d.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                        Shown.Add(d.Text & "|" & If(m Is Nothing, "", CStr(m.GetValue(d))))
+                                        If TypeOf d Is Units Then CType(d, Units).btnOK.PerformClick() Else d.DialogResult = Answer
+                                    Next
+                                End Sub
+        Closer.Start()
+        AddHandler Application.ThreadException, AddressOf Failed
+        Dim f As New ServoSize
+        f.Show()
+        Pump()
+        Shown.Clear()
+        Return f
+    End Function
+
+    Private Shared Sub Pump()
+        For i = 1 To 5
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Next
+    End Sub
+
+    Private Shared Sub Tab(f As ServoSize, index As Integer)
+        f.TabControlMain.SelectedIndex = index
+        Pump()
+    End Sub
+
+    ' Types into a box the way a user does: it has the focus while its text changes.
+    Private Shared Sub Type(box As Control, text As String)
+        box.FindForm().ActiveControl = box
+        box.Focus()
+        Pump()
+        box.Text = text
+        Pump()
+    End Sub
+
+    ' An exception in an event handler, which Mono would otherwise answer by ending the application.
+    Private Sub Failed(sender As Object, e As Threading.ThreadExceptionEventArgs)
+        Shown.Add("Exception|" & e.Exception.ToString())
+    End Sub
+
+    Private Sub Close(f As ServoSize)
+        Answer = DialogResult.No
+        f.Close()
+        f.Dispose()
+        Assert.DoesNotContain(Shown, Function(x) x.StartsWith("Exception|"))
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f In Application.OpenForms.OfType(Of ServoSize)().ToList()
+            Close(f)
+        Next
+        Closer.Dispose()
+        RemoveHandler Application.ThreadException, AddressOf Failed
+    End Sub
+
+    Private Shared Sub OpenRecent(f As ServoSize)
+        f.RecentFilesToolStripMenuItem.DropDownItems(0).PerformClick()
+        Pump()
+    End Sub
+
+    ' Ball screw, 10 kg, 10 mm lead, one trapezoid move of 100 mm in 1 s, sized.
+    Private Function Sized() As ServoSize
+        Dim f = Open()
+        Tab(f, 1)
+        Type(f.tbLoad1, "10")
+        f.cbLoad5.SelectedIndex = f.cbLoad5.FindStringExact("mm")
+        Type(f.tbLoad5, "10")
+        Tab(f, 2)
+        f.cbProfileLength.SelectedIndex = f.cbProfileLength.FindStringExact("mm")
+        ' The move as an opened project's table brings it.
+        Dim rows As New List(Of TableClass) From {New TableClass(0, 0, Nothing, 0), New TableClass(0, 0, Nothing, 0), New TableClass(0, 0, Nothing, 0)}
+        rows(1).Type = New TrapezoidClass().TypeString
+        rows(1).WizardValues.Distance = 100
+        f.ProfileTable.PopulateTableValues(rows)
+        Tab(f, 3)
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub StartLoadsDatabaseTitleAndWindowSize()
+        Dim f = Open()
+        Assert.True(f.MotorResultDataTable.RowCount > 1)
+        Assert.Equal(f.Text.IndexOf("Untitled1"), f.Text.Length - 9)
+        Assert.Equal(Settings.Width, f.Width)
+        Close(f)
+    End Sub
+
+    <Fact>
+    Public Sub InfoTabKeepsTheUsersOwnDataInSettings()
+        Dim f = Open()
+        Type(f.tbCompany, "Acme")
+        Type(f.tbCustomer, "Bob")
+        Assert.Equal("Acme", Settings.Company)
+        Assert.EndsWith("*", f.Text)
+        Close(f)
+    End Sub
+
+    <Fact>
+    Public Sub LoadTabRelabelsByMechanismAndOpensCounterweight()
+        Dim f = Open()
+        Tab(f, 1)
+        f.btnMech6.PerformClick()
+        Assert.Equal("Rotating Inertia", f.lblLoad1.Text)
+        Assert.Equal("item_id = 7", f.BindingUnitLoad1.Filter)
+        Assert.False(f.tlpMechanism.Visible)
+        f.cbMechanism.SelectedIndex = 0
+        Assert.Equal("Load Mass", f.lblLoad1.Text)
+        Assert.Equal("Lead (unit/rev)", f.lblLoad5.Text)
+        Type(f.tbLoad4, "30")
+        Type(f.tbLoad1, "1")
+        Assert.False(f.SplitContainerLoadCounter.Panel2Collapsed)
+        Close(f)
+    End Sub
+
+    <Fact>
+    Public Sub InvalidLoadFieldKeepsTheUserOnTheLoadTab()
+        Dim f = Open()
+        Tab(f, 1)
+        Type(f.tbLoad1, "abc")
+        Tab(f, 3)
+        Assert.Equal(1, f.TabControlMain.SelectedIndex)
+        Assert.Contains("Invalid value|Load Mass does not contain a valid value.", Shown)
+        Close(f)
+    End Sub
+
+    <Fact>
+    Public Sub ProfileTabPlotsTheMoveAndImportsCsv()
+        Dim f = Sized()
+        Tab(f, 2)
+        Assert.True(f.ProfileChart.Series("Position").Points.Count > 10)
+        Assert.Equal(100, f.ProfileChart.Series("Position").Points.Last.YValues(0), 6)
+        Dim path = IO.Path.GetTempFileName()
+        IO.File.WriteAllText(path, "0,0" & vbCr & "0.1,1" & vbCr & "0.2,4" & vbCr & "0.3,9" & vbCr)
+        f.ImportProfileToolStripMenuItem.PerformClick()
+        Assert.False(f.ProfileSplitContainer.Panel2Collapsed)
+        f.tbCSVFile.Text = path
+        f.btnUseCSV.PerformClick()
+        Assert.Equal(4, f.ProfileChart.Series("Position").Points.Count)
+        f.btnRemoveCSV.PerformClick()
+        Assert.Equal(0, f.ProfileChart.Series("Position").Points.Count)
+        Close(f)
+    End Sub
+
+    <Fact>
+    Public Sub SizingTabListsMotorsWithRequiredTorqueAndFilters()
+        Dim f = Sized()
+        Assert.Equal(3, f.TabControlMain.SelectedIndex)
+        Dim rows = f.MotorResultDataTable.RowCount
+        Assert.True(rows > 1)
+        Assert.True(CDbl(f.MotorResultDataTable.Rows(0).Cells("TrmsreqColumn").Value) > 0)
+        Raise(f.ckSV, "OnClick", EventArgs.Empty)
+        Assert.True(f.MotorResultDataTable.RowCount < rows)
+        Close(f)
+    End Sub
+
+    <Fact>
+    Public Sub SelectingAMotorFillsDetailsAndRegen()
+        Dim f = Sized()
+        f.MotorResultDataTable.Rows(0).Cells(0).Selected = True
+        Raise(f.MotorResultDataTable, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
+        Tab(f, 4)
+        Assert.Equal(4, f.TabControlMain.SelectedIndex)
+        Assert.Equal(f.MotorResultDataTable.Rows(0).Cells(0).Value, f.lblMotorVal1.Text)
+        Assert.Equal(4, f.TorqueSpeedChart.Series("Continuous").Points.Count)
+        Assert.EndsWith(" Nm", f.lblAppVal6.Text)
+        Tab(f, 5)
+        Assert.NotEqual("--", f.lblRegenReq.Text)
+        Assert.Contains(" J", f.tbRegenEQ.Text)
+        Close(f)
+    End Sub
+
+    <Fact>
+    Public Sub FileSaveOpenRecentAndCloseQuestion()
+        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "mainwin.yss")
+        Dim blank As New ProjectClass With {.apppath = path}
+        For i = 0 To 3
+            blank.InertiaVals(i) = New SumInertiaClass
+        Next
+        WriteXML(blank)
+        Settings.RecentFiles = New Specialized.StringCollection From {path}
+        Dim f = Open()
+        OpenRecent(f)
+        Tab(f, 1)
+        Type(f.tbLoad1, "12")
+        Type(f.tbProject, "Press")
+        Assert.EndsWith("mainwin*", f.Text)
+        f.SaveToolStripMenuItem.PerformClick()
+        Assert.EndsWith("mainwin", f.Text)
+        Close(f)
+        f = Open()
+        OpenRecent(f)
+        Assert.Equal("Press", f.tbProject.Text)
+        Assert.Equal(12, CDbl(f.tbLoad1.Text), 6)
+        Type(f.tbNotes, "x")
+        Answer = DialogResult.Cancel
+        f.Close()
+        Assert.True(f.Visible)
+        Assert.Contains(Shown, Function(x) x.StartsWith("Save Before Close?|Would you like to save changes to "))
+        Close(f)
+    End Sub
+
+    <Fact>
+    Public Sub OptionsHelpAndNotes()
+        Dim f = Open()
+        f.UnitsToolStripMenuItem.PerformClick()
+        Assert.Equal(Settings.MassUnit, f.cbLoad1.SelectedIndex)
+        f.MotorPowerToolStripMenuItem.PerformClick()
+        Assert.True(f.PowerColumn.Visible)
+        f.RatedTorqueToolStripMenuItem.PerformClick()
+        Assert.False(f.TrmsratColumn.Visible Or f.TrmsfosColumn.Visible)
+        f.AboutToolStripMenuItem.PerformClick()
+        Raise(f.lblGearMotorDisclaimer, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
+        Assert.Contains(Shown, Function(x) x.StartsWith("Additional Information Regarding Gearmotors|"))
+        Close(f)
+    End Sub
+End Class
