@@ -28,7 +28,7 @@ Public Class MainWindowTests
                                     For Each d In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal AndAlso Not x.InvokeRequired).ToList()
                                         Dim m = d.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                                         Shown.Add(d.Text & "|" & If(m Is Nothing, "", CStr(m.GetValue(d))))
-                                        If TypeOf d Is Units Then CType(d, Units).btnOK.PerformClick() Else d.DialogResult = Answer
+                                        If TypeOf d Is Units Then CType(d, Units).btnUS.PerformClick() : CType(d, Units).btnOK.PerformClick() Else d.DialogResult = Answer
                                     Next
                                 End Sub
         Closer.Start()
@@ -191,9 +191,15 @@ Public Class MainWindowTests
         Assert.Equal(f.MotorResultDataTable.Rows(0).Cells(0).Value, f.lblMotorVal1.Text)
         Assert.Equal(4, f.TorqueSpeedChart.Series("Continuous").Points.Count)
         Assert.EndsWith(" Nm", f.lblAppVal6.Text)
+        Raise(f.TorqueProfileChart, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 300, 100, 0))
+        Assert.StartsWith("Total: ", f.tbTBreakdown.Text)
+        f.btnAxisSwap.PerformClick()
+        Assert.Equal("Speed (RPM)", f.TorqueSpeedChart.ChartAreas(0).AxisX.Title)
         Tab(f, 5)
         Assert.NotEqual("--", f.lblRegenReq.Text)
         Assert.Contains(" J", f.tbRegenEQ.Text)
+        f.btnRegenHelp.PerformClick()
+        Assert.Contains(Shown, Function(x) x.StartsWith("Regen Help|"))
         Close(f)
     End Sub
 
@@ -231,14 +237,19 @@ Public Class MainWindowTests
     Public Sub OptionsHelpAndNotes()
         Dim f = Open()
         f.UnitsToolStripMenuItem.PerformClick()
-        Assert.Equal(Settings.MassUnit, f.cbLoad1.SelectedIndex)
+        Assert.Equal("lb", f.cbLoad1.Text)
         f.MotorPowerToolStripMenuItem.PerformClick()
         Assert.True(f.PowerColumn.Visible)
         f.RatedTorqueToolStripMenuItem.PerformClick()
         Assert.False(f.TrmsratColumn.Visible Or f.TrmsfosColumn.Visible)
         f.AboutToolStripMenuItem.PerformClick()
+        f.ExportCSVToolStripMenuItem.PerformClick()
+        f.HelpFilesToolStripMenuItem.PerformClick()
         Raise(f.lblGearMotorDisclaimer, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
         Assert.Contains(Shown, Function(x) x.StartsWith("Additional Information Regarding Gearmotors|"))
+        ' Units, About, the export's save dialog, the help viewer's own message and the gearmotor note.
+        Assert.Contains("Save As|", Shown)
+        Assert.Equal(5, Shown.Count)
         Close(f)
     End Sub
 End Class
