@@ -258,6 +258,8 @@ Partial Public Class ServoSize
             ' Mono leaves bound combo boxes unselected when their table fills after binding.
             For Each unitCombo In {cbLoad1, cbLoad2, cbLoad3, cbLoad4, cbLoad5, cbLoad6, cbLoad7, cbLoad10, cbLoad11, cbCounter1, cbCounter2, cbCounter3, cbProfileLength, cbProfileTorque, cbProfileTime}
                 unitCombo.SelectedIndex = 0
+                ' Mono also leaves them unselected when a filter keeps the list position; .NET selects it.
+                AddHandler CType(unitCombo.DataSource, BindingSource).ListChanged, Sub(s, ev) If unitCombo.SelectedIndex < 0 And unitCombo.Items.Count > 0 Then unitCombo.SelectedIndex = CType(s, BindingSource).Position
             Next
         Catch ex As Exception
             ' The splash is removed so the message box is not hidden behind it.

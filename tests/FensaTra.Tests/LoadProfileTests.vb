@@ -1,0 +1,41 @@
+''' <summary>Load and profile tab regressions found by hand, through the main window under Xvfb.</summary>
+Public Class LoadProfileTests
+    Implements IDisposable
+    Private ReadOnly F As New ServoSize
+    Private ReadOnly Shown As New List(Of String)
+    Private ReadOnly Closer As New Timer With {.Interval = 50}
+
+    ' Modal boxes (the test host's arguments are no project file) are noted and closed.
+    Public Sub New()
+        AddHandler Closer.Tick, Sub()
+                                    For Each d In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
+                                        Shown.Add(d.Text)
+                                        d.DialogResult = DialogResult.OK
+                                    Next
+                                End Sub
+        Closer.Start()
+        F.Show()
+        Pump()
+        F.TabControlMain.SelectedIndex = 1
+        Pump()
+    End Sub
+
+    Private Shared Sub Pump()
+        For i = 1 To 5
+            Application.DoEvents()
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Closer.Dispose()
+        F.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub MechanismChangeKeepsAUnitInEveryRefilteredCombo()
+        F.btnMech4.PerformClick()
+        Assert.Equal("kg*m²", F.cbLoad6.Text)
+        Assert.Equal("0", F.tbLoad6.Text)
+        Assert.Equal("N", F.cbLoad1.Text)
+    End Sub
+End Class
