@@ -17,6 +17,8 @@ Public Class Friction
         Me.Friction_mechanismsTableAdapter.Fill(Me.ServoSizeDBDataSet.friction_mechanisms)
         Me.Friction_valuesTableAdapter.Fill(Me.ServoSizeDBDataSet.friction_values)
         Me.Friction_materialsTableAdapter.Fill(Me.ServoSizeDBDataSet.friction_materials)
+        ' Mono leaves a bound combo unselected when its table fills after binding; .NET shows the first row.
+        If cbMech.SelectedIndex < 0 And cbMech.Items.Count > 0 Then cbMech.SelectedIndex = 0
 
     End Sub
 

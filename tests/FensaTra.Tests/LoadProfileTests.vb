@@ -4,13 +4,14 @@ Public Class LoadProfileTests
     Private ReadOnly F As New ServoSize
     Private ReadOnly Shown As New List(Of String)
     Private ReadOnly Closer As New Timer With {.Interval = 50}
+    Private OnDialog As Action(Of Form) = Sub(d) d.DialogResult = DialogResult.OK
 
     ' Modal boxes (the test host's arguments are no project file) are noted and closed.
     Public Sub New()
         AddHandler Closer.Tick, Sub()
                                     For Each d In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
                                         Shown.Add(d.Text)
-                                        d.DialogResult = DialogResult.OK
+                                        OnDialog(d)
                                     Next
                                 End Sub
         Closer.Start()
@@ -37,5 +38,25 @@ Public Class LoadProfileTests
         Assert.Equal("kg*m²", F.cbLoad6.Text)
         Assert.Equal("0", F.tbLoad6.Text)
         Assert.Equal("N", F.cbLoad1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub FrictionDialogFillsTheCoefficientOfAMechanismOrAPair()
+        OnDialog = Sub(d)
+                       CType(d, Friction).MechanismRadioButton.Checked = True
+                       d.DialogResult = DialogResult.OK
+                   End Sub
+        F.btnFriction.PerformClick()
+        Assert.Equal("0.01", F.tbLoad3a.Text)
+        OnDialog = Sub(d)
+                       With CType(d, Friction)
+                           .MaterialRadioButton.Checked = True
+                           .cbMatA.Text = "Brass"
+                           .ckLubrication.Checked = True
+                       End With
+                       d.DialogResult = DialogResult.OK
+                   End Sub
+        F.btnFriction.PerformClick()
+        Assert.Equal("0.11", F.tbLoad3a.Text)
     End Sub
 End Class
