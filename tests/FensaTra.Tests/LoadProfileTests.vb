@@ -59,4 +59,16 @@ Public Class LoadProfileTests
         F.btnFriction.PerformClick()
         Assert.Equal("0.11", F.tbLoad3a.Text)
     End Sub
+
+    <Fact>
+    Public Sub TransmissionButtonIsReachableAndFillsTheFields()
+        Assert.False(F.btnTranCalc.Bounds.IntersectsWith(F.lblTranProp.Bounds))
+        Assert.False(F.btnEffInfo.Bounds.IntersectsWith(F.lblMechProp.Bounds))
+        OnDialog = Sub(d)
+                       CType(d, Transmission).dgvComponents.Rows(0).Cells(2).Value = 4.0
+                       d.DialogResult = DialogResult.OK
+                   End Sub
+        F.btnTranCalc.PerformClick()
+        Assert.Equal("4", F.tbLoad9.Text)
+    End Sub
 End Class
