@@ -499,8 +499,8 @@ Partial Public Class ServoSize
         Dim monitor As MonitorInfo = _ConnectionMontior.AsyncState
         If monitor.Listener IsNot Nothing AndAlso monitor.Cancel = False Then
             Dim new_connection As ConnectionInfo = result.AsyncState
-            monitor.Connections.Add(new_connection)
             new_connection.AcceptClient(result)
+            monitor.Connections.Add(new_connection)
             ListenForClient(monitor)
             new_connection.AwaitData()
             Dim d As New Action(AddressOf UpdateConnectionCountLabel)

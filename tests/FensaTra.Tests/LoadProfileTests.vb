@@ -27,6 +27,10 @@ Public Class LoadProfileTests
         Next
     End Sub
 
+    Private Shared Sub Click(b As Button)
+        b.GetType().GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(b, {EventArgs.Empty})
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Closer.Dispose()
         F.Dispose()
@@ -70,5 +74,25 @@ Public Class LoadProfileTests
                    End Sub
         F.btnTranCalc.PerformClick()
         Assert.Equal("4", F.tbLoad9.Text)
+    End Sub
+
+    <Fact>
+    Public Sub CamToolConnectPlotsASentProfileAndCountsConnections()
+        ' The buttons sit on a tab not shown, where PerformClick does nothing: click them as the mouse does.
+        Click(F.btnCamtoolConnect)
+        Try
+            Using client As New Net.Sockets.TcpClient("127.0.0.1", 30303)
+                Dim bytes = Text.Encoding.ASCII.GetBytes("0,0" & vbCrLf & "0.5,0.01" & vbCrLf & "1,0.02" & vbCrLf)
+                client.GetStream.Write(bytes, 0, bytes.Length)
+            End Using
+            Dim until = Now.AddSeconds(5)
+            Do
+                Pump()
+            Loop Until F.RichTextBox1.Text.Contains("Data Received") And F.ConnectionCountLabel.Text = "0 Connections" Or Now > until
+            Assert.Equal("0 Connections", F.ConnectionCountLabel.Text)
+            Assert.Equal(1, F.ProfileTable.PlotData.Last.Time, 6)
+        Finally
+            Click(F.btnCamtoolDisconnect)
+        End Try
     End Sub
 End Class
