@@ -130,6 +130,11 @@ Partial Public Class ServoSize
         End If
     End Sub
 
+    ''' <summary>Mono raises CellClick on mouse down before it selects the clicked cell alone, so the rows are chosen again on mouse up.</summary>
+    Private Sub MotorResultDataTable_CellMouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles MotorResultDataTable.CellMouseUp
+        MotorResultDataTable_CellClick(sender, New DataGridViewCellEventArgs(e.ColumnIndex, e.RowIndex))
+    End Sub
+
 
     'applies filters in filter page and refreshes results table
     Private Sub ApplyFilters()
