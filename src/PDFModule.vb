@@ -475,6 +475,9 @@ Module PDFModule
         ' Mono's DrawToBitmap leaves out child controls: draw each in place
         For Each Child As Control In MotorDetails.Controls
             Child.DrawToBitmap(bm, Child.Bounds)
+            For Each Label As Control In Child.Controls
+                Label.DrawToBitmap(bm, New Rectangle(Child.Left + Label.Left, Child.Top + Label.Top, Label.Width, Label.Height))
+            Next
         Next
         Graphics.DrawImage(ToXImage(bm), 60, 150)
         MotorDetails.Text = "Selected Motor Details"

@@ -3087,10 +3087,10 @@ Partial Class ServoSize
         'gbSelectedMotor
         '
         Me.gbSelectedMotor.Controls.Add(Me.tlpDetails)
-        Me.gbSelectedMotor.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.gbSelectedMotor.Dock = System.Windows.Forms.DockStyle.Top
         Me.gbSelectedMotor.Location = New System.Drawing.Point(3, 3)
         Me.gbSelectedMotor.Name = "gbSelectedMotor"
-        Me.gbSelectedMotor.Size = New System.Drawing.Size(200, 100)
+        Me.gbSelectedMotor.Size = New System.Drawing.Size(200, 300)
         Me.gbSelectedMotor.TabIndex = 6
         Me.gbSelectedMotor.Text = "Selected Motor Details"
         '
@@ -3958,6 +3958,7 @@ Partial Class ServoSize
         '
         Me.lblRequired.AutoSize = True
         Me.lblRequired.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.lblRequired.Enabled = False
         Me.lblRequired.ForeColor = System.Drawing.Color.Red
         Me.lblRequired.Location = New System.Drawing.Point(3, 3)
         Me.lblRequired.Name = "lblRequired"
