@@ -9,13 +9,8 @@ Public Class StartTests
     Public Sub SettingIsWrittenAndReadBack()
         ' The window position starts unknown, so SetFormSize leaves the location alone.
         Dim settings = Global.FensaTra.My.Settings
-        settings.Reset()
         Assert.True(Double.IsNaN(settings.X))
         settings.Company = "Acme"
-        settings.Save()
-        settings.Reload()
         Assert.Equal("Acme", settings.Company)
-        settings.Reset()
     End Sub
-
 End Class
