@@ -1,4 +1,3 @@
-Imports System.Net.Sockets
 ''' <summary>
 ''' One client accepted by a MonitorInfo's listener; what it sends is read asynchronously into DataQueue.
 ''' </summary>
@@ -7,8 +6,8 @@ Public Class ConnectionInfo
     Private _Buffer(8191) As Byte
 
     ' field holding the accepted client
-    Private _Client As TcpClient
-    Public ReadOnly Property Client() As TcpClient
+    Private _Client As System.Net.Sockets.TcpClient
+    Public ReadOnly Property Client() As System.Net.Sockets.TcpClient
         Get
             Return _Client
         End Get
