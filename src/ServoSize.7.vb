@@ -248,7 +248,7 @@ Partial Public Class ServoSize
     End Sub
 
     Private Sub ServoSize_LocationChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.LocationChanged
-        If Me.Visible Then
+        If Me.Visible And Me.Created Then ' Mono moves a visible form while it creates its handle, before Load
             My.Settings.X = Me.Location.X
             My.Settings.y = Me.Location.Y
         End If
