@@ -7,6 +7,10 @@ Public Class Friction
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
+        ' Mono drops a DataMember set while the parent binding source has no data source yet.
+        FrictionBindingSourceA.DataMember = "friction_materials"
+        FrictionBindingSourceB.DataMember = "friction_materials"
+        FrictionmechanismsBindingSource.DataMember = "friction_mechanisms"
 
     End Sub
 
