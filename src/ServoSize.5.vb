@@ -380,7 +380,7 @@ Partial Public Class ServoSize
             prevName = Project.FileName
 
             Project.apppath = fileDialog.FileName
-            Dim splitpath() As String = fileDialog.FileName.Split("\")
+            Dim splitpath() As String = fileDialog.FileName.Split("\"c, "/"c)
             Dim filename As String = splitpath(splitpath.Length - 1)
             ' Drops the last four characters, the ".yss" extension, so "Axis1.yss" becomes
             ' "Axis1".
@@ -442,7 +442,7 @@ Partial Public Class ServoSize
             Project.apppath = Path
 
 
-            Dim splitpath() As String = Path.Split("\")
+            Dim splitpath() As String = Path.Split("\"c, "/"c)
             Dim filename As String = splitpath(splitpath.Length - 1)
 
             Project.FileName = filename.Remove(filename.Length - 4)
@@ -482,7 +482,7 @@ Partial Public Class ServoSize
 
                 Project.apppath = apppath
 
-                Dim splitpath() As String = Project.apppath.Split("\")
+                Dim splitpath() As String = Project.apppath.Split("\"c, "/"c)
                 Dim filename As String = splitpath(splitpath.Length - 1)
                 Project.FileName = filename.Remove(filename.Length - 4)
 

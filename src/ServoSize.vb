@@ -170,7 +170,7 @@ Partial Public Class ServoSize
                 Dim itm As New ToolStripMenuItem ' Mono reports only menu items to DropDownItemClicked
                 itm.Tag = e
                 itm.ToolTipText = e
-                Dim paths As String() = e.Split("\"c)
+                Dim paths As String() = e.Split("\"c, "/"c)
                 Dim fname As String = paths(paths.Length - 1)
                 ' Drops the last four characters, meaning a dot and a three-letter extension. For
                 ' example, C:\Jobs\Press1.prj shows as "Press1". Tag keeps the full path.

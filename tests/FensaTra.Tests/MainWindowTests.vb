@@ -229,7 +229,7 @@ Public Class MainWindowTests
         Answer = DialogResult.Cancel
         f.Close()
         Assert.True(f.Visible)
-        Assert.Contains(Shown, Function(x) x.StartsWith("Save Before Close?|Would you like to save changes to "))
+        Assert.Contains("Save Before Close?|Would you like to save changes to mainwin before closing?", Shown)
         Close(f)
     End Sub
 
