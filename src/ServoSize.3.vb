@@ -611,7 +611,7 @@ Partial Public Class ServoSize
     'drive options
 
     Private Sub cbVolFilter_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbVolFilter.SelectedIndexChanged
-        Project.Filters.Voltage = cbVolFilter.SelectedValue
+        Project.Filters.Voltage = If(ckVoltage.Checked = True, cbVolFilter.SelectedValue, 0)
 
         ApplyFilters()
 
