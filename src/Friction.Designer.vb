@@ -129,7 +129,7 @@ Partial Class Friction
         'FrictionBindingSourceA
         '
         Me.FrictionBindingSourceA.DataMember = "friction_materials"
-        Me.FrictionBindingSourceA.DataSource = Me.ServoSizeDBDataSet
+        Me.FrictionBindingSourceA.DataSource = Me.ServoSizeDBDataSetBindingSource
         Me.FrictionBindingSourceA.Filter = "ID < 10"
         '
         'ServoSizeDBDataSetBindingSource
@@ -158,7 +158,7 @@ Partial Class Friction
         'FrictionBindingSourceB
         '
         Me.FrictionBindingSourceB.DataMember = "friction_materials"
-        Me.FrictionBindingSourceB.DataSource = Me.ServoSizeDBDataSet
+        Me.FrictionBindingSourceB.DataSource = Me.ServoSizeDBDataSetBindingSource
         Me.FrictionBindingSourceB.Filter = "ID = 0 OR ID = 1 OR ID = 11"
         '
         'ckLubrication
@@ -226,7 +226,7 @@ Partial Class Friction
         'FrictionmechanismsBindingSource
         '
         Me.FrictionmechanismsBindingSource.DataMember = "friction_mechanisms"
-        Me.FrictionmechanismsBindingSource.DataSource = Me.ServoSizeDBDataSet
+        Me.FrictionmechanismsBindingSource.DataSource = Me.ServoSizeDBDataSetBindingSource
         '
         'FrictionmaterialsBindingSource
         '
