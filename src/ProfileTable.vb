@@ -521,7 +521,7 @@ Public Class ProfileTable
             End If
         ElseIf Col = 0 Then
             '//-- Set motion type
-            _TableData.Item(Row).Type = ProfileDataTable.Rows(Row).Cells(Col).Value
+            _TableData.Item(Row).Type = ProfileDataTable.Rows(Row).Cells(Col).EditedFormattedValue
             ' A type change reuses the row's existing time and position span as the new move's
             ' duration and distance. A dwell takes no distance.
             If _TableData.Item(Row).Time <> 0R Then _TableData.Item(Row).WizardValues.Duration = _TableData.Item(Row).Time - _TableData.Item(Row - 1).Time
