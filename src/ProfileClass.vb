@@ -31,7 +31,11 @@ Public Class ProfileClass
     Public Sub New()
         ServoSizeDBData = New ServoSizeDBDataSet
         Add_factorsTableAdapter = New FensaTra.ServoSizeDBDataSetTableAdapters.add_factorsTableAdapter
-        Add_factorsTableAdapter.Fill(ServoSizeDBData.add_factors)
+        Try
+            Add_factorsTableAdapter.Fill(ServoSizeDBData.add_factors)
+        Catch ex As Exception
+            ' A missing database is reported by ServoSize's setAdapters, which closes the window.
+        End Try
         ' ClearBeforeFill is set only after the first Fill, so it affects later fills of this
         ' adapter and not the one above.
         Add_factorsTableAdapter.ClearBeforeFill = True
