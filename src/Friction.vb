@@ -7,6 +7,10 @@ Public Class Friction
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
+        ' Mono drops a DataMember set while the parent binding source has no data source yet.
+        FrictionBindingSourceA.DataMember = "friction_materials"
+        FrictionBindingSourceB.DataMember = "friction_materials"
+        FrictionmechanismsBindingSource.DataMember = "friction_mechanisms"
 
     End Sub
 
@@ -17,6 +21,8 @@ Public Class Friction
         Me.Friction_mechanismsTableAdapter.Fill(Me.ServoSizeDBDataSet.friction_mechanisms)
         Me.Friction_valuesTableAdapter.Fill(Me.ServoSizeDBDataSet.friction_values)
         Me.Friction_materialsTableAdapter.Fill(Me.ServoSizeDBDataSet.friction_materials)
+        ' Mono leaves a bound combo unselected when its table fills after binding; .NET shows the first row.
+        If cbMech.SelectedIndex < 0 And cbMech.Items.Count > 0 Then cbMech.SelectedIndex = 0
 
     End Sub
 
