@@ -133,8 +133,9 @@ Public Class ProfileTable
         ' The grid needs the start row plus the placeholder. Growing RowCount fires RowsAdded,
         ' which fills _TableData before SetFirstLine reads item 0.
         ' Mono may keep rows made before all columns existed, and adds its placeholder row without
-        ' RowsAdded: start from a fresh placeholder and give it its entry.
-        ProfileDataTable.Rows.Clear()
+        ' RowsAdded: start from a fresh placeholder and give it its entry, unless a project opened
+        ' before this tab was first shown already filled the rows.
+        If _TableData.Count = 0 Then ProfileDataTable.Rows.Clear()
         If ProfileDataTable.RowCount < 2 Then ProfileDataTable.RowCount = 2
         Do While _TableData.Count < ProfileDataTable.RowCount
             _TableData.Add(New TableClass(0R, 0R, Nothing, 0R))
@@ -404,7 +405,9 @@ Public Class ProfileTable
     Private Sub ProfileDataTable_RowsAdded(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowsAddedEventArgs) Handles ProfileDataTable.RowsAdded
         ' Every grid row, including the placeholder, gets a matching entry. When the added row is
         ' the last one it is the new placeholder, so the row above it, which has just become a
-        ' real move, receives the defaults. An inserted row receives them itself.
+        ' real move, receives the defaults. An inserted row receives them itself. Rows that Mono
+        ' holds before Load have no entries; PopulateTableValues then brings the list.
+        If e.RowIndex > _TableData.Count Then Exit Sub
         _TableData.Insert(e.RowIndex, New TableClass(0R, 0R, Nothing, 0R))
         If e.RowIndex = TableData.Count - 1 Then
             NewRowValues(e.RowIndex - 1)

@@ -33,4 +33,36 @@ Public Class ProfileGridTests
         Assert.True(p.tlpTypeWizard.Enabled)
         f.Dispose()
     End Sub
+
+    <Fact>
+    Public Sub ProjectWithMovesOpensBeforeTheProfileTabIsShown()
+        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "profilegrid.yss")
+        Dim saved As New ProjectClass With {.apppath = path}
+        For i = 0 To 3
+            saved.InertiaVals(i) = New SumInertiaClass
+        Next
+        saved.Profile.TableData = New List(Of TableClass) From {New TableClass(0, 0, Nothing, 0), New TableClass(0, 0, Nothing, 0), New TableClass(0, 0, Nothing, 0)}
+        saved.Profile.TableData(1).Type = New TrapezoidClass().TypeString
+        WriteXML(saved)
+        Global.FensaTra.My.Settings.RecentFiles = New Specialized.StringCollection From {path}
+        ' Answers the window's message boxes (the testhost's own arguments name no project).
+        Dim shown As New List(Of String), closer As New Timer With {.Interval = 50}
+        AddHandler closer.Tick, Sub()
+                                    For Each d In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
+                                        shown.Add(d.Text)
+                                        d.DialogResult = DialogResult.No
+                                    Next
+                                End Sub
+        closer.Start()
+        Dim f As New ServoSize
+        f.Show()
+        Pump()
+        shown.Clear()
+        f.RecentFilesToolStripMenuItem.DropDownItems(0).PerformClick()
+        Pump()
+        Assert.Empty(shown)
+        Assert.Equal(3, f.ProfileTable.TableData.Count)
+        f.Dispose()
+        closer.Dispose()
+    End Sub
 End Class
