@@ -130,8 +130,19 @@ Partial Public Class ServoSize
         End If
     End Sub
 
+    ' Mono's bound grid drops the earlier rows when a Ctrl+click moves its position, so they are kept from mouse down.
+    Private CtrlRows As New List(Of DataGridViewRow)
+    Private Sub MotorResultDataTable_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MotorResultDataTable.MouseDown
+        CtrlRows = MotorResultDataTable.SelectedRows.Cast(Of DataGridViewRow)().ToList()
+    End Sub
+
     ''' <summary>Mono raises CellClick on mouse down before it selects the clicked cell alone, so the rows are chosen again on mouse up.</summary>
     Private Sub MotorResultDataTable_CellMouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles MotorResultDataTable.CellMouseUp
+        If (ModifierKeys And Keys.Control) = Keys.Control And e.RowIndex >= 0 Then
+            For Each r As DataGridViewRow In MotorResultDataTable.Rows
+                r.Selected = CtrlRows.Contains(r) Xor (r.Index = e.RowIndex And e.ColumnIndex = 0)
+            Next
+        End If
         MotorResultDataTable_CellClick(sender, New DataGridViewCellEventArgs(e.ColumnIndex, e.RowIndex))
     End Sub
 

@@ -104,6 +104,8 @@ Partial Public Class ServoSize
         End If
 
         SelectedMotorBindingSource.Filter = SQLString
+        ' Mono leaves the bound combo unselected when its list grows; .NET keeps the current motor.
+        If DetailsMotorComboBox.SelectedIndex < 0 And DetailsMotorComboBox.Items.Count > 0 Then DetailsMotorComboBox.SelectedIndex = SelectedMotorBindingSource.Position
         ' SelectedValue is converted to Integer implicitly.
         RefreshMotorDetails(DetailsMotorComboBox.SelectedValue)
         RefreshDrives()
