@@ -54,4 +54,23 @@ Public Class SizingWindowTests
         closer.Dispose()
     End Sub
 
+    <Fact>
+    Public Sub VoltageChosenWhileTheFilterIsOffIsNotStored()
+        Dim closer As New Timer With {.Interval = 50}
+        AddHandler closer.Tick, Sub() Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList().ForEach(Sub(d) d.DialogResult = DialogResult.OK)
+        closer.Start()
+        Dim f As New ServoSize
+        f.Show()
+        Pump()
+        Dim project = CType(GetType(ServoSize).GetField("Project", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), ProjectClass)
+        f.ckVoltage.Checked = False
+        f.cbVolFilter.SelectedIndex = 1
+        Assert.Equal(0, project.Filters.Voltage)
+        f.ckVoltage.Checked = True
+        Assert.Equal(CInt(f.cbVolFilter.SelectedValue), project.Filters.Voltage)
+        f.Close()
+        f.Dispose()
+        closer.Dispose()
+    End Sub
+
 End Class
