@@ -14,8 +14,8 @@ Public Class ConnectionInfo
     End Property
 
     ' field holding the received bytes until the monitor takes them
-    Private _DataQueue As New System.Collections.Concurrent.ConcurrentQueue(Of Byte)
-    Public ReadOnly Property DataQueue() As System.Collections.Concurrent.ConcurrentQueue(Of Byte)
+    Private _DataQueue As New ByteQueue
+    Public ReadOnly Property DataQueue() As ByteQueue
         Get
             Return _DataQueue
         End Get
@@ -36,9 +36,7 @@ Public Class ConnectionInfo
     Private Sub DoReadData(ByVal result As IAsyncResult)
         Try
             Dim count As Integer = _Client.GetStream.EndRead(result)
-            For i As Integer = 0 To count - 1
-                _DataQueue.Enqueue(_Buffer(i))
-            Next
+            _DataQueue.Enqueue(_Buffer, count)
             If count > 0 Then
                 AwaitData()
                 Return
@@ -51,5 +49,37 @@ Public Class ConnectionInfo
         End While
         _Client.Close()
     End Sub
+
+    ''' <summary>
+    ''' A byte queue that takes each read whole, so the monitor, which empties it while Count is above 0,
+    ''' never splits a read's lines.
+    ''' </summary>
+    Public Class ByteQueue
+        Private _Bytes As New Queue(Of Byte)
+
+        Public ReadOnly Property Count() As Integer
+            Get
+                SyncLock _Bytes
+                    Return _Bytes.Count
+                End SyncLock
+            End Get
+        End Property
+
+        Public Sub Enqueue(ByVal bytes() As Byte, ByVal count As Integer)
+            SyncLock _Bytes
+                For i As Integer = 0 To count - 1
+                    _Bytes.Enqueue(bytes(i))
+                Next
+            End SyncLock
+        End Sub
+
+        Public Function TryDequeue(ByRef b As Byte) As Boolean
+            SyncLock _Bytes
+                If _Bytes.Count = 0 Then Return False
+                b = _Bytes.Dequeue()
+                Return True
+            End SyncLock
+        End Function
+    End Class
 
 End Class
