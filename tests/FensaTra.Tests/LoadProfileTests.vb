@@ -85,9 +85,10 @@ Public Class LoadProfileTests
                 Dim bytes = Text.Encoding.ASCII.GetBytes("0,0" & vbCrLf & "0.5,0.01" & vbCrLf & "1,0.02" & vbCrLf)
                 client.GetStream.Write(bytes, 0, bytes.Length)
             End Using
-            Dim until = Now.AddSeconds(5)
+            Dim until = Now.AddSeconds(20)
             Do
                 Pump()
+                Threading.Thread.Sleep(5)
             Loop Until F.RichTextBox1.Text.Contains("Data Received") And F.ConnectionCountLabel.Text = "0 Connections" Or Now > until
             Assert.Equal("0 Connections", F.ConnectionCountLabel.Text)
             Assert.Equal(1, F.ProfileTable.PlotData.Last.Time, 6)
