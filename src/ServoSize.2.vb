@@ -584,8 +584,9 @@ Partial Public Class ServoSize
         _Listener = New TcpListener(IPAddress.Any, 30303)
         _Listener.Start()
         Dim c As New MonitorInfo(_Listener, _Connections)
+        _ConnectionMontior = New Task(Sub() DoMonitorConnections(), c, TaskCreationOptions.LongRunning)
         ListenForClient(c)
-        _ConnectionMontior = Task.Factory.StartNew(Sub() DoMonitorConnections(), c, TaskCreationOptions.LongRunning)
+        _ConnectionMontior.Start()
         Me.btnCamtoolDisconnect.Enabled = True
         Me.btnCamtoolConnect.Enabled = False
     End Sub

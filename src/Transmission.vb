@@ -17,6 +17,8 @@ Public Class Transmission
         TorqueText = torqueUnit
         colInertia.HeaderText = "Inertia [" & inertiaUnit & "]"
         colTorque.HeaderText = "Added torque [" & torqueUnit & "]"
+        ' Made now: Mono makes it when a Type cell first opens, and ends that edit with an empty type.
+        BindingContext = New BindingContext
         If dgvComponents.Rows.Count = 0 Then dgvComponents.Rows.Add(6)
         ShowComponents()
     End Sub

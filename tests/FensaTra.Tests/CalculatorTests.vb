@@ -35,6 +35,15 @@ Public Class CalculatorTests
             Dim rows As DataGridViewRowCollection = f.dgvComponents.Rows
             rows(0).Cells(f.colMotorSide.Index).Value = 2.0
             rows(0).Cells(f.colInertia.Index).Value = 100.0
+            ' The second row's type is picked in its cell as a user does; later edits still count.
+            Dim g = f.dgvComponents
+            g.Focus()
+            g.CurrentCell = rows(1).Cells(f.colType.Index)
+            g.BeginEdit(True)
+            CType(g.EditingControl, ComboBox).SelectedItem = "Gearbox"
+            g.GetType().GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {Keys.Tab})
+            Application.DoEvents()
+            Assert.Equal(1, f.Results.Component(1).TypeVal)
             rows(1).Cells(f.colMotorSide.Index).Value = 5.0
             rows(1).Cells(f.colInertia.Index).Value = 4000.0
             rows(1).Cells(f.colTorque.Index).Value = 100.0
