@@ -936,6 +936,8 @@ Public Class ProfileTable
             If row.Selected Then
                 ProfileDataTable.Focus()
                 ProfileDataTable.Rows.Remove(row)
+                ' Only the row whose header was clicked is selected; Mono's row list cannot go on after a removal.
+                Exit Sub
             End If
         Next
     End Sub
@@ -950,5 +952,11 @@ Public Class ProfileTable
         Else
             ProfileDataTable.ContextMenuStrip = Nothing
         End If
+    End Sub
+
+    ''' <summary>Mono raises no CellMouseDown on a row header, only MouseDown.</summary>
+    Private Sub ProfileDataTable_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles ProfileDataTable.MouseDown
+        Dim hit As DataGridView.HitTestInfo = ProfileDataTable.HitTest(e.X, e.Y)
+        If hit.Type = DataGridViewHitTestType.RowHeader Then ProfileDataTable_CellMouseDown(sender, New DataGridViewCellMouseEventArgs(-1, hit.RowIndex, e.X, e.Y, e))
     End Sub
 End Class

@@ -9,9 +9,8 @@ Public Class ProfileGridTests
         Next
     End Sub
 
-    <Fact>
-    Public Sub TypeChosenInTheLastRowMakesAMove()
-        ' On a tab page first shown after the form, as the main window holds it.
+    ' A fresh table on a tab page first shown after the form, as the main window holds it.
+    Private Shared Function NewTable() As ProfileTable
         Dim f As New Form, t As New TabControl, p As New ProfileTable
         t.TabPages.Add("Load")
         t.TabPages.Add("Profile")
@@ -20,18 +19,56 @@ Public Class ProfileGridTests
         f.Show()
         t.SelectedIndex = 1
         Pump()
+        Return p
+    End Function
+
+    ' Picks a move type in the grid's last row as a user does, then Tab.
+    Private Shared Sub AddMove(p As ProfileTable, type As String)
         Dim g = p.ProfileDataTable
         g.Focus()
-        g.CurrentCell = g.Rows(1).Cells(0)
+        g.CurrentCell = g.Rows(g.RowCount - 1).Cells(0)
         g.BeginEdit(True)
-        CType(g.EditingControl, ComboBox).SelectedItem = New TrapezoidClass().TypeString
+        CType(g.EditingControl, ComboBox).SelectedItem = type
         g.GetType().GetMethod("ProcessDialogKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {Keys.Tab})
         Pump()
-        Assert.Equal(3, g.RowCount)
+    End Sub
+
+    <Fact>
+    Public Sub TypeChosenInTheLastRowMakesAMove()
+        Dim p = NewTable()
+        AddMove(p, New TrapezoidClass().TypeString)
+        Assert.Equal(3, p.ProfileDataTable.RowCount)
         Assert.Equal(New TrapezoidClass().TypeString, p.TableData(1).Type)
         Assert.Equal(1, p.TableData(1).Time)
         Assert.True(p.tlpTypeWizard.Enabled)
-        f.Dispose()
+        p.FindForm().Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub RowHeaderMenuInsertsAboveAndDeletesTheClickedMove()
+        Dim p = NewTable(), g = p.ProfileDataTable
+        AddMove(p, New TrapezoidClass().TypeString)
+        AddMove(p, New DwellClass().TypeString)
+        ' A right click on the first move's header, as the window receives it from the mouse.
+        Dim wndProc = GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Dim rightClick = Sub(row As Integer)
+                             Dim at As New IntPtr((g.GetRowDisplayRectangle(row, False).Top + 5) << 16 Or 5)
+                             wndProc.Invoke(g, {Message.Create(g.Handle, &H204, New IntPtr(2), at)})
+                             wndProc.Invoke(g, {Message.Create(g.Handle, &H205, IntPtr.Zero, at)})
+                             Pump()
+                             Assert.True(p.RowHeaderMenuStrip.Visible)
+                         End Sub
+        rightClick(1)
+        p.InsertRowToolStripMenuItem.PerformClick()
+        Pump()
+        Assert.Equal(5, g.RowCount)
+        Assert.Equal(New TrapezoidClass().TypeString, p.TableData(2).Type)
+        Assert.Equal(New DwellClass().TypeString, p.TableData(3).Type)
+        rightClick(2)
+        p.DeleteRowToolStripMenuItem.PerformClick()
+        Assert.Equal(4, g.RowCount)
+        Assert.Equal(New DwellClass().TypeString, p.TableData(2).Type)
+        p.FindForm().Dispose()
     End Sub
 
     <Fact>
