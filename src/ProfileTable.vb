@@ -140,7 +140,10 @@ Public Class ProfileTable
         Do While _TableData.Count < ProfileDataTable.RowCount
             _TableData.Add(New TableClass(0R, 0R, Nothing, 0R))
         Loop
+        ' Mono has moved the focus into the grid by now: the start row's values must not come back as edits.
+        _Filling = True
         SetFirstLine()
+        _Filling = False
 
     End Sub
 
@@ -379,9 +382,9 @@ Public Class ProfileTable
 
         ' _TableData is indexed like the grid rows, so every removed row must go at the same index
         ' here. At least two rows are kept so the start row and the placeholder always exist.
-        ' Mono also reports dropping its placeholder row, which never had an entry, and the rows it
-        ' clears while disposing.
-        If Disposing OrElse e.RowIndex >= _TableData.Count Then Exit Sub
+        ' Mono also reports dropping its placeholder row, which never had an entry or which it puts
+        ' back at once while the grid is first created, and the rows it clears while disposing.
+        If Disposing OrElse Not ProfileDataTable.Created OrElse e.RowIndex >= _TableData.Count Then Exit Sub
         _TableData.RemoveAt(e.RowIndex)
         If ProfileDataTable.RowCount < 2 Then
             ProfileDataTable.RowCount = 2

@@ -71,8 +71,12 @@ Public Class ProfileGridTests
         p.FindForm().Dispose()
     End Sub
 
-    <Fact>
-    Public Sub ProjectWithMovesOpensBeforeTheProfileTabIsShown()
+    ' A project with moves, or with an imported CSV profile, opened before the profile tab was first
+    ' shown: showing it then keeps the rows and the CSV profile and changes nothing.
+    <Theory>
+    <InlineData(False)>
+    <InlineData(True)>
+    Public Sub ProjectOpensBeforeTheProfileTabIsShown(csv As Boolean)
         Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "profilegrid.yss")
         Dim saved As New ProjectClass With {.apppath = path}
         For i = 0 To 3
@@ -80,6 +84,11 @@ Public Class ProfileGridTests
         Next
         saved.Profile.TableData = New List(Of TableClass) From {New TableClass(0, 0, Nothing, 0), New TableClass(0, 0, Nothing, 0), New TableClass(0, 0, Nothing, 0)}
         saved.Profile.TableData(1).Type = New TrapezoidClass().TypeString
+        If csv Then
+            saved.CSVpath = IO.Path.ChangeExtension(path, "csv")
+            IO.File.WriteAllText(saved.CSVpath, "0,0" & vbCrLf & "0.5,0.1" & vbCrLf & "1,0.3" & vbCrLf & "1.5,0.4" & vbCrLf)
+            saved.Profile.EnableCSV = True
+        End If
         WriteXML(saved)
         Global.FensaTra.My.Settings.RecentFiles = New Specialized.StringCollection From {path}
         ' Answers the window's message boxes (the testhost's own arguments name no project).
@@ -98,7 +107,14 @@ Public Class ProfileGridTests
         f.RecentFilesToolStripMenuItem.DropDownItems(0).PerformClick()
         Pump()
         Assert.Empty(shown)
-        Assert.Equal(3, f.ProfileTable.TableData.Count)
+        ' A CSV project keeps only the start row and the placeholder.
+        Dim rows = If(csv, 2, 3)
+        Assert.Equal(rows, f.ProfileTable.TableData.Count)
+        f.TabControlMain.SelectedIndex = 2
+        Pump()
+        Assert.DoesNotContain("*", f.Text)
+        Assert.Equal(rows, f.ProfileTable.TableData.Count)
+        If csv Then Assert.Equal(4, f.ProfileTable.PlotData.Count)
         f.Dispose()
         closer.Dispose()
     End Sub
