@@ -65,7 +65,7 @@ Partial Public Class ServoSize
 #Region "Exports"
 
     Private Sub ToolStripPDF_Click(sender As Object, e As EventArgs) Handles ToolStripPDF.Click
-        Call WritePDF(Project, ProfileChart, cbProfileLength.Text, cbProfileLength.Text, cbProfileTime.Text, TorqueSpeedChart, gbSelectedMotor, {lblRequired.Enabled, lblRegenResReq.Text, lblRegenCapReq.Text}, GetLoadDetails(), pbMechanism.Image)
+        Call WritePDF(Project, ProfileChart, cbProfileLength.Text, cbProfileTorque.Text, cbProfileTime.Text, TorqueSpeedChart, gbSelectedMotor, {lblRequired.Enabled, lblRegenResReq.Text, lblRegenCapReq.Text}, GetLoadDetails(), pbMechanism.Image)
     End Sub
 
     Private Function GetLoadDetails() As String()

@@ -28,6 +28,14 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
         End Sub
 
+        ''' <summary>Mono's Dock setter puts the bounds kept for undocking in place without resizing the window or client
+        ''' area, and a later size equal to either is ignored (reports after the first drew the docked chart, which
+        ''' then kept the page size in the window): take the real bounds again.</summary>
+        Protected Overrides Sub OnDockChanged(e As EventArgs)
+            If IsHandleCreated Then UpdateBounds() Else UpdateBounds(Left, Top, Width, Height)
+            MyBase.OnDockChanged(e)
+        End Sub
+
         Private Function AreaOf(s As Series) As ChartArea
             Return If(ChartAreas.FirstOrDefault(Function(a) a.Name = s.ChartArea), ChartAreas.FirstOrDefault)
         End Function

@@ -49,6 +49,40 @@ Public Class ReportTests
     End Sub
 
     <Fact>
+    Public Sub EveryReportHoldsTheWholeChartsAndTheWindowsChartsFillTheirAreaAgain()
+        Dim project As New ProjectClass
+        project.UserData.Name = "Tester" : project.UserData.Notes = "Report test"
+        For i = 0 To 3
+            project.Profile.TableData.Add(New TableClass(i * 0.1, i * 5, "Trapezoid", 0))
+        Next
+        Dim details = Enumerable.Repeat("Mass" & vbCrLf & "Force", 12).ToArray
+        Dim reports As New List(Of List(Of String))
+        Using host As New Form With {.Size = New Size(900, 700)}, motor As New GroupBox With {.Size = New Size(450, 280)},
+              profileChart As New DataVisualization.Charting.Chart With {.Dock = DockStyle.Fill}, torqueChart As New DataVisualization.Charting.Chart With {.Dock = DockStyle.Fill}
+            For Each chart In {profileChart, torqueChart}
+                chart.ChartAreas.Add(New DataVisualization.Charting.ChartArea)
+                host.Controls.Add(chart)
+            Next
+            host.Show()
+            For Each report In {1, 2}
+                Dim path = TempFile(".pdf")
+                SaveAs(path, Sub() WritePDF(project, profileChart, "mm", "Nm", "s", torqueChart, motor, {"False", "12", "40"}, details, New Bitmap(400, 200)))
+                ' Every image of the report (header, footer, mechanism, charts, motor details) as Base64.
+                Dim doc = PdfSharp.Pdf.IO.PdfReader.Open(path, PdfSharp.Pdf.IO.PdfDocumentOpenMode.Import)
+                reports.Add(doc.Internals.GetAllObjects.OfType(Of PdfSharp.Pdf.PdfDictionary).Where(Function(d) d.Elements.GetName("/Subtype") = "/Image").
+                            Select(Function(d) Convert.ToBase64String(d.Stream.Value)).ToList)
+                IO.File.Delete(path)
+            Next
+            ' The same charts give the same images in both reports, and the charts fill the window again.
+            Assert.Equal(reports(0), reports(1))
+            For Each chart In {profileChart, torqueChart}
+                Assert.Equal(host.ClientRectangle, chart.Bounds)
+                Assert.Equal(host.ClientSize, chart.ClientSize)
+            Next
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub CsvHasTitleAndOneEnUsLinePerSample()
         Dim culture = Threading.Thread.CurrentThread.CurrentCulture
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
