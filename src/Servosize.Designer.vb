@@ -1300,8 +1300,8 @@ Partial Class ServoSize
         Me.tlpLoad.ColumnCount = 4
         Me.tlpLoad.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 40.0!))
         Me.tlpLoad.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 30.0!))
-        Me.tlpLoad.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 20.0!))
-        Me.tlpLoad.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 10.0!))
+        Me.tlpLoad.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 30.0!))
+        Me.tlpLoad.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
         Me.tlpLoad.Controls.Add(Me.lblLoadProp, 0, 0)
         Me.tlpLoad.Controls.Add(Me.lblLoad1, 0, 1)
         Me.tlpLoad.Controls.Add(Me.tbLoad1, 1, 1)
@@ -1382,6 +1382,8 @@ Partial Class ServoSize
         '
         'btnInertia1
         '
+        Me.btnInertia1.AutoSize = True
+        Me.btnInertia1.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.btnInertia1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.btnInertia1.Location = New System.Drawing.Point(3, 3)
         Me.btnInertia1.Name = "btnInertia1"
@@ -1447,6 +1449,8 @@ Partial Class ServoSize
         '
         'btnFriction
         '
+        Me.btnFriction.AutoSize = True
+        Me.btnFriction.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.btnFriction.Dock = System.Windows.Forms.DockStyle.Fill
         Me.btnFriction.Location = New System.Drawing.Point(3, 3)
         Me.btnFriction.Name = "btnFriction"
@@ -1670,8 +1674,9 @@ Partial Class ServoSize
         Me.SplitContainerMechTran.Dock = System.Windows.Forms.DockStyle.Fill
         Me.SplitContainerMechTran.Location = New System.Drawing.Point(3, 3)
         Me.SplitContainerMechTran.Name = "SplitContainerMechTran"
+        Me.SplitContainerMechTran.Orientation = System.Windows.Forms.Orientation.Horizontal
         Me.SplitContainerMechTran.Size = New System.Drawing.Size(780, 300)
-        Me.SplitContainerMechTran.SplitterDistance = 390
+        Me.SplitContainerMechTran.SplitterDistance = 150
         Me.SplitContainerMechTran.TabIndex = 1
         '
         'tlpMechanism
@@ -1680,7 +1685,7 @@ Partial Class ServoSize
         Me.tlpMechanism.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 40.0!))
         Me.tlpMechanism.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 30.0!))
         Me.tlpMechanism.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 20.0!))
-        Me.tlpMechanism.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 10.0!))
+        Me.tlpMechanism.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
         Me.tlpMechanism.Controls.Add(Me.lblMechProp, 0, 0)
         Me.tlpMechanism.Controls.Add(Me.btnEffInfo, 3, 0)
         Me.tlpMechanism.Controls.Add(Me.lblLoad5, 0, 1)
@@ -1725,6 +1730,8 @@ Partial Class ServoSize
         '
         'btnEffInfo
         '
+        Me.btnEffInfo.AutoSize = True
+        Me.btnEffInfo.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.btnEffInfo.Dock = System.Windows.Forms.DockStyle.Fill
         Me.btnEffInfo.Location = New System.Drawing.Point(3, 3)
         Me.btnEffInfo.Name = "btnEffInfo"
@@ -1769,6 +1776,8 @@ Partial Class ServoSize
         '
         'btnForceMarginInfo
         '
+        Me.btnForceMarginInfo.AutoSize = True
+        Me.btnForceMarginInfo.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.btnForceMarginInfo.Dock = System.Windows.Forms.DockStyle.Fill
         Me.btnForceMarginInfo.Location = New System.Drawing.Point(3, 3)
         Me.btnForceMarginInfo.Name = "btnForceMarginInfo"
@@ -1814,6 +1823,8 @@ Partial Class ServoSize
         '
         'btnInertia4
         '
+        Me.btnInertia4.AutoSize = True
+        Me.btnInertia4.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.btnInertia4.Dock = System.Windows.Forms.DockStyle.Fill
         Me.btnInertia4.Location = New System.Drawing.Point(3, 3)
         Me.btnInertia4.Name = "btnInertia4"
@@ -1859,6 +1870,8 @@ Partial Class ServoSize
         '
         'btnInertia2
         '
+        Me.btnInertia2.AutoSize = True
+        Me.btnInertia2.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.btnInertia2.Dock = System.Windows.Forms.DockStyle.Fill
         Me.btnInertia2.Location = New System.Drawing.Point(3, 3)
         Me.btnInertia2.Name = "btnInertia2"
@@ -1895,7 +1908,7 @@ Partial Class ServoSize
         Me.tlpTransmission.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 40.0!))
         Me.tlpTransmission.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 30.0!))
         Me.tlpTransmission.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 20.0!))
-        Me.tlpTransmission.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 10.0!))
+        Me.tlpTransmission.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
         Me.tlpTransmission.Controls.Add(Me.lblTranProp, 0, 0)
         Me.tlpTransmission.Controls.Add(Me.btnTranCalc, 3, 0)
         Me.tlpTransmission.Controls.Add(Me.lblLoad9, 0, 1)
@@ -1937,6 +1950,8 @@ Partial Class ServoSize
         '
         'btnTranCalc
         '
+        Me.btnTranCalc.AutoSize = True
+        Me.btnTranCalc.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.btnTranCalc.Dock = System.Windows.Forms.DockStyle.Fill
         Me.btnTranCalc.Location = New System.Drawing.Point(3, 3)
         Me.btnTranCalc.Name = "btnTranCalc"
@@ -2002,6 +2017,8 @@ Partial Class ServoSize
         '
         'btnInertia3
         '
+        Me.btnInertia3.AutoSize = True
+        Me.btnInertia3.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.btnInertia3.Dock = System.Windows.Forms.DockStyle.Fill
         Me.btnInertia3.Location = New System.Drawing.Point(3, 3)
         Me.btnInertia3.Name = "btnInertia3"
@@ -2631,9 +2648,9 @@ Partial Class ServoSize
         Me.tlpResultsFilters.ColumnCount = 6
         Me.tlpResultsFilters.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
         Me.tlpResultsFilters.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
-        Me.tlpResultsFilters.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
-        Me.tlpResultsFilters.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
-        Me.tlpResultsFilters.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
+        Me.tlpResultsFilters.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 40.0!))
+        Me.tlpResultsFilters.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 40.0!))
+        Me.tlpResultsFilters.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 20.0!))
         Me.tlpResultsFilters.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
         Me.tlpResultsFilters.Controls.Add(Me.gbSeries, 0, 0)
         Me.tlpResultsFilters.Controls.Add(Me.Label1, 1, 0)
@@ -2694,10 +2711,10 @@ Partial Class ServoSize
         Me.TableLayoutPanel6.Location = New System.Drawing.Point(3, 3)
         Me.TableLayoutPanel6.Name = "TableLayoutPanel6"
         Me.TableLayoutPanel6.RowCount = 4
-        Me.TableLayoutPanel6.RowStyles.Add(New System.Windows.Forms.RowStyle())
-        Me.TableLayoutPanel6.RowStyles.Add(New System.Windows.Forms.RowStyle())
-        Me.TableLayoutPanel6.RowStyles.Add(New System.Windows.Forms.RowStyle())
-        Me.TableLayoutPanel6.RowStyles.Add(New System.Windows.Forms.RowStyle())
+        Me.TableLayoutPanel6.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 25.0!))
+        Me.TableLayoutPanel6.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 25.0!))
+        Me.TableLayoutPanel6.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 25.0!))
+        Me.TableLayoutPanel6.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 25.0!))
         Me.TableLayoutPanel6.Size = New System.Drawing.Size(200, 100)
         Me.TableLayoutPanel6.TabIndex = 0
         '
@@ -2834,6 +2851,8 @@ Partial Class ServoSize
         '
         'btnShowAllMotors
         '
+        Me.btnShowAllMotors.AutoSize = True
+        Me.btnShowAllMotors.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.btnShowAllMotors.Dock = System.Windows.Forms.DockStyle.Fill
         Me.btnShowAllMotors.Location = New System.Drawing.Point(3, 3)
         Me.btnShowAllMotors.Name = "btnShowAllMotors"
@@ -3086,6 +3105,7 @@ Partial Class ServoSize
         '
         'gbSelectedMotor
         '
+        Me.gbSelectedMotor.AutoSize = True
         Me.gbSelectedMotor.Controls.Add(Me.tlpDetails)
         Me.gbSelectedMotor.Dock = System.Windows.Forms.DockStyle.Top
         Me.gbSelectedMotor.Location = New System.Drawing.Point(3, 3)
@@ -3139,7 +3159,8 @@ Partial Class ServoSize
         Me.tlpDetails.Controls.Add(Me.lblAppVal16, 2, 15)
         Me.tlpDetails.Controls.Add(Me.lblMotorTitleInertia, 0, 16)
         Me.tlpDetails.Controls.Add(Me.lblAppVal17, 2, 16)
-        Me.tlpDetails.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.tlpDetails.AutoSize = True
+        Me.tlpDetails.Dock = System.Windows.Forms.DockStyle.Top
         Me.tlpDetails.Location = New System.Drawing.Point(3, 3)
         Me.tlpDetails.Name = "tlpDetails"
         Me.tlpDetails.RowCount = 18

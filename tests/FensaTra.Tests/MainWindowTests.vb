@@ -204,6 +204,18 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub DefaultSizeLeavesRoomForMotorDetailsAndSizingButtons()
+        Dim f = Sized()
+        Assert.InRange(f.btnShowAllMotors.Right, 1, f.tlpResultsFilters.ClientSize.Width)
+        f.MotorResultDataTable.Rows(0).Cells(0).Selected = True
+        Raise(f.MotorResultDataTable, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
+        Tab(f, 4)
+        ' Every row of the motor's ratings lies inside the group box.
+        Assert.InRange(f.tlpDetails.GetRowHeights().Sum(), 1, Math.Min(f.tlpDetails.Height, f.gbSelectedMotor.ClientSize.Height - f.tlpDetails.Top))
+        Close(f)
+    End Sub
+
+    <Fact>
     Public Sub FileSaveOpenRecentAndCloseQuestion()
         Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "mainwin.yss")
         Dim blank As New ProjectClass With {.apppath = path}
