@@ -251,6 +251,15 @@ Partial Public Class ServoSize
 
             ' Save options
             Dim servo_id As New List(Of Integer)
+            ' The servo ids that share a control interface (model_if) with the drive selected now.
+            Dim selected As ServoSizeDBDataSet.modelspecRow = ServoSizeDBDataSet.modelspec.FindByservosp_id(DetailsDriveComboBox.SelectedValue)
+            For Each row As ServoSizeDBDataSet.model_ifRow In ServoSizeDBDataSet.model_if
+                If row.servo_id = selected.servo_id Then
+                    For Each other As ServoSizeDBDataSet.model_ifRow In ServoSizeDBDataSet.model_if
+                        If other.if_id = row.if_id Then servo_id.Add(other.servo_id)
+                    Next
+                End If
+            Next
 
             ' Update Combos
             For Each rowitem As DataRowView In DetailsDriveComboBox.Items

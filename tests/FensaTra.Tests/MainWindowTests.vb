@@ -203,6 +203,26 @@ Public Class MainWindowTests
         Close(f)
     End Sub
 
+    ' R5A-04 runs on D5-08-D (400 VAC) and D3-04-A (200 VAC), which share a control interface.
+    <Fact>
+    Public Sub PickingAVoltageSelectsTheDriveWithIt()
+        Dim f = Sized()
+        Dim row = f.MotorResultDataTable.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value).StartsWith("R5A-04"))
+        row.Cells(0).Selected = True
+        Raise(f.MotorResultDataTable, "OnCellClick", New DataGridViewCellEventArgs(0, row.Index))
+        Tab(f, 4)
+        Dim project = CType(GetType(ServoSize).GetField("Project", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), ProjectClass)
+        For Each pick In {"200 VAC|D3-04-A", "400 VAC|D5-08-D"}
+            f.DetailsOption4ComboBox.Focus()
+            Pump()
+            f.DetailsOption4ComboBox.SelectedIndex = f.DetailsOption4ComboBox.FindStringExact(pick.Split("|"c)(0))
+            Pump()
+            Assert.Equal(pick.Split("|"c)(1), f.DetailsDriveComboBox.Text)
+            Assert.Equal(pick.Split("|"c)(1), project.DrivePartNo)
+        Next
+        Close(f)
+    End Sub
+
     <Fact>
     Public Sub DefaultSizeLeavesRoomForMotorDetailsAndSizingButtons()
         Dim f = Sized()
