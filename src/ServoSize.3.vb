@@ -768,6 +768,8 @@ Partial Public Class ServoSize
         If DetailsDriveComboBox.Items.Count > 0 Then
 
             RefreshOptions()
+            ' Mono leaves the bound combo unselected after its list changes; .NET shows the first voltage.
+            If DetailsOption4ComboBox.SelectedIndex < 0 And DetailsOption4ComboBox.Items.Count > 0 Then DetailsOption4ComboBox.SelectedIndex = 0
 
             For Each dRv As DataRowView In DetailsOption4ComboBox.Items
                 Dim OptionRow As ServoSizeDBDataSet.model_voltageRow = dRv.Row

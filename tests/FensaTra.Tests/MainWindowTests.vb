@@ -211,8 +211,11 @@ Public Class MainWindowTests
         row.Cells(0).Selected = True
         Raise(f.MotorResultDataTable, "OnCellClick", New DataGridViewCellEventArgs(0, row.Index))
         Tab(f, 4)
+        ' The motor's first voltage, and a drive with it.
+        Assert.Equal("200 VAC", f.DetailsOption4ComboBox.Text)
+        Assert.Equal("D3-04-A", f.DetailsDriveComboBox.Text)
         Dim project = CType(GetType(ServoSize).GetField("Project", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), ProjectClass)
-        For Each pick In {"200 VAC|D3-04-A", "400 VAC|D5-08-D"}
+        For Each pick In {"400 VAC|D5-08-D", "200 VAC|D3-04-A"}
             f.DetailsOption4ComboBox.Focus()
             Pump()
             f.DetailsOption4ComboBox.SelectedIndex = f.DetailsOption4ComboBox.FindStringExact(pick.Split("|"c)(0))
