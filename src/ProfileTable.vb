@@ -957,8 +957,14 @@ Public Class ProfileTable
         End If
     End Sub
 
-    ''' <summary>Mono raises no CellMouseDown on a row header, only MouseDown.</summary>
+    ''' <summary>
+    ''' Mono raises no CellMouseDown on a row header, only MouseDown. After a message box shown
+    ''' from the main window's tab change, Mono also leaves the focus nowhere and a click does not
+    ''' bring it into the grid, so the grid takes it here: the edit the click begins then reaches
+    ''' CellValueChanged and the keyboard.
+    ''' </summary>
     Private Sub ProfileDataTable_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles ProfileDataTable.MouseDown
+        If Not ProfileDataTable.ContainsFocus Then ProfileDataTable.Focus()
         Dim hit As DataGridView.HitTestInfo = ProfileDataTable.HitTest(e.X, e.Y)
         If hit.Type = DataGridViewHitTestType.RowHeader Then ProfileDataTable_CellMouseDown(sender, New DataGridViewCellMouseEventArgs(-1, hit.RowIndex, e.X, e.Y, e))
     End Sub

@@ -71,6 +71,46 @@ Public Class ProfileGridTests
         p.FindForm().Dispose()
     End Sub
 
+    ' The Sizing tab refused for want of a profile, as a new user meets it: its message box leaves Mono's
+    ' focus nowhere. A type then picked in the last row's combo, with the edit ended by a click on the
+    ' start row, as the window receives them from the mouse, still makes the move.
+    <Fact>
+    Public Sub TypePickedAfterTheSizingTabRefusedIsKeptWhenAClickEndsTheEdit()
+        Dim closer As New Timer With {.Interval = 50}
+        AddHandler closer.Tick, Sub() Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList().ForEach(Sub(d) d.DialogResult = DialogResult.OK)
+        closer.Start()
+        Dim f As New ServoSize, g = f.ProfileTable.ProfileDataTable
+        f.Show()
+        f.TabControlMain.SelectedIndex = 1
+        For Each box In {f.tbLoad1, f.tbLoad5}
+            f.ActiveControl = box
+            box.Focus()
+            box.Text = If(box Is f.tbLoad1, "10", "0.01")
+        Next
+        f.TabControlMain.SelectedIndex = 2
+        Pump()
+        f.TabControlMain.SelectedIndex = 3
+        Pump()
+        Assert.Equal(2, f.TabControlMain.SelectedIndex)
+        Dim wndProc = GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Dim click = Sub(row As Integer, col As Integer)
+                        Dim cell = g.GetCellDisplayRectangle(col, row, False)
+                        Dim at As New IntPtr((cell.Top + 5) << 16 Or (cell.Left + 5))
+                        wndProc.Invoke(g, {Message.Create(g.Handle, &H201, New IntPtr(1), at)})
+                        wndProc.Invoke(g, {Message.Create(g.Handle, &H202, IntPtr.Zero, at)})
+                        Pump()
+                    End Sub
+        click(1, 0)
+        click(1, 0)
+        CType(g.EditingControl, ComboBox).SelectedItem = New TrapezoidClass().TypeString
+        click(0, 1)
+        Assert.Equal(New TrapezoidClass().TypeString, f.ProfileTable.TableData(1).Type)
+        Assert.Equal(New TrapezoidClass().TypeString, g.Rows(1).Cells(0).Value)
+        f.Close()
+        f.Dispose()
+        closer.Dispose()
+    End Sub
+
     ' A project with moves, or with an imported CSV profile, opened before the profile tab was first
     ' shown: showing it then keeps the rows and the CSV profile and changes nothing.
     <Theory>
