@@ -323,13 +323,13 @@ Public Class AccelerationClass
                         Return False
                     End If
 
-                    'Both solutions produce the same magnitude of Time but differing signs, use the positive one
+                    'With distance and acceleration of one sign, one root is positive and the other negative, use the positive one
                     Dim Time1 As Double = (Math.Sqrt(2 * _AccelRate * _Position + (_StartVel ^ 2)) - _StartVel) / _AccelRate
 
                     ' This is the positive root of v0·t + ½·a·t² = d. With a = 2, d = 1 and v0 = 0
                     ' it gives t = 1. Jerk is not included here.
                     If Time1 < 0 Then
-                        Time1 = -Time1
+                        Time1 = (-Math.Sqrt(2 * _AccelRate * _Position + (_StartVel ^ 2)) - _StartVel) / _AccelRate
                     End If
 
                     'In some cases one solution (upon calculation) will be less than zero and the other greater.  It may produce an
@@ -378,8 +378,10 @@ Public Class AccelerationClass
                     ' Type 0 adds the ramp time. Type 1 divides by (1 - percent/100), so a change
                     ' of 2 at 2 with 20% takes 1.25 s.
                     _Time = (_Velocity - _StartVel) / _AccelRate + _JerkVal
-                Else
+                ElseIf _JerkType = 1 Then
                     _Time = (_Velocity - _StartVel) / _AccelRate / (1 - _JerkVal / 100)
+                Else
+                    _Time = (_Velocity - _StartVel) / _AccelRate
                 End If
                 _Position = 0.5 * (_Velocity + _StartVel) * _Time
 

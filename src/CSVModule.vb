@@ -39,20 +39,20 @@ Module CSVModule
         Try
             ' False overwrites an existing file. Encoding.UTF8 writes a byte order mark before the
             ' title.
-            Dim SW As New System.IO.StreamWriter(FileName, False, System.Text.Encoding.UTF8)
-            SW.Write(Title & vbCrLf)
-            'This line repeats for each section of data.  Add or remove variables accordingly.  Data shown: Time, Load Velocity, Load Acceleration, Motor Velocity, Motor Acceleration, Total Torque, and each part of the torque.
-            For i As Integer = 0 To MotorProfile.Count - 1
-                ' Rows follow MotorProfile's count, so LoadProfile and Torque need at least as
-                ' many entries or indexing throws into the Catch. "R" writes values that parse
-                ' back to the same Double. There is no header row, only the title line.
-                SW.Write(LoadProfile(i).Time.ToString("R", nfi) & ", " & LoadProfile(i).Velocity.ToString("R", nfi) & ", " & LoadProfile(i).Acceleration.ToString("R", nfi) & ", " & _
-                         MotorProfile(i).Velocity.ToString("R", nfi) & ", " & MotorProfile(i).Acceleration.ToString("R", nfi) & ", " & Torque(i).Total.ToString("R", nfi) & ", " & _
-                         Torque(i).LoadInertia.ToString("R", nfi) & ", " & Torque(i).MechInertia.ToString("R", nfi) & ", " & Torque(i).RotorInertia.ToString("R", nfi) & ", " & _
-                         Torque(i).TransInertia.ToString("R", nfi) & ", " & Torque(i).Friction.ToString("R", nfi) & ", " & Torque(i).Gravity.ToString("R", nfi) & ", " & _
-                         Torque(i).External.ToString("R", nfi) & vbCrLf)
-            Next
-            SW.Close()
+            Using SW As New System.IO.StreamWriter(FileName, False, System.Text.Encoding.UTF8)
+                SW.Write(Title & vbCrLf)
+                'This line repeats for each section of data.  Add or remove variables accordingly.  Data shown: Time, Load Velocity, Load Acceleration, Motor Velocity, Motor Acceleration, Total Torque, and each part of the torque.
+                For i As Integer = 0 To MotorProfile.Count - 1
+                    ' Rows follow MotorProfile's count, so LoadProfile and Torque need at least as
+                    ' many entries or indexing throws into the Catch. "R" writes values that parse
+                    ' back to the same Double. There is no header row, only the title line.
+                    SW.Write(LoadProfile(i).Time.ToString("R", nfi) & ", " & LoadProfile(i).Velocity.ToString("R", nfi) & ", " & LoadProfile(i).Acceleration.ToString("R", nfi) & ", " & _
+                             MotorProfile(i).Velocity.ToString("R", nfi) & ", " & MotorProfile(i).Acceleration.ToString("R", nfi) & ", " & Torque(i).Total.ToString("R", nfi) & ", " & _
+                             Torque(i).LoadInertia.ToString("R", nfi) & ", " & Torque(i).MechInertia.ToString("R", nfi) & ", " & Torque(i).RotorInertia.ToString("R", nfi) & ", " & _
+                             Torque(i).TransInertia.ToString("R", nfi) & ", " & Torque(i).Friction.ToString("R", nfi) & ", " & Torque(i).Gravity.ToString("R", nfi) & ", " & _
+                             Torque(i).External.ToString("R", nfi) & vbCrLf)
+                Next
+            End Using
             ' The function returns True only when every row was written. Otherwise the return
             ' value stays at the default False.
             WriteData = True

@@ -127,7 +127,7 @@ Public Class DataGridViewCostColumn
 
             ' Ensure that the cell used for the template is a DataGridViewCostCell.
             If Not (value Is Nothing) AndAlso _
-                Not value.GetType().IsAssignableFrom(GetType(DataGridViewCostCell)) Then
+                Not GetType(DataGridViewCostCell).IsAssignableFrom(value.GetType()) Then
                 Throw New InvalidCastException("Must be a DataGridViewCostCell")
             End If
             MyBase.CellTemplate = value

@@ -77,7 +77,7 @@ Public Class DataGridViewRedGreenCell
         End If
 
         ' Values below 0.01, negatives included, are shown as "0".
-        If value < 0.01 Then formattedValue = "0"
+        If IsNumeric(value) AndAlso value < 0.01 Then formattedValue = "0"
 
         MyBase.Paint(graphics, clipBounds, cellBounds, rowIndex, cellState, value, formattedValue, errorText, cellStyle, advancedBorderStyle, (DataGridViewPaintParts.ContentForeground))
 
@@ -100,7 +100,7 @@ Public Class DataGridViewRedGreenColumn
 
             ' Ensure that the cell used for the template is a DataGridViewRedGreenCell.
             If Not (value Is Nothing) AndAlso _
-                Not value.GetType().IsAssignableFrom(GetType(DataGridViewRedGreenCell)) Then
+                Not GetType(DataGridViewRedGreenCell).IsAssignableFrom(value.GetType()) Then
                 Throw New InvalidCastException("Must be a DataGridViewRedGreenCell")
             End If
             MyBase.CellTemplate = value

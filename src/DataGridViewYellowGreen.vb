@@ -100,7 +100,7 @@ Public Class DataGridViewYellowGreenColumn
 
             ' Ensure that the cell used for the template is a DataGridViewYellowGreenCell.
             If Not (value Is Nothing) AndAlso _
-                Not value.GetType().IsAssignableFrom(GetType(DataGridViewYellowGreenCell)) Then
+                Not GetType(DataGridViewYellowGreenCell).IsAssignableFrom(value.GetType()) Then
                 Throw New InvalidCastException("Must be a DataGridViewYellowGreenCell")
             End If
             MyBase.CellTemplate = value

@@ -93,6 +93,7 @@ Public Class DwellClass
             ' Durations of 0 or below are rejected and the previous duration is kept.
             If value > 0 Then
                 _Time = value
+                _Position = _StartVel * _Time
                 Me.Valid(0) = True
             Else
                 Me.Valid(0) = False

@@ -143,8 +143,9 @@ Public Class LinearTempUserControl
         Dim Dt_amb As Double = T_ambient - 20
         ' Closed form for the coil rise. With Beta 10 and ambient 25, the divisor is 1 - 0.0393 =
         ' 0.9607 and the numerator is 10*0.00393*5 + 10 = 10.1965, giving about 10.6. Once
-        ' Beta*Alpha reaches 1, the divisor is zero or negative.
+        ' Beta*Alpha reaches 1, there is no steady rise and the coil runs away.
         Delta_T = ((Beta * Alpha * Dt_amb) + Beta) / (1 - (Beta * Alpha))
+        If Beta * Alpha >= 1 Then Delta_T = Double.PositiveInfinity
 
         ' Each point is ambient plus a percentage of the coil rise. A value of 80 with a rise of
         ' 50 at 25 ambient shows 65.0. Both material arrays need at least six entries.
@@ -170,9 +171,6 @@ Public Class LinearTempUserControl
                          ByVal CurrentCoefs() As Double, ByRef IRms_2 As Double, ByVal CoilResistance As Double, _
                          ByVal ALValues() As Double, ByVal FEValues() As Double, ByVal Maxhsr As Double, _
                          ByVal Thermal_Allowable As Double)
-        ' Setting CoilType recalculates at once, so that pass still uses the coefficients held
-        ' before this call. The values assigned below take effect at the next input change.
-        Me.CoilType = CoilID
         Me._TAllow = Thermal_Allowable
         Me.SACoef = SurfaceArea
         Me.RthCoef = RThermal
@@ -181,6 +179,8 @@ Public Class LinearTempUserControl
         Me.Max_hsr = Maxhsr
         Me._ALValues = ALValues
         Me._FEValues = FEValues
+        ' Setting CoilType recalculates at once, with the coefficients assigned above.
+        Me.CoilType = CoilID
 
     End Sub
 #End Region

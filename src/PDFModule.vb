@@ -406,10 +406,10 @@ Module PDFModule
         Else
             TorqueText = "Added Torque (" & TUnit & ")" & vbCrLf
         End If
-        Dim Index As Integer = 0
+        Dim Index As Integer = 1
         ' The first and last TableData entries are never listed. The loop stops after row 21, so
         ' rows 1 to 21 go on this page and Index is left at 22. When Count is 2 or less, nothing
-        ' is listed and Index stays 0, so no continuation page is made.
+        ' is listed and Index stays 1, so no continuation page is made.
         For i = 1 To Project.Profile.TableData.Count - 2
             TypeText = TypeText & Project.Profile.TableData(i).Type & vbCrLf
             TimeText = TimeText & Project.Profile.TableData(i).Time & vbCrLf
@@ -436,8 +436,8 @@ Module PDFModule
         Rect = New XRect(400, 450, 100, 275)
         Layout.DrawString(TorqueText, Font, XBrushes.Black, Rect, XStringFormats.TopLeft)
         'check to see if there are more moves. If so, display them, then run the routine again until all the moves have been shown
-        While Index < Project.Profile.TableData.Count - 2
-            ContinueProfile(Document, Project.Profile, Index, LUnit, TUnit, SUnit)
+        While Index <= Project.Profile.TableData.Count - 2
+            ContinueProfile(Document, Project.Profile, Index, LUnit, TUnit, SUnit, Project.MechNumber)
         End While
 
     End Sub
@@ -494,7 +494,7 @@ Module PDFModule
     End Sub
 
     Private Function ContinueProfile(ByRef Document As PdfDocument, Profile As ProfileClass, ByRef Index As Integer,
-                                     LUnit As String, TUnit As String, SUnit As String) As PdfPage
+                                     LUnit As String, TUnit As String, SUnit As String, MechNumber As Integer) As PdfPage
         ' Continuation pages are made through NewPage so that they carry the same header and
         ' footer as the other pages.
         Dim Page As PdfPage = NewPage(Document)
@@ -515,15 +515,15 @@ Module PDFModule
         Dim TimeText As String = "Time (" & SUnit & ")" & vbCrLf
         Dim PositionText As String = "Position (" & LUnit & ")" & vbCrLf
         Dim TypeText As String = "Move Type" & vbCrLf
-        Dim TorqueText As String = "Added Torque (" & TUnit & ")" & vbCrLf
+        Dim TorqueText As String = If(MechNumber = 5, "Added Force (", "Added Torque (") & TUnit & ")" & vbCrLf
 
         ' Each continuation page holds at most 45 rows. With Count = 100, this page takes rows 22
-        ' to 66 and the next one takes rows 67 to 97.
+        ' to 66 and the next one takes rows 67 to 98.
         Dim NextPage As Integer = Index + 45
 
-        ' The loop stops at Count - 2 or at the 45-row cap, whichever comes first, and Index keeps
+        ' The loop stops after Count - 2 or at the 45-row cap, whichever comes first, and Index keeps
         ' the next unwritten row for the caller.
-        While (Index < Profile.TableData.Count - 2 And Index < NextPage)
+        While (Index <= Profile.TableData.Count - 2 And Index < NextPage)
             TypeText = TypeText & Profile.TableData(Index).Type & vbCrLf
             TimeText = TimeText & Profile.TableData(Index).Time & vbCrLf
             PositionText = PositionText & Profile.TableData(Index).Position & vbCrLf

@@ -171,8 +171,8 @@ Public Class ProfileTable
                 ' A False lock flag is drawn with the locked icon, and the edited value is marked
                 ' this way. Unparsable text leaves the stored value unchanged but still refreshes
                 ' the table and plot.
-                SetLock(0)
                 _TableData.Item(_CRow).WizardValues.setLock(0) = False
+                SetLock(0)
                 _TableData.Item(_CRow).WizardValues.Duration = value
             End If
             ' An invalid move clears the plot data and raises PlotEvent, so listeners draw nothing
@@ -194,8 +194,8 @@ Public Class ProfileTable
         If tbDistance.Focused And _CRow > 0 Then
             Dim value As Double
             If Double.TryParse(tbDistance.Text, value) Then
-                SetLock(1)
                 _TableData.Item(_CRow).WizardValues.setLock(1) = False
+                SetLock(1)
                 _TableData.Item(_CRow).WizardValues.Distance = value
             End If
             If _TableData.Item(_CRow).WizardValues.AllValid Then
@@ -215,8 +215,8 @@ Public Class ProfileTable
         If tbVelocity.Focused And _CRow > 0 Then
             Dim value As Double
             If Double.TryParse(tbVelocity.Text, value) Then
-                SetLock(2)
                 _TableData.Item(_CRow).WizardValues.setLock(2) = False
+                SetLock(2)
                 _TableData.Item(_CRow).WizardValues.PeakVelocity = value
             End If
             If _TableData.Item(_CRow).WizardValues.AllValid Then
@@ -266,8 +266,8 @@ Public Class ProfileTable
         If tbAccel.Focused And _CRow > 0 Then
             Dim value As Double = 0R
             If Double.TryParse(tbAccel.Text, value) Then
-                SetLock(3)
                 _TableData.Item(_CRow).WizardValues.setLock(3) = False
+                SetLock(3)
                 _TableData.Item(_CRow).WizardValues.Acceleration = value
             End If
             If _TableData.Item(_CRow).WizardValues.AllValid Then
@@ -288,8 +288,8 @@ Public Class ProfileTable
             Dim value As Double = 0R
             If Double.TryParse(tbDecel.Text, value) Then
                 ' Acceleration and deceleration share lock 3 and validity flag 3.
-                SetLock(3)
                 _TableData.Item(_CRow).WizardValues.setLock(3) = False
+                SetLock(3)
                 _TableData.Item(_CRow).WizardValues.Deceleration = value
             End If
             If _TableData.Item(_CRow).WizardValues.AllValid Then

@@ -462,9 +462,9 @@ Partial Public Class ServoSize
     Private Function LoadCSV(Path As String) As Boolean
         If My.Computer.FileSystem.FileExists(Path) Then
             Try
-                Dim file As New StreamReader(Path)
-                ProfileTable.PlotCSV(file.ReadToEnd)
-                file.Close()
+                Using file As New StreamReader(Path)
+                    ProfileTable.PlotCSV(file.ReadToEnd)
+                End Using
                 Return True
             Catch ex As Exception
                 MsgBox("An error occurred in loading the .csv file. Please see the help file for rules pertaining to importing .csv data.", MsgBoxStyle.Critical, "File Error")

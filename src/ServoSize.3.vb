@@ -222,7 +222,7 @@ Partial Public Class ServoSize
 
         PopulateModels()
 
-        If Not IsNothing(Selection) AndAlso cbNameFilter.Items.Contains(Selection) Then
+        If Not IsNothing(Selection) AndAlso cbNameFilter.Items.Cast(Of KeyValuePair(Of String, String)).Any(Function(p) p.Value = Selection) Then
             cbNameFilter.SelectedValue = Selection
         Else
             ' Falls back to the first entry, which PopulateModels adds as "All motors".

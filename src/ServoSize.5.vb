@@ -278,6 +278,7 @@ Partial Public Class ServoSize
         sigVer.WebBrowser1.Url = New Uri("http://manuals.example/servo/regen-sizing.pdf")
         sigVer.Text = "Regen Help"
         sigVer.ShowDialog()
+        sigVer.Dispose()
     End Sub
 
     Private Sub tbInputVoltage_TextChanged(sender As Object, e As EventArgs) Handles tbInputVoltage.TextChanged
@@ -360,7 +361,7 @@ Partial Public Class ServoSize
         If Project.apppath.Length = 0 Then
             Return SaveAsFile()
         Else
-            WriteXML(Project)
+            If Not WriteXML(Project) Then Return False
             FormDirty = False
             Return True
         End If

@@ -24,6 +24,7 @@ Partial Public Class ServoSize
         TorqueSpeedChart.Series("RMS Values").Points.Clear()
         TorqueSpeedChart.Series("Peak Values").Points.Clear()
         TorqueSpeedChart.Series("Profile Path").Points.Clear()
+        TorqueSpeedChart.Series("Derating").Points.Clear()
         lblNoTData.Visible = True
 
         ' Charting needs at least two profile points and a selected motor. Otherwise every series

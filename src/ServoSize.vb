@@ -114,6 +114,8 @@ Partial Public Class ServoSize
         ' The order of these calls matters. The tables must be filled before FillResultsTable
         ' reads motorspec, power and motor_stock.
         setAdapters()
+        ' A database that failed to load has closed the form already.
+        If Me.IsDisposed Then Exit Sub
         Me.FillResultsTable()
         Me.SetUserData()
         Me.FillUserDataFields()
@@ -761,7 +763,9 @@ Partial Public Class ServoSize
         Me.LoadPanel.BackgroundImage = Nothing
         Me.SplitContainerLoadCounter.Panel2Collapsed = True
         ' This assignment fires tbCounter1_TextChanged, which is not focus-guarded; it writes Mass
-        ' = 0 and marks the profile dirty.
+        ' = 0 and marks the profile dirty. The other two boxes are read only on Leave.
+        Me.Project.Counter.Ascending = 0
+        Me.Project.Counter.Descending = 0
         Me.tbCounter1.Text = CStr(0)
         Me.tbCounter2.Text = CStr(0)
         Me.tbCounter3.Text = CStr(0)

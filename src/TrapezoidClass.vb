@@ -104,12 +104,12 @@ Public Class TrapezoidClass
             Dim jerkResolution As Integer = CInt(resolution / (_AccelTime / JerkATime))
             Dim lastAPos, lastAVel As Double
 
-            newValues.Jerk = _AccelRate / JerkATime
+            newValues.Jerk = _AccelRate / JerkATime * polarity
             For quarterIndex = 1 To jerkResolution
                 'time = (res/discrete) * quarter (discrete time interval) + (time from last stage)
                 newValues.Time = previousTime + _AccelTime * (quarterIndex / resolution)
                 'acceleration = (rate(constant) / number of units) * units elapsed
-                newValues.Acceleration = _AccelRate * (quarterIndex / jerkResolution)
+                newValues.Acceleration = _AccelRate * (quarterIndex / jerkResolution) * polarity
                 'velocity = .5*acel(constant) * (discrete time interval)^2 + (initial velocity)
                 newValues.Velocity = 0.5 * (_AccelRate / JerkATime) * (_AccelTime * (quarterIndex / resolution)) ^ 2 * polarity
                 'pos = (initial pos) + initialvel*t + .5acel*t^2
@@ -122,7 +122,7 @@ Public Class TrapezoidClass
             lastAVel = PlotData.Last.Velocity
 
             newValues.Jerk = 0
-            newValues.Acceleration = _AccelRate
+            newValues.Acceleration = _AccelRate * polarity
             For quarterIndex = jerkResolution + 1 To resolution - jerkResolution - 1
                 newValues.Time = previousTime + _AccelTime * (quarterIndex / resolution)
                 newValues.Velocity = lastAVel + _AccelRate * (_AccelTime * (quarterIndex - jerkResolution) / resolution) * polarity
@@ -132,10 +132,10 @@ Public Class TrapezoidClass
                 PlotData.Add(newValues)
             Next
 
-            newValues.Jerk = -_AccelRate / JerkATime
+            newValues.Jerk = -_AccelRate / JerkATime * polarity
             For quarterIndex = resolution - jerkResolution To resolution - 1
                 newValues.Time = previousTime + _AccelTime * (quarterIndex / resolution)   'time = (res/discrete) * quarter (discrete time interval) + (time from last stage)
-                newValues.Acceleration = _AccelRate * ((resolution - quarterIndex) / jerkResolution)   'acceleration = (rate(constant) / number of units) * units elapsed
+                newValues.Acceleration = _AccelRate * ((resolution - quarterIndex) / jerkResolution) * polarity   'acceleration = (rate(constant) / number of units) * units elapsed
                 newValues.Velocity = _Velocity - 0.5 * (_AccelRate / JerkATime) * (_AccelTime * ((resolution - quarterIndex) / resolution)) ^ 2 * polarity  'velocity = .5*acel(constant) * (discrete time interval)^2 + (initial velocity)
                 newValues.Position = previousPosition + (_Velocity * _AccelTime / 2) - _Velocity * _AccelTime * ((resolution - quarterIndex) / resolution) + (_AccelRate / JerkATime) * (_AccelTime * ((resolution - quarterIndex) / resolution)) ^ 3 / 6 * polarity
 
@@ -172,10 +172,10 @@ Public Class TrapezoidClass
             previousPosition = newValues.Position
             jerkResolution = CInt(resolution / (_DecelTime / JerkDTime))
 
-            newValues.Jerk = _DecelRate / JerkDTime
+            newValues.Jerk = -_DecelRate / JerkDTime * polarity
             For quarterIndex = 1 To jerkResolution
                 newValues.Time = previousTime + _DecelTime * (quarterIndex / resolution)
-                newValues.Acceleration = -_DecelRate * (quarterIndex / jerkResolution)
+                newValues.Acceleration = -_DecelRate * (quarterIndex / jerkResolution) * polarity
                 newValues.Velocity = _Velocity - 0.5 * (_DecelRate / JerkDTime) * (_DecelTime * (quarterIndex / resolution)) ^ 2 * polarity
                 newValues.Position = previousPosition + _Velocity * _DecelTime * (quarterIndex / resolution) - (_DecelRate / JerkDTime) * (_DecelTime * (quarterIndex / resolution)) ^ 3 / 6 * polarity
 
@@ -186,7 +186,7 @@ Public Class TrapezoidClass
             lastAVel = PlotData.Last.Velocity
 
             newValues.Jerk = 0
-            newValues.Acceleration = -_DecelRate
+            newValues.Acceleration = -_DecelRate * polarity
             For quarterIndex = jerkResolution + 1 To resolution - jerkResolution - 1
                 newValues.Time = previousTime + _DecelTime * (quarterIndex / resolution)
                 newValues.Velocity = lastAVel - _DecelRate * (_DecelTime * (quarterIndex - jerkResolution) / resolution) * polarity
@@ -196,10 +196,10 @@ Public Class TrapezoidClass
                 PlotData.Add(newValues)
             Next
 
-            newValues.Jerk = -_DecelRate / JerkDTime
+            newValues.Jerk = _DecelRate / JerkDTime * polarity
             For quarterIndex = resolution - jerkResolution To resolution - 1
                 newValues.Time = previousTime + _DecelTime * (quarterIndex / resolution)
-                newValues.Acceleration = -_DecelRate * ((resolution - quarterIndex) / jerkResolution)
+                newValues.Acceleration = -_DecelRate * ((resolution - quarterIndex) / jerkResolution) * polarity
                 newValues.Velocity = 0.5 * (_DecelRate / JerkDTime) * (_DecelTime * ((resolution - quarterIndex) / resolution)) ^ 2 * polarity
                 ' The last ramp is computed backward from the end position so its final samples
                 ' land on newPosition.

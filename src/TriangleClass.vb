@@ -113,13 +113,13 @@ Public Class TriangleClass
             ' tickJerk is 100 × jerk time / accel time, rounded to an Integer. For example, a 0.1
             ' s jerk in a 0.5 s accel gives 20. When CheckJerk passes it is at most 50, so
             ' ramp-in, constant and ramp-out together cover ticks 1 to 99.
-            P_Mark.Jerk = _AccelRate / JerkATime
+            P_Mark.Jerk = _AccelRate / JerkATime * k
 
             ' Each tick is 1% of the accel time. Velocity grows as jerk × t² / 2 and position as
             ' jerk × t³ / 6.
             For i As Integer = 1 To tickJerk
                 P_Mark.Time = St_Time + _AccelTime * (i / T_Mark)                                           't (s)
-                P_Mark.Acceleration = _AccelRate * (i / tickJerk)                                           'a (mups^2)
+                P_Mark.Acceleration = _AccelRate * (i / tickJerk) * k                                       'a (mups^2)
                 P_Mark.Velocity = 0.5 * (_AccelRate / JerkATime) * (_AccelTime * (i / T_Mark)) ^ 2 * k     'v (mups)
                 P_Mark.Position = St_Pos + (_AccelRate / JerkATime) * (_AccelTime * (i / T_Mark)) ^ 3 / 6 * k   't(mu)
                 PlotData.Add(P_Mark)
@@ -133,7 +133,7 @@ Public Class TriangleClass
 
             'Accel Constant Portion------------------------------------------------------------------------------------------------------
             P_Mark.Jerk = 0                                                                     'Jerk becomes zero
-            P_Mark.Acceleration = _AccelRate                                                    'As opposed to the ramp, acceleration is constant
+            P_Mark.Acceleration = _AccelRate * k                                                'As opposed to the ramp, acceleration is constant
             ' This loop runs empty when tickJerk is 50, which leaves no constant-acceleration
             ' section.
             For i As Integer = tickJerk + 1 To T_Mark - tickJerk - 1
@@ -144,13 +144,13 @@ Public Class TriangleClass
             Next
 
             'Decel Ramp------------------------------------------------------------------------------------------------------------------
-            P_Mark.Jerk = -_AccelRate / JerkATime
+            P_Mark.Jerk = -_AccelRate / JerkATime * k
             ' The ramp-out is computed backward from the peak, with τ = (100 − i)% of the accel
             ' time before it. Velocity is V − jerk·τ²/2, so the curve lands exactly on the peak
             ' point.
             For i As Integer = T_Mark - tickJerk To T_Mark - 1
                 P_Mark.Time = St_Time + (_AccelTime * (i / T_Mark))         't (s)
-                P_Mark.Acceleration = _AccelRate * ((T_Mark - i) / tickJerk)   'a (mups^2)
+                P_Mark.Acceleration = _AccelRate * ((T_Mark - i) / tickJerk) * k   'a (mups^2)
                 P_Mark.Velocity = _Velocity - 0.5 * (_AccelRate / JerkATime) * (_AccelTime * ((T_Mark - i) / T_Mark)) ^ 2 * k    'v (mups)
                 P_Mark.Position = St_Pos + (_Velocity * _AccelTime / 2) - (_Velocity * _AccelTime * ((T_Mark - i) / T_Mark)) + (_AccelRate / JerkATime) * (_AccelTime * ((T_Mark - i) / T_Mark)) ^ 3 / 6 * k    't(mu)
                 PlotData.Add(P_Mark)
@@ -175,10 +175,10 @@ Public Class TriangleClass
             tickJerk = T_Mark / (_DecelTime / JerkDTime)   'The number of Data Points per Jerk
             ' tickJerk above is recomputed from the decel time and decel jerk time, so accel and
             ' decel can have different ramp lengths.
-            P_Mark.Jerk = _DecelRate / JerkDTime
+            P_Mark.Jerk = -_DecelRate / JerkDTime * k
             For i As Integer = 1 To tickJerk
                 P_Mark.Time = maxTime + _DecelTime * (i / T_Mark)                                               't (s)
-                P_Mark.Acceleration = -_DecelRate * (i / tickJerk)                                              'a (mups^2)
+                P_Mark.Acceleration = -_DecelRate * (i / tickJerk) * k                                          'a (mups^2)
                 P_Mark.Velocity = _Velocity - 0.5 * (_DecelRate / JerkDTime) * (_DecelTime * (i / T_Mark)) ^ 2 * k    'v (mups)
                 P_Mark.Position = maxPos + (_Velocity * _DecelTime * (i / T_Mark)) - (_DecelRate / JerkDTime) * (_DecelTime * (i / T_Mark)) ^ 3 / 6 * k            't(mu)
                 PlotData.Add(P_Mark)
@@ -189,7 +189,7 @@ Public Class TriangleClass
             P_Mark.Jerk = 0                 'j 
 
             'Decel Constant--------------------------------------------------------------------------------------------------------------
-            P_Mark.Acceleration = -_DecelRate                                                       'As opposed to the ramp, deceleration is constant
+            P_Mark.Acceleration = -_DecelRate * k                                                   'As opposed to the ramp, deceleration is constant
             For i As Integer = tickJerk + 1 To T_Mark - tickJerk - 1
                 P_Mark.Time = maxTime + _DecelTime * (i / T_Mark)                                               't (s)
                 P_Mark.Velocity = ramp_Vel - _DecelRate * ((_DecelTime * (i - tickJerk) / T_Mark)) * k        'Velocity
@@ -198,10 +198,10 @@ Public Class TriangleClass
             Next
 
             'Decel Ramp------------------------------------------------------------------------------------------------------
-            P_Mark.Jerk = -_DecelRate / JerkDTime
+            P_Mark.Jerk = _DecelRate / JerkDTime * k
             For i As Integer = T_Mark - tickJerk To T_Mark - 1
                 P_Mark.Time = maxTime + _DecelTime * (i / T_Mark)           'Time
-                P_Mark.Acceleration = -_DecelRate * ((T_Mark - i) / tickJerk)  '-a (mups^2)
+                P_Mark.Acceleration = -_DecelRate * ((T_Mark - i) / tickJerk) * k  '-a (mups^2)
                 P_Mark.Velocity = 0.5 * (_DecelRate / JerkDTime) * (_DecelTime * ((T_Mark - i) / T_Mark)) ^ 2 * k   'Velocity
                 ' The last ramp is anchored backward from the end position St_Pos + _Position, so
                 ' it meets the stop point.
@@ -335,9 +335,9 @@ Public Class TriangleClass
         End Get
         Set(ByVal value As Double)
             ' Each mode rejects a value that would fill the whole duration: a time must be below
-            ' the duration, a percent below 100, and V / rate below the duration. A zero rate
-            ' gives an infinite or NaN quotient and is rejected.
-            If value >= 0 Then
+            ' the duration, a percent below 100, and V / rate below the duration. Zero is rejected
+            ' in every mode, as it would make the rate infinite.
+            If value > 0 Then
                 If _AccelType = 0 Then
                     If value < _Time Then AccelTime = value Else _Valid(3) = False : Exit Property
                 ElseIf _AccelType = 1 Then
@@ -371,7 +371,7 @@ Public Class TriangleClass
             Return _DecelTime
         End Get
         Set(ByVal value As Double)
-            If value >= 0 Then
+            If value > 0 Then
                 If _AccelType = 0 Then
                     If value < _Time Then DecelTime = value Else _Valid(3) = False : Exit Property
                 ElseIf _AccelType = 1 Then
@@ -426,7 +426,7 @@ Public Class TriangleClass
         Set(ByVal value As Double)
             _AccelRate = value
             ' This is the inverse of the rate formula: time = V / rate + jerk time.
-            _AccelTime = Math.Abs(_Velocity / _AccelRate + JerkATime)
+            _AccelTime = Math.Abs(_Velocity / _AccelRate) + JerkATime
             _AccelPer = _AccelTime / Duration * 100
         End Set
     End Property
@@ -459,7 +459,7 @@ Public Class TriangleClass
         End Get
         Set(ByVal value As Double)
             _DecelRate = value
-            _DecelTime = Math.Abs(_Velocity / _DecelRate + JerkDTime)
+            _DecelTime = Math.Abs(_Velocity / _DecelRate) + JerkDTime
             _DecelPer = _DecelTime / Duration * 100
         End Set
     End Property
@@ -527,7 +527,7 @@ Public Class TriangleClass
             _Velocity = 2 * _Position / _Time
         ElseIf _Unlocked(1) Then       'Unlocked: distance -> calculate distance from velocity and time. 
             _Position = 0.5 * _Velocity * _Time
-        ElseIf (_Position = 0 And _Velocity <> 0) Or (_Position <> 0 And _Velocity = 0) Then 'Locked: distance, velocity -> can't calculate time
+        ElseIf (_Position = 0 And _Velocity <> 0) Or (_Position <> 0 And _Velocity = 0) Or Math.Sign(_Position) <> Math.Sign(_Velocity) Then 'Locked: distance, velocity -> can't calculate a positive time
             Return False
         ElseIf (_Position <> 0 Or _Velocity <> 0) Then    'Locked: distance, velocity -> calculate time (cannot have zero move). 
             _Time = 2 * _Position / _Velocity

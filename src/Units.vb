@@ -38,16 +38,16 @@ Public Class Units
     End Sub
 
     Private Sub btnOK_Click(sender As System.Object, e As System.EventArgs) Handles btnOK.Click
-        ' Keys are the filter strings, e.g. "item_id = 8" for angle. Dictionary.Add throws on a
-        ' repeated key, so this block can run only once per form instance.
-        DefaultUnits.Add(CType(cbAngle.DataSource, BindingSource).Filter, cbAngle.SelectedIndex)
-        DefaultUnits.Add(CType(cbForce.DataSource, BindingSource).Filter, cbForce.SelectedIndex)
-        DefaultUnits.Add(CType(cbTorque.DataSource, BindingSource).Filter, cbTorque.SelectedIndex)
-        DefaultUnits.Add(CType(cbMass.DataSource, BindingSource).Filter, cbMass.SelectedIndex)
-        DefaultUnits.Add(CType(cbLength.DataSource, BindingSource).Filter, cbLength.SelectedIndex)
-        DefaultUnits.Add(CType(cbInertia.DataSource, BindingSource).Filter, cbInertia.SelectedIndex)
-        DefaultUnits.Add(CType(cbTime.DataSource, BindingSource).Filter, cbTime.SelectedIndex)
-        DefaultUnits.Add(CType(cbDensity.DataSource, BindingSource).Filter, cbDensity.SelectedIndex)
+        ' Keys are the filter strings, e.g. "item_id = 8" for angle. A repeated OK overwrites the
+        ' earlier entries.
+        DefaultUnits(CType(cbAngle.DataSource, BindingSource).Filter) = cbAngle.SelectedIndex
+        DefaultUnits(CType(cbForce.DataSource, BindingSource).Filter) = cbForce.SelectedIndex
+        DefaultUnits(CType(cbTorque.DataSource, BindingSource).Filter) = cbTorque.SelectedIndex
+        DefaultUnits(CType(cbMass.DataSource, BindingSource).Filter) = cbMass.SelectedIndex
+        DefaultUnits(CType(cbLength.DataSource, BindingSource).Filter) = cbLength.SelectedIndex
+        DefaultUnits(CType(cbInertia.DataSource, BindingSource).Filter) = cbInertia.SelectedIndex
+        DefaultUnits(CType(cbTime.DataSource, BindingSource).Filter) = cbTime.SelectedIndex
+        DefaultUnits(CType(cbDensity.DataSource, BindingSource).Filter) = cbDensity.SelectedIndex
 
         ' These store list positions, not unit ids, so reordering unit rows changes which unit a
         ' saved setting means.

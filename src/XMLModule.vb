@@ -13,10 +13,9 @@ Public Module XMLModule
             SaveItems = SetSaveItems(Project)
 
             Dim xmlser As New XmlSerializer(GetType(SaveItemsClass))
-            Dim objStreamWritter As New StreamWriter(Project.apppath)
-
-            xmlser.Serialize(objStreamWritter, SaveItems)
-            objStreamWritter.Close()
+            Using objStreamWritter As New StreamWriter(Project.apppath)
+                xmlser.Serialize(objStreamWritter, SaveItems)
+            End Using
             Return True
 
         Catch ex As Exception
@@ -36,10 +35,9 @@ Public Module XMLModule
         Dim Project As ProjectClass
 
         Dim Serializer As New XmlSerializer(GetType(SaveItemsClass))
-        Dim reader As New StreamReader(apppath)
-
-        SaveItems = CType(Serializer.Deserialize(reader), SaveItemsClass)
-        reader.Close()
+        Using reader As New StreamReader(apppath)
+            SaveItems = CType(Serializer.Deserialize(reader), SaveItemsClass)
+        End Using
         Project = GetSaveItems(SaveItems)
         ' Set after conversion so that a later WriteXML saves back to the file that was read.
         Project.apppath = apppath

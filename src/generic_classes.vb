@@ -265,7 +265,9 @@ Public Class RotationalClass
                 ' Load.Mass reflects through EffectiveRatio squared, so 2 at GearRatio 5 becomes 2
                 ' × 0.04 = 0.08 at the motor.
                 Profile.Torque(i).LoadInertia = Profile.AngularData(i).Acceleration * (Load.Mass * (EffectiveRatio ^ 2))
-                Profile.Torque(i).MechInertia = 0.0
+                ' The added mass sits at Offset from the axis, so it adds AddMass × Offset² to its
+                ' own inertia, and both reflect like the load.
+                Profile.Torque(i).MechInertia = Profile.AngularData(i).Acceleration * ((AddInertia + AddMass * Offset ^ 2) * (EffectiveRatio ^ 2))
                 Profile.Torque(i).TransInertia = Profile.AngularData(i).Acceleration * Transmission.Inertia
             Next i
         End If

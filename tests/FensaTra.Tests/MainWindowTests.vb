@@ -137,6 +137,15 @@ Public Class MainWindowTests
         Type(f.tbLoad4, "30")
         Type(f.tbLoad1, "1")
         Assert.False(f.SplitContainerLoadCounter.Panel2Collapsed)
+        ' The counterweight's forces go with it when the rotary table hides it.
+        Type(f.tbCounter2, "5")
+        Type(f.tbCounter3, "4")
+        Type(f.tbLoad1, "1")
+        Dim project = CType(GetType(ServoSize).GetField("Project", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), ProjectClass)
+        Assert.Equal(4, project.Counter.Descending)
+        f.btnMech6.PerformClick()
+        Assert.Equal(0, project.Counter.Ascending)
+        Assert.Equal(0, project.Counter.Descending)
         Close(f)
     End Sub
 
@@ -178,6 +187,10 @@ Public Class MainWindowTests
         Assert.True(CDbl(f.MotorResultDataTable.Rows(0).Cells("TrmsreqColumn").Value) > 0)
         Raise(f.ckSV, "OnClick", EventArgs.Empty)
         Assert.True(f.MotorResultDataTable.RowCount < rows)
+        ' A chosen model stays chosen while another series is switched.
+        f.cbNameFilter.SelectedIndex = f.cbNameFilter.FindStringExact("R7A")
+        Raise(f.ckSV, "OnClick", EventArgs.Empty)
+        Assert.Equal("R7A", f.cbNameFilter.Text)
         Close(f)
     End Sub
 
@@ -190,6 +203,7 @@ Public Class MainWindowTests
         Assert.Equal(4, f.TabControlMain.SelectedIndex)
         Assert.Equal(f.MotorResultDataTable.Rows(0).Cells(0).Value, f.lblMotorVal1.Text)
         Assert.Equal(4, f.TorqueSpeedChart.Series("Continuous").Points.Count)
+        Assert.Equal(6, f.TorqueSpeedChart.Series("Derating").Points.Count)
         Assert.EndsWith(" Nm", f.lblAppVal6.Text)
         Raise(f.TorqueProfileChart, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 300, 100, 0))
         Assert.StartsWith("Total: ", f.tbTBreakdown.Text)
@@ -200,6 +214,10 @@ Public Class MainWindowTests
         Assert.Contains(" J", f.tbRegenEQ.Text)
         f.btnRegenHelp.PerformClick()
         Assert.Contains(Shown, Function(x) x.StartsWith("Regen Help|"))
+        ' A click that leaves no motor selected takes every curve away, the derating one too.
+        f.MotorResultDataTable.Rows(0).Cells(0).Selected = False
+        Raise(f.MotorResultDataTable, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
+        Assert.Equal(0, f.TorqueSpeedChart.Series("Derating").Points.Count)
         Close(f)
     End Sub
 
@@ -265,6 +283,13 @@ Public Class MainWindowTests
         f.Close()
         Assert.True(f.Visible)
         Assert.Contains("Save Before Close?|Would you like to save changes to mainwin before closing?", Shown)
+        ' A save that cannot write the file leaves the changes marked as unsaved.
+        IO.File.Delete(path)
+        IO.Directory.CreateDirectory(path)
+        f.SaveToolStripMenuItem.PerformClick()
+        IO.Directory.Delete(path)
+        Assert.Contains(Shown, Function(x) x.StartsWith("Save Error|"))
+        Assert.EndsWith("mainwin*", f.Text)
         Close(f)
     End Sub
 

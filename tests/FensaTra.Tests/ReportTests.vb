@@ -29,7 +29,7 @@ Public Class ReportTests
 
     <Fact>
     Public Sub PdfReportHasItsPagesAndContinuesLongMoveTables()
-        For Each rows In {4, 50}
+        For Each rows In {4, 24, 50}
             Dim project As New ProjectClass
             project.UserData.Name = "Tester" : project.UserData.Notes = "Report test"
             For i = 0 To rows - 1
@@ -41,7 +41,7 @@ Public Class ReportTests
                   motor As New GroupBox With {.Size = New Size(450, 280), .Text = "Selected Motor Details"}
                 SaveAs(path, Sub() WritePDF(project, profileChart, "mm", "Nm", "s", torqueChart, motor, {"False", "12", "40"}, details, New Bitmap(400, 200)))
             End Using
-            ' 4 rows: title, summary, load, move, motor; 50 rows: one continuation page for rows 22 to 47.
+            ' 4 rows: title, summary, load, move, motor; 24 and 50 rows: one continuation page for rows 22 to 22 or 48.
             Dim doc = PdfSharp.Pdf.IO.PdfReader.Open(path, PdfSharp.Pdf.IO.PdfDocumentOpenMode.Import)
             Assert.Equal(If(rows = 4, 5, 6), doc.PageCount)
             IO.File.Delete(path)

@@ -20,6 +20,7 @@ Public Class SizingTests
     ' E.g. belt, r = 0.01 m: 100 rad/s², (10 + 2) kg × 1e-4 m² × 100 + rotor 0.01 + friction 0.02 = 0.15 N·m,
     ' then 0.02 N·m; RMS √((0.15² + 0.02²) / 2); 1 m/s / 0.0628 m × 60 = 954.93 rpm; ratio 0.012 / 0.001.
     ' Crank: slider position differenced over the samples, friction 2 N times the pitch radius.
+    ' Rotary table: 2 kg added 0.1 m off the axis with 0.01 kg·m² of its own adds 0.03 kg·m².
     <Theory>
     <InlineData(0, 0.01, 0, 0.00001, 0.0001, 0.0624171, 0.0882136, 6000, 0.353303)>
     <InlineData(1, 0.02, 2, 0, 0.0001, 0.107005, 0.15, 954.93, 12)>
@@ -27,7 +28,7 @@ Public Class SizingTests
     <InlineData(3, 0.02, 1, 0.00001, 0.0001, 0.1007, 0.141, 954.93, 11.1)>
     <InlineData(4, 0.02, 0.0005, 0.0005, 0.0001, 0.0930054, 0.13, 954.93, 10)>
     <InlineData(5, 1.2, 2, 0, 1.5, 12.9468, 18.2, 1, 8)>
-    <InlineData(6, 0, 0, 0, 1, 9.30054, 13, 9.5493, 10)>
+    <InlineData(6, 0.1, 2, 0.01, 1, 9.3215047, 13.03, 9.5493, 10.03)>
     <InlineData(7, 0.1, 0.3, 0.001, 0.01, 0.206271, 0.24426, 9.5493, 2.51764)>
     Public Sub TorqueSpeedAndInertiaRatioPerMechanism(Mech As Integer, F1 As Double, F2 As Double, F3 As Double, J As Double,
                                                       Rms As Double, Peak As Double, Speed As Double, IRatio As Double)

@@ -73,4 +73,22 @@ Public Class SizingWindowTests
         closer.Dispose()
     End Sub
 
+    ' A 100 x 100 x 10 mm heat sink with the motor tab's coefficients: Hsr 1.024, Rth 1, Beta 3 at
+    ' 25 °C gives a rise of 3.1 K. Beta times 0.00393 at 1 or more has no steady rise.
+    <Fact>
+    Public Sub LinearCoilTemperatureUsesTheHandedCoefficientsAndWarnsOfRunaway()
+        Using host As New Form, t As New LinearTempUserControl
+            host.Controls.Add(t)
+            host.Show()
+            t.WidthTextBox.Text = "100" : t.LengthTextBox.Text = "100" : t.Controls.Find("HeightTextBox", True)(0).Text = "10" : t.AmbientTextBox.Text = "25"
+            t.MaterialComboBox.SelectedIndex = 0
+            Dim share() As Double = {50, 50, 50, 50, 50, 50}
+            t.SetValues(0, {1, 0}, {0, 0, 1}, {0, 0, 0}, 1, 1, share, share, 10, 130)
+            Assert.Equal((3.0954).ToString("F1"), t.CoilRiseTextBox.Text)
+            Assert.False(t.WarningLabel.Visible)
+            t.SetValues(0, {1, 0}, {0, 0, 1}, {0, 0, 0}, 100, 1, share, share, 10, 130)
+            Assert.True(t.WarningLabel.Visible)
+        End Using
+    End Sub
+
 End Class
