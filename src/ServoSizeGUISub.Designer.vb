@@ -1,4 +1,0 @@
-Partial Class ServoSize
-    Inherits System.Windows.Forms.Form
-
-End Class
