@@ -65,13 +65,13 @@ Public Class AccelerationClass
 
         If JerkATime > 0 Then
             'Add a symmetrical fixed jerk cycle
-            Dim TimeORAccel As Integer = CInt(Resolution / (_Time / JerkATime))
+            Dim jerkResolution As Integer = CInt(Resolution / (_Time / JerkATime))
 
             ' Constant jerk reaches _AccelRate at the end of the ramp.
             tempvalue.Jerk = _AccelRate / JerkATime
-            For i As Integer = 1 To TimeORAccel
+            For i As Integer = 1 To jerkResolution
                 tempvalue.Time = StartTime + _Time * (i / Resolution)
-                tempvalue.Acceleration = _AccelRate * (i / TimeORAccel)
+                tempvalue.Acceleration = _AccelRate * (i / jerkResolution)
                 tempvalue.Velocity = StartVelocity + 0.5 * (_AccelRate / JerkATime) * (_Time * (i / Resolution)) ^ 2
                 tempvalue.Position = StartPosition + StartVelocity * _Time * (i / Resolution) + _AccelRate / JerkATime * (_Time * (i / Resolution)) ^ 3 / 6
                 PlotData.Add(tempvalue)
@@ -84,10 +84,10 @@ Public Class AccelerationClass
             tempvalue.Acceleration = _AccelRate
             ' The constant-acceleration samples lie between the two ramps, for example 21 to 79
             ' with 20-sample ramps, and are measured from the end of the first ramp.
-            For i As Integer = (TimeORAccel + 1) To (Resolution - TimeORAccel - 1)
+            For i As Integer = (jerkResolution + 1) To (Resolution - jerkResolution - 1)
                 tempvalue.Time = StartTime + _Time * (i / Resolution)
-                tempvalue.Velocity = AccelTimeEndVelocity + _AccelRate * (_Time * (i - TimeORAccel) / Resolution)
-                tempvalue.Position = AccelTimeEndPosition + AccelTimeEndVelocity * (_Time * (i - TimeORAccel) / Resolution) + 0.5 * _AccelRate * (_Time * (i - TimeORAccel) / Resolution) ^ 2
+                tempvalue.Velocity = AccelTimeEndVelocity + _AccelRate * (_Time * (i - jerkResolution) / Resolution)
+                tempvalue.Position = AccelTimeEndPosition + AccelTimeEndVelocity * (_Time * (i - jerkResolution) / Resolution) + 0.5 * _AccelRate * (_Time * (i - jerkResolution) / Resolution) ^ 2
                 PlotData.Add(tempvalue)
             Next
 
@@ -95,9 +95,9 @@ Public Class AccelerationClass
             tempvalue.Jerk = -_AccelRate / JerkATime
             ' The closing ramp is computed backwards from the segment's end values using the time
             ' remaining, which mirrors the opening ramp.
-            For i As Integer = (Resolution - TimeORAccel) To (Resolution - 1)
+            For i As Integer = (Resolution - jerkResolution) To (Resolution - 1)
                 tempvalue.Time = StartTime + _Time * (i / Resolution)
-                tempvalue.Acceleration = _AccelRate * ((Resolution - i) / TimeORAccel)
+                tempvalue.Acceleration = _AccelRate * ((Resolution - i) / jerkResolution)
                 tempvalue.Velocity = _Velocity - 0.5 * (_AccelRate / JerkATime) * (_Time * ((Resolution - i) / Resolution)) ^ 2
                 tempvalue.Position = StartPosition + _Position - _Velocity * _Time * ((Resolution - i) / Resolution) + _AccelRate / JerkATime * (_Time * ((Resolution - i) / Resolution)) ^ 3 / 6
                 PlotData.Add(tempvalue)
@@ -364,11 +364,11 @@ Public Class AccelerationClass
             Else
                 'Duration Unlocked
 
-                Dim sign As Double = _Velocity - _StartVel
+                Dim velocityChange As Double = _Velocity - _StartVel
 
                 ' The velocity change must be nonzero and have the same sign as the acceleration,
                 ' otherwise the time would be zero or negative.
-                If Math.Sign(sign) <> Math.Sign(_AccelRate) Or sign = 0 Then
+                If Math.Sign(velocityChange) <> Math.Sign(_AccelRate) Or velocityChange = 0 Then
                     'Wrong direction, the time is undefined as acceleration isn't moving the right way.  Denote as an error.
                     Return False
                 End If

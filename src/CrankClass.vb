@@ -8,7 +8,7 @@ Public Class CrankClass
 #Region "Variables"
 
     Private CrankRadius As Double = 0.0
-    Private ConrodRadius As Double = 0.0
+    Private ConrodLength As Double = 0.0
     Private CrankInertia As Double = 0.0
     Private Efficiency As Double = 1.0
     ''' <summary>
@@ -28,9 +28,9 @@ Public Class CrankClass
         Get
             If CrankRadius = 0.0 Then
                 Return "Crank radius cannot be 0"
-            ElseIf ConrodRadius = 0.0 Then
+            ElseIf ConrodLength = 0.0 Then
                 Return "Connecting rod length cannot be 0"
-            ElseIf CrankRadius >= ConrodRadius Then
+            ElseIf CrankRadius >= ConrodLength Then
                 Return "Connecting rod length must be greater than the Crank radius"
             Else
                 Return ""
@@ -43,9 +43,9 @@ Public Class CrankClass
 
         'Declarations
         Dim Ratio As Double
-        Dim FrictionTorque As Double
+        Dim FrictionForce As Double
         Dim PitchRadius As Double
-        Dim pForce As Double
+        Dim FrictionTorque As Double
 
         ' At least two points are needed because the end points use one-sided differences on the
         ' first two and last two entries.
@@ -54,9 +54,9 @@ Public Class CrankClass
             'Instance CrankCalc array
             ReDim CrankCalc(Profile.ProfileData.Count - 1)
             'Calculate overall parameters
-            Ratio = CrankRadius / ConrodRadius
-            ' This is a force, not a torque; it becomes a torque once multiplied by PitchRadius.
-            FrictionTorque = (Load.FrictionForce + Load.FrictionCoeff * (Load.Mass + Counter.Mass) * Grav * Math.Cos(Load.Incline))
+            Ratio = CrankRadius / ConrodLength
+            ' The friction force becomes a torque once multiplied by PitchRadius.
+            FrictionForce = (Load.FrictionForce + Load.FrictionCoeff * (Load.Mass + Counter.Mass) * Grav * Math.Cos(Load.Incline))
 
             '----- motor 
             For i As Integer = 0 To Profile.ProfileData.Count - 1
@@ -68,7 +68,7 @@ Public Class CrankClass
 
                 CrankCalc(i).Beta = Math.Asin(Ratio * Math.Sin(CrankCalc(i).Alpha))
                 'Calculate crank linear position
-                CrankCalc(i).PLinear = ConrodRadius * Math.Cos(CrankCalc(i).Beta) + CrankRadius * Math.Cos(CrankCalc(i).Alpha) + CrankRadius - ConrodRadius
+                CrankCalc(i).PLinear = ConrodLength * Math.Cos(CrankCalc(i).Beta) + CrankRadius * Math.Cos(CrankCalc(i).Alpha) + CrankRadius - ConrodLength
             Next i
             'Calculate linear velocity
             For i As Integer = 1 To Profile.ProfileData.Count - 2
@@ -89,7 +89,7 @@ Public Class CrankClass
             CrankCalc(0).ALinear = (CrankCalc(1).VLinear - CrankCalc(0).VLinear) / (Profile.AngularData(1).Time - Profile.AngularData(0).Time)
             CrankCalc(Profile.ProfileData.Count - 1).ALinear = (CrankCalc(Profile.ProfileData.Count - 1).VLinear - CrankCalc(Profile.ProfileData.Count - 2).VLinear) / (Profile.AngularData(Profile.ProfileData.Count - 1).Time - Profile.AngularData(Profile.ProfileData.Count - 2).Time)
 
-            pForce = 0
+            FrictionTorque = 0
             PitchRadius = 0
             'Calculate torque profile
             For i As Integer = 0 To Profile.ProfileData.Count - 1
@@ -105,7 +105,7 @@ Public Class CrankClass
 
                 ' Friction direction follows the differenced slider velocity, not the profile
                 ' velocity.
-                pForce = -FrictionTorque * PitchRadius * Math.Sign(CrankCalc(i).VLinear)
+                FrictionTorque = -FrictionForce * PitchRadius * Math.Sign(CrankCalc(i).VLinear)
                 ' The motor turns GearRatio times per crank turn.
                 Profile.AngularData(i).Position = CrankCalc(i).Alpha * Transmission.GearRatio
                 ' Crank rad per time unit to motor rpm: 1 rad/s with GearRatio 10 gives about 95.5
@@ -115,7 +115,7 @@ Public Class CrankClass
                 'Torque calculation
                 Profile.Torque(i).TransEfficiency = Transmission.Efficiency
                 Profile.Torque(i).MechEfficiency = Efficiency
-                Profile.Torque(i).Friction = pForce + Transmission.AddTorque * Math.Sign(Profile.AngularData(i).Velocity)
+                Profile.Torque(i).Friction = FrictionTorque + Transmission.AddTorque * Math.Sign(Profile.AngularData(i).Velocity)
                 Profile.Torque(i).Gravity = -(Load.Mass - Counter.Mass) * Grav * Math.Sin(Load.Incline) * PitchRadius
                 Profile.Torque(i).External = (Profile.ProfileData(i).Torque * Profile.TorqueUnit + Load.Force _
                                               - Counter.Ascending * CInt(Profile.AngularData(i).Velocity > 0.0) _
@@ -138,7 +138,7 @@ Public Class CrankClass
                 If Value >= 0.0 Then CrankRadius = Value
 
             Case 2
-                If Value >= 0.0 Then ConrodRadius = Value
+                If Value >= 0.0 Then ConrodLength = Value
 
             Case 3
                 If Value >= 0.0 Then CrankInertia = Value
@@ -155,7 +155,7 @@ Public Class CrankClass
                 Return CrankRadius
 
             Case 2
-                Return ConrodRadius
+                Return ConrodLength
 
             Case 3
                 Return CrankInertia

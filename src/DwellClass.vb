@@ -16,15 +16,15 @@ Public Class DwellClass
     Private _AccelType As Integer = 2
     Private _JerkType As Integer = 0
     Private _Jerk As Double = 0
-    Private _Lock() As Boolean = {True, True, True, True}
+    Private _Unlocked() As Boolean = {True, True, True, True}
     Private _Valid() As Boolean = {True, True, True, True, True}
 
     Public Property [Lock](index As Integer) As Boolean Implements Wizard.setLock
         Get
-            Return _Lock(index)
+            Return _Unlocked(index)
         End Get
         Set(value As Boolean)
-            _Lock(index) = value
+            _Unlocked(index) = value
         End Set
     End Property
 

@@ -76,18 +76,14 @@ Public Class InertiaClass
         Get
             Select Case _Type
                 Case 0
-                    Dim cylTitles() As String = {"Height [h]", "Inner Diameter [D₁]", "Outer Diameter [D₂]", "Offset [r]"}
-                    Return cylTitles
+                    Return {"Height [h]", "Inner Diameter [D₁]", "Outer Diameter [D₂]", "Offset [r]"}
                 Case 1
-                    Dim boxTitles() As String = {"Height [H]", "Width [W]", "Length [L]", "Offset, [r]"}
-                    Return boxTitles
+                    Return {"Height [H]", "Width [W]", "Length [L]", "Offset, [r]"}
                 Case 2
                     ' The custom type reads no Field2 or Field3, so those titles are blank.
-                    Dim custTitles() As String = {"Inertia [I]", "", "", "Offset [r]"}
-                    Return custTitles
+                    Return {"Inertia [I]", "", "", "Offset [r]"}
                 Case Else
-                    Dim origTitles() As String = {"Field 1", "Field 2", "Field 3", "Field 4"}
-                    Return origTitles
+                    Return {"Field 1", "Field 2", "Field 3", "Field 4"}
             End Select
         End Get
     End Property

@@ -16,7 +16,7 @@ Public Class TorqueClass
     ''' Efficiencies start at 1 so the divisions below leave values unchanged until they are set. An
     ''' efficiency of 0 gives infinite results.
     ''' </summary>
-    Private __MechEfficiency As Double = 1
+    Private _MechEfficiency As Double = 1
 
     ''' <summary>
     ''' Load-side parts are divided by the mechanism efficiency, the transmission and gearbox parts
@@ -26,7 +26,7 @@ Public Class TorqueClass
     ''' </summary>
     Public ReadOnly Property Total() As Double
         Get
-            Return ((_Gravity + _External + _LoadInertia + _MechInertia + _Friction) / __MechEfficiency + _TransInertia + _GearboxInertia) / (_GearboxEfficiency * _TransEfficiency) + _RotorInertia
+            Return ((_Gravity + _External + _LoadInertia + _MechInertia + _Friction) / _MechEfficiency + _TransInertia + _GearboxInertia) / (_GearboxEfficiency * _TransEfficiency) + _RotorInertia
         End Get
     End Property
 
@@ -34,7 +34,7 @@ Public Class TorqueClass
         Get
             ' This matches Total except that the rotor term is replaced by 0.1 times the load and
             ' mechanism inertia torques.
-            Return ((_Gravity + _External + _LoadInertia + _MechInertia + _Friction) / __MechEfficiency + _TransInertia + _GearboxInertia) / (_GearboxEfficiency * _TransEfficiency) + 0.1 * (_LoadInertia + _MechInertia)
+            Return ((_Gravity + _External + _LoadInertia + _MechInertia + _Friction) / _MechEfficiency + _TransInertia + _GearboxInertia) / (_GearboxEfficiency * _TransEfficiency) + 0.1 * (_LoadInertia + _MechInertia)
         End Get
     End Property
 
@@ -50,7 +50,7 @@ Public Class TorqueClass
             ' The setter stores the raw value but the getter returns it divided by all three
             ' efficiencies. Setting 2 with mechanism efficiency 0.5 and the others at 1 reads back
             ' as 4.
-            Return _Gravity / (__MechEfficiency * _GearboxEfficiency * _TransEfficiency)
+            Return _Gravity / (_MechEfficiency * _GearboxEfficiency * _TransEfficiency)
         End Get
         Set(ByVal value As Double)
             _Gravity = value
@@ -59,7 +59,7 @@ Public Class TorqueClass
 
     Public Property Friction() As Double
         Get
-            Return _Friction / (__MechEfficiency * _GearboxEfficiency * _TransEfficiency)
+            Return _Friction / (_MechEfficiency * _GearboxEfficiency * _TransEfficiency)
         End Get
         Set(ByVal value As Double)
             _Friction = value
@@ -68,7 +68,7 @@ Public Class TorqueClass
 
     Public Property LoadInertia() As Double
         Get
-            Return _LoadInertia / (__MechEfficiency * _GearboxEfficiency * _TransEfficiency)
+            Return _LoadInertia / (_MechEfficiency * _GearboxEfficiency * _TransEfficiency)
         End Get
         Set(ByVal value As Double)
             _LoadInertia = value
@@ -86,7 +86,7 @@ Public Class TorqueClass
 
     Public Property MechInertia() As Double
         Get
-            Return _MechInertia / (__MechEfficiency * _GearboxEfficiency * _TransEfficiency)
+            Return _MechInertia / (_MechEfficiency * _GearboxEfficiency * _TransEfficiency)
         End Get
         Set(ByVal value As Double)
             _MechInertia = value
@@ -115,7 +115,7 @@ Public Class TorqueClass
 
     Public Property External() As Double
         Get
-            Return _External / (__MechEfficiency * _GearboxEfficiency * _TransEfficiency)
+            Return _External / (_MechEfficiency * _GearboxEfficiency * _TransEfficiency)
         End Get
         Set(ByVal value As Double)
             _External = value
@@ -133,10 +133,10 @@ Public Class TorqueClass
 
     Public Property MechEfficiency() As Double
         Get
-            Return __MechEfficiency
+            Return _MechEfficiency
         End Get
         Set(ByVal value As Double)
-            __MechEfficiency = value
+            _MechEfficiency = value
         End Set
     End Property
 

@@ -274,19 +274,19 @@ Public Class TransmissionClass
     ''' <returns>Copy of this TransmissionClass object.</returns>
     ''' <remarks>Note: due to restrictions of the .NET framework, this function must be cast to the TransmissionClass in order to be used.  For example: NewTransmission = DirectCast(OldTransmission.Duplicate, TransmissionClass)</remarks>
     Public Function Duplicate()
-        Dim NewBelt As New TransmissionClass
+        Dim NewTransmission As New TransmissionClass
 
         Dim i As Integer = 0
         For Each item In Component
-            NewBelt.Component(i) = item.Duplicate
+            NewTransmission.Component(i) = item.Duplicate
             i += 1
         Next
 
         ' Totals are recomputed from the copied components. Any totals that were set directly on
         ' the source are therefore not carried over.
-        NewBelt.Calculate()
+        NewTransmission.Calculate()
 
-        Return NewBelt
+        Return NewTransmission
     End Function
 
     ''' <summary>

@@ -97,8 +97,8 @@ Public Class TriangleClass
         ' PlotData must already hold a start point, because Last throws on an empty list. The move
         ' is appended from that time and position.
         Dim St_Pos As Double = PlotData.Last.Position
-        ' k is -1, 0 or 1. With zero peak velocity every term weighted by k drops out.
-        Dim k As Integer = Math.Sign(_Velocity)  'Take care of negative velocity moves (ie. negative peak/average velocity, negative position)
+        ' polarity is -1, 0 or 1. With zero peak velocity every term weighted by polarity drops out.
+        Dim polarity As Integer = Math.Sign(_Velocity)  'Take care of negative velocity moves (ie. negative peak/average velocity, negative position)
 
         ' Torque is carried unchanged on every point this move adds.
         P_Mark.Torque = Torque
@@ -113,46 +113,45 @@ Public Class TriangleClass
             ' tickJerk is 100 × jerk time / accel time, rounded to an Integer. For example, a 0.1
             ' s jerk in a 0.5 s accel gives 20. When CheckJerk passes it is at most 50, so
             ' ramp-in, constant and ramp-out together cover ticks 1 to 99.
-            P_Mark.Jerk = _AccelRate / JerkATime * k
+            P_Mark.Jerk = _AccelRate / JerkATime * polarity
 
             ' Each tick is 1% of the accel time. Velocity grows as jerk × t² / 2 and position as
             ' jerk × t³ / 6.
             For i As Integer = 1 To tickJerk
                 P_Mark.Time = St_Time + _AccelTime * (i / T_Mark)                                           't (s)
-                P_Mark.Acceleration = _AccelRate * (i / tickJerk) * k                                       'a (mups^2)
-                P_Mark.Velocity = 0.5 * (_AccelRate / JerkATime) * (_AccelTime * (i / T_Mark)) ^ 2 * k     'v (mups)
-                P_Mark.Position = St_Pos + (_AccelRate / JerkATime) * (_AccelTime * (i / T_Mark)) ^ 3 / 6 * k   't(mu)
+                P_Mark.Acceleration = _AccelRate * (i / tickJerk) * polarity                                       'a (mups^2)
+                P_Mark.Velocity = 0.5 * (_AccelRate / JerkATime) * (_AccelTime * (i / T_Mark)) ^ 2 * polarity     'v (mups)
+                P_Mark.Position = St_Pos + (_AccelRate / JerkATime) * (_AccelTime * (i / T_Mark)) ^ 3 / 6 * polarity   't(mu)
                 PlotData.Add(P_Mark)
             Next
 
             ' The constant section continues from the last ramp point, so velocity and position
             ' stay continuous.
-            Dim ramp_Time As Double = PlotData.Last.Time                                        'Time at the end of ACCEL
             Dim ramp_Pos As Double = PlotData.Last.Position                                     'Position at the end of ACCEL
             Dim ramp_Vel As Double = PlotData.Last.Velocity                                     'Velocity at the end of ACCEL
 
             'Accel Constant Portion------------------------------------------------------------------------------------------------------
             P_Mark.Jerk = 0                                                                     'Jerk becomes zero
-            P_Mark.Acceleration = _AccelRate * k                                                'As opposed to the ramp, acceleration is constant
+            P_Mark.Acceleration = _AccelRate * polarity                                                'As opposed to the ramp, acceleration is constant
             ' This loop runs empty when tickJerk is 50, which leaves no constant-acceleration
             ' section.
             For i As Integer = tickJerk + 1 To T_Mark - tickJerk - 1
                 P_Mark.Time = St_Time + _AccelTime * (i / T_Mark)                                           't (s)
-                P_Mark.Velocity = ramp_Vel + _AccelRate * ((_AccelTime * (i - tickJerk) / T_Mark)) * k    'v (mups)
-                P_Mark.Position = ramp_Pos + (ramp_Vel) * (_AccelTime * (i - tickJerk) / T_Mark) + 0.5 * _AccelRate * (_AccelTime * (i - tickJerk) / T_Mark) ^ 2 * k    't (mu)
+                P_Mark.Velocity = ramp_Vel + _AccelRate * ((_AccelTime * (i - tickJerk) / T_Mark)) * polarity    'v (mups)
+                P_Mark.Position = ramp_Pos + (ramp_Vel) * (_AccelTime * (i - tickJerk) / T_Mark) + 0.5 * _AccelRate * (_AccelTime * (i - tickJerk) / T_Mark) ^ 2 * polarity    't (mu)
                 PlotData.Add(P_Mark)
             Next
 
             'Decel Ramp------------------------------------------------------------------------------------------------------------------
-            P_Mark.Jerk = -_AccelRate / JerkATime * k
+            P_Mark.Jerk = -_AccelRate / JerkATime * polarity
             ' The ramp-out is computed backward from the peak, with τ = (100 − i)% of the accel
             ' time before it. Velocity is V − jerk·τ²/2, so the curve lands exactly on the peak
             ' point.
             For i As Integer = T_Mark - tickJerk To T_Mark - 1
                 P_Mark.Time = St_Time + (_AccelTime * (i / T_Mark))         't (s)
-                P_Mark.Acceleration = _AccelRate * ((T_Mark - i) / tickJerk) * k   'a (mups^2)
-                P_Mark.Velocity = _Velocity - 0.5 * (_AccelRate / JerkATime) * (_AccelTime * ((T_Mark - i) / T_Mark)) ^ 2 * k    'v (mups)
-                P_Mark.Position = St_Pos + (_Velocity * _AccelTime / 2) - (_Velocity * _AccelTime * ((T_Mark - i) / T_Mark)) + (_AccelRate / JerkATime) * (_AccelTime * ((T_Mark - i) / T_Mark)) ^ 3 / 6 * k    't(mu)
+                P_Mark.Acceleration = _AccelRate * ((T_Mark - i) / tickJerk) * polarity   'a (mups^2)
+                P_Mark.Velocity = _Velocity - 0.5 * (_AccelRate / JerkATime) * (_AccelTime * ((T_Mark - i) / T_Mark)) ^ 2 * polarity    'v (mups)
+                P_Mark.Position = St_Pos + (_Velocity * _AccelTime / 2) - (_Velocity * _AccelTime * ((T_Mark - i) / T_Mark)) + (_AccelRate / JerkATime) * (_AccelTime * ((T_Mark - i) / T_Mark)) ^ 3 / 6 * polarity    't(mu)
                 PlotData.Add(P_Mark)
             Next
 
@@ -175,12 +174,12 @@ Public Class TriangleClass
             tickJerk = T_Mark / (_DecelTime / JerkDTime)   'The number of Data Points per Jerk
             ' tickJerk above is recomputed from the decel time and decel jerk time, so accel and
             ' decel can have different ramp lengths.
-            P_Mark.Jerk = -_DecelRate / JerkDTime * k
+            P_Mark.Jerk = -_DecelRate / JerkDTime * polarity
             For i As Integer = 1 To tickJerk
                 P_Mark.Time = maxTime + _DecelTime * (i / T_Mark)                                               't (s)
-                P_Mark.Acceleration = -_DecelRate * (i / tickJerk) * k                                          'a (mups^2)
-                P_Mark.Velocity = _Velocity - 0.5 * (_DecelRate / JerkDTime) * (_DecelTime * (i / T_Mark)) ^ 2 * k    'v (mups)
-                P_Mark.Position = maxPos + (_Velocity * _DecelTime * (i / T_Mark)) - (_DecelRate / JerkDTime) * (_DecelTime * (i / T_Mark)) ^ 3 / 6 * k            't(mu)
+                P_Mark.Acceleration = -_DecelRate * (i / tickJerk) * polarity                                          'a (mups^2)
+                P_Mark.Velocity = _Velocity - 0.5 * (_DecelRate / JerkDTime) * (_DecelTime * (i / T_Mark)) ^ 2 * polarity    'v (mups)
+                P_Mark.Position = maxPos + (_Velocity * _DecelTime * (i / T_Mark)) - (_DecelRate / JerkDTime) * (_DecelTime * (i / T_Mark)) ^ 3 / 6 * polarity            't(mu)
                 PlotData.Add(P_Mark)
             Next
 
@@ -189,23 +188,23 @@ Public Class TriangleClass
             P_Mark.Jerk = 0                 'j 
 
             'Decel Constant--------------------------------------------------------------------------------------------------------------
-            P_Mark.Acceleration = -_DecelRate * k                                                   'As opposed to the ramp, deceleration is constant
+            P_Mark.Acceleration = -_DecelRate * polarity                                                   'As opposed to the ramp, deceleration is constant
             For i As Integer = tickJerk + 1 To T_Mark - tickJerk - 1
                 P_Mark.Time = maxTime + _DecelTime * (i / T_Mark)                                               't (s)
-                P_Mark.Velocity = ramp_Vel - _DecelRate * ((_DecelTime * (i - tickJerk) / T_Mark)) * k        'Velocity
-                P_Mark.Position = ramp_Pos + ramp_Vel * (_DecelTime * (i - tickJerk) / T_Mark) - 0.5 * _DecelRate * (_DecelTime * (i - tickJerk) / T_Mark) ^ 2 * k     'Position
+                P_Mark.Velocity = ramp_Vel - _DecelRate * ((_DecelTime * (i - tickJerk) / T_Mark)) * polarity        'Velocity
+                P_Mark.Position = ramp_Pos + ramp_Vel * (_DecelTime * (i - tickJerk) / T_Mark) - 0.5 * _DecelRate * (_DecelTime * (i - tickJerk) / T_Mark) ^ 2 * polarity     'Position
                 PlotData.Add(P_Mark)
             Next
 
             'Decel Ramp------------------------------------------------------------------------------------------------------
-            P_Mark.Jerk = _DecelRate / JerkDTime * k
+            P_Mark.Jerk = _DecelRate / JerkDTime * polarity
             For i As Integer = T_Mark - tickJerk To T_Mark - 1
                 P_Mark.Time = maxTime + _DecelTime * (i / T_Mark)           'Time
-                P_Mark.Acceleration = -_DecelRate * ((T_Mark - i) / tickJerk) * k  '-a (mups^2)
-                P_Mark.Velocity = 0.5 * (_DecelRate / JerkDTime) * (_DecelTime * ((T_Mark - i) / T_Mark)) ^ 2 * k   'Velocity
+                P_Mark.Acceleration = -_DecelRate * ((T_Mark - i) / tickJerk) * polarity  '-a (mups^2)
+                P_Mark.Velocity = 0.5 * (_DecelRate / JerkDTime) * (_DecelTime * ((T_Mark - i) / T_Mark)) ^ 2 * polarity   'Velocity
                 ' The last ramp is anchored backward from the end position St_Pos + _Position, so
                 ' it meets the stop point.
-                P_Mark.Position = St_Pos + _Position - (_DecelRate / JerkDTime) * (_DecelTime * ((T_Mark - i) / T_Mark)) ^ 3 / 6 * k  't(mu)
+                P_Mark.Position = St_Pos + _Position - (_DecelRate / JerkDTime) * (_DecelTime * ((T_Mark - i) / T_Mark)) ^ 3 / 6 * polarity  't(mu)
                 PlotData.Add(P_Mark)
             Next
 
@@ -223,9 +222,8 @@ Public Class TriangleClass
         Else
 
             'Accel Constant portion-----------------------------------------------------------------------------------------------
-            Dim cAccel = _Velocity / _AccelTime                 'O = V - A*t -> A = V/t
             ' Without jerk the acceleration is V / accel time and carries the sign of V.
-            P_Mark.Acceleration = cAccel                        'Constant Acceleration
+            P_Mark.Acceleration = _Velocity / _AccelTime        'O = V - A*t -> A = V/t
             ' Jerk is 0 for every point of this branch.
             P_Mark.Jerk = 0                                     'Jerk
             For i As Integer = 1 To T_Mark   'up to time of MAX Velocity
@@ -236,8 +234,7 @@ Public Class TriangleClass
             Next
 
             'Decel Constant portion-----------------------------------------------------------------------------------------------
-            Dim cDecel = -(_Velocity / _DecelTime)
-            P_Mark.Acceleration = cDecel
+            P_Mark.Acceleration = -(_Velocity / _DecelTime)
             ' When accel and decel times add up to the duration, i = 0 lands on the peak time a
             ' second time with the decel value. The acceleration trace therefore steps straight
             ' down there.

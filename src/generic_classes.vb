@@ -106,8 +106,8 @@ Public Class RollFeedClass
 
 #Region "Variables"
     Private Diameter As Double = 0.0
-    Private Inertia1 As Double = 0.0
-    Private Inertia2 As Double = 0.0
+    Private DrivingRollerInertia As Double = 0.0
+    Private DrivenRollerInertia As Double = 0.0
     Private Efficiency As Double = 1.0
 #End Region
 
@@ -156,7 +156,7 @@ Public Class RollFeedClass
                 Profile.Torque(i).LoadInertia = 0.0
                 ' Both roll inertias reflect through GearRatio squared, so ratio 2 cuts them to a
                 ' quarter.
-                Profile.Torque(i).MechInertia = Profile.AngularData(i).Acceleration * ((Inertia1 + Inertia2) / Transmission.GearRatio ^ 2)
+                Profile.Torque(i).MechInertia = Profile.AngularData(i).Acceleration * ((DrivingRollerInertia + DrivenRollerInertia) / Transmission.GearRatio ^ 2)
                 Profile.Torque(i).TransInertia = Profile.AngularData(i).Acceleration * Transmission.Inertia
             Next i
         End If
@@ -171,10 +171,10 @@ Public Class RollFeedClass
                 If Value >= 0.0 Then Diameter = Value
 
             Case 2
-                If Value >= 0.0 Then Inertia1 = Value
+                If Value >= 0.0 Then DrivingRollerInertia = Value
 
             Case 3
-                If Value >= 0.0 Then Inertia2 = Value
+                If Value >= 0.0 Then DrivenRollerInertia = Value
 
             Case 4
                 ' Out-of-range values are ignored silently.
@@ -189,10 +189,10 @@ Public Class RollFeedClass
                 Return Diameter
 
             Case 2
-                Return Inertia1
+                Return DrivingRollerInertia
 
             Case 3
-                Return Inertia2
+                Return DrivenRollerInertia
 
             Case 4
                 Return Efficiency
