@@ -12,11 +12,11 @@ Module CSVModule
     ''' <param name="MotorProfile">Data from the Mechanical tab.</param>
     ''' <param name="Torque">Data from the Inertia Wizard.</param>
     Public Sub SaveCSV(ByVal Title As String, ByVal LoadProfile As List(Of StructuresModule.ProfileDataStruct), ByVal MotorProfile() As StructuresModule.ProfileDataStruct, ByVal Torque() As TorqueClass)
-        Dim s As New SaveFileDialog
-        s.Filter = "Comma Separated Values (*.csv)|*.csv"
+        Dim SaveDialog As New SaveFileDialog
+        SaveDialog.Filter = "Comma Separated Values (*.csv)|*.csv"
         ' If the dialog is cancelled nothing is written and no message is shown.
-        If s.ShowDialog = Windows.Forms.DialogResult.OK Then
-            WriteData(s.FileName, Title, LoadProfile, MotorProfile, Torque)
+        If SaveDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
+            WriteData(SaveDialog.FileName, Title, LoadProfile, MotorProfile, Torque)
         End If
     End Sub
 

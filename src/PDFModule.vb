@@ -9,12 +9,12 @@ Module PDFModule
                         TorqueChart As Chart, ByVal MotorDetails As GroupBox, Resistor() As String, LoadDetails() As String, Mechanism As Image)
 
         If PdfSharp.Fonts.GlobalFontSettings.FontResolver Is Nothing Then PdfSharp.Fonts.GlobalFontSettings.FontResolver = New DejaVuFontResolver
-        Dim SaveFileDialog1 As New SaveFileDialog()
-        SaveFileDialog1.Filter = "PDF (*.pdf)|*.pdf"
-        SaveFileDialog1.FileName = Project.FileName & "Report"
+        Dim SaveDialog As New SaveFileDialog()
+        SaveDialog.Filter = "PDF (*.pdf)|*.pdf"
+        SaveDialog.FileName = Project.FileName & "Report"
         ' Nothing is built when the dialog is cancelled.
-        If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
-            Dim Filename As String = SaveFileDialog1.FileName
+        If SaveDialog.ShowDialog() = DialogResult.OK Then
+            Dim Filename As String = SaveDialog.FileName
             Dim Page As PdfPage
             Dim Document As New PdfDocument()
 
@@ -189,14 +189,14 @@ Module PDFModule
 
         If (Project.MechNumber = 5) Then
             Text = "Required" & vbCrLf & vbCrLf &
-                    CDbl(Project.Profile.RMSTorque).ToString("G4") & vbCrLf & vbCrLf &
-                    CDbl(Project.Profile.MaxTorque).ToString("G4") & vbCrLf & vbCrLf &
-                    CDbl(Project.Profile.MaxVel).ToString("G4")
+                    Project.Profile.RMSTorque.ToString("G4") & vbCrLf & vbCrLf &
+                    Project.Profile.MaxTorque.ToString("G4") & vbCrLf & vbCrLf &
+                    Project.Profile.MaxVel.ToString("G4")
         Else
             Text = "Required" & vbCrLf & vbCrLf &
-                    CDbl(Project.Profile.RMSTorque).ToString("G4") & vbCrLf & vbCrLf &
-                    CDbl(Project.Profile.MaxTorque).ToString("G4") & vbCrLf & vbCrLf &
-                    CDbl(Project.Profile.MaxVel).ToString("G4") & vbCrLf & vbCrLf &
+                    Project.Profile.RMSTorque.ToString("G4") & vbCrLf & vbCrLf &
+                    Project.Profile.MaxTorque.ToString("G4") & vbCrLf & vbCrLf &
+                    Project.Profile.MaxVel.ToString("G4") & vbCrLf & vbCrLf &
                     Project.Profile.IRatio(Project.MechNumber = 7).ToString("G4")
         End If
 
@@ -475,8 +475,8 @@ Module PDFModule
         ' Mono's DrawToBitmap leaves out child controls: draw each in place
         For Each Child As Control In MotorDetails.Controls
             Child.DrawToBitmap(bm, Child.Bounds)
-            For Each Label As Control In Child.Controls
-                Label.DrawToBitmap(bm, New Rectangle(Child.Left + Label.Left, Child.Top + Label.Top, Label.Width, Label.Height))
+            For Each Grandchild As Control In Child.Controls
+                Grandchild.DrawToBitmap(bm, New Rectangle(Child.Left + Grandchild.Left, Child.Top + Grandchild.Top, Grandchild.Width, Grandchild.Height))
             Next
         Next
         Graphics.DrawImage(ToXImage(bm), 60, 150)
@@ -486,9 +486,9 @@ Module PDFModule
         TorqueChart.Dock = DockStyle.None
         TorqueChart.Size = New Size(600, 325)
 
-        Dim bm2 As New Bitmap(TorqueChart.Width, TorqueChart.Height)
-        TorqueChart.DrawToBitmap(bm2, New Rectangle(0, 0, TorqueChart.Width, TorqueChart.Height))
-        Graphics.DrawImage(ToXImage(bm2), 75, 490)
+        Dim ChartBitmap As New Bitmap(TorqueChart.Width, TorqueChart.Height)
+        TorqueChart.DrawToBitmap(ChartBitmap, New Rectangle(0, 0, TorqueChart.Width, TorqueChart.Height))
+        Graphics.DrawImage(ToXImage(ChartBitmap), 75, 490)
         TorqueChart.Dock = DockStyle.Fill
 
     End Sub
@@ -519,11 +519,11 @@ Module PDFModule
 
         ' Each continuation page holds at most 45 rows. With Count = 100, this page takes rows 22
         ' to 66 and the next one takes rows 67 to 98.
-        Dim NextPage As Integer = Index + 45
+        Dim NextPageStartRow As Integer = Index + 45
 
         ' The loop stops after Count - 2 or at the 45-row cap, whichever comes first, and Index keeps
         ' the next unwritten row for the caller.
-        While (Index <= Profile.TableData.Count - 2 And Index < NextPage)
+        While (Index <= Profile.TableData.Count - 2 And Index < NextPageStartRow)
             TypeText = TypeText & Profile.TableData(Index).Type & vbCrLf
             TimeText = TimeText & Profile.TableData(Index).Time & vbCrLf
             PositionText = PositionText & Profile.TableData(Index).Position & vbCrLf

@@ -12,9 +12,9 @@ Public Module XMLModule
         Try
             SaveItems = SetSaveItems(Project)
 
-            Dim xmlser As New XmlSerializer(GetType(SaveItemsClass))
-            Using objStreamWritter As New StreamWriter(Project.apppath)
-                xmlser.Serialize(objStreamWritter, SaveItems)
+            Dim Serializer As New XmlSerializer(GetType(SaveItemsClass))
+            Using Writer As New StreamWriter(Project.apppath)
+                Serializer.Serialize(Writer, SaveItems)
             End Using
             Return True
 
@@ -47,8 +47,8 @@ Public Module XMLModule
 
     Private Function SetSaveItems(ByRef Project As ProjectClass)
         Dim SaveItems As New SaveItemsClass
-        Dim TempSize As Integer
-        Dim SetSize As Integer
+        Dim LastTableRow As Integer
+        Dim LastPathRow As Integer
 
         SaveItems.MechNumber = Project.MechNumber
         SaveItems.UsePathData = Project.Profile.EnableCSV
@@ -63,37 +63,37 @@ Public Module XMLModule
         SaveItems.Transmission = Project.Transmission
 
         ' The last TableData row is the blank row that GetSaveItems appends, so it is left out.
-        ' Example: 5 rows gives TempSize 3 and arrays indexed 0 to 3.
-        TempSize = Project.Profile.TableData.Count - 2
-        SetSize = Project.Profile.ProfileData.Count - 1
+        ' Example: 5 rows gives LastTableRow 3 and arrays indexed 0 to 3.
+        LastTableRow = Project.Profile.TableData.Count - 2
+        LastPathRow = Project.Profile.ProfileData.Count - 1
 
         ' With fewer than three table rows nothing is written. The arrays stay Nothing, and a load
         ' then gives only the blank row.
-        If (SaveItems.UsePathData = False) And (TempSize > 0) Then
-            ReDim SaveItems.Time(TempSize)
-            ReDim SaveItems.Position(TempSize)
-            ReDim SaveItems.Type(TempSize)
-            ReDim SaveItems.Torque(TempSize)
-            ReDim SaveItems.Duration(TempSize)
-            ReDim SaveItems.Distance(TempSize)
-            ReDim SaveItems.Velocity(TempSize)
-            ReDim SaveItems.AccelType(TempSize)
-            ReDim SaveItems.Accel(TempSize)
-            ReDim SaveItems.Decel(TempSize)
-            ReDim SaveItems.JerkType(TempSize)
-            ReDim SaveItems.Jerk(TempSize)
-            ReDim SaveItems.ValidDuration(TempSize)
-            ReDim SaveItems.ValidDistance(TempSize)
-            ReDim SaveItems.ValidVelocity(TempSize)
-            ReDim SaveItems.ValidAccel(TempSize)
-            ReDim SaveItems.LockDuration(TempSize)
-            ReDim SaveItems.LockDistance(TempSize)
-            ReDim SaveItems.LockVelocity(TempSize)
-            ReDim SaveItems.LockAccel(TempSize)
+        If (SaveItems.UsePathData = False) And (LastTableRow > 0) Then
+            ReDim SaveItems.Time(LastTableRow)
+            ReDim SaveItems.Position(LastTableRow)
+            ReDim SaveItems.Type(LastTableRow)
+            ReDim SaveItems.Torque(LastTableRow)
+            ReDim SaveItems.Duration(LastTableRow)
+            ReDim SaveItems.Distance(LastTableRow)
+            ReDim SaveItems.Velocity(LastTableRow)
+            ReDim SaveItems.AccelType(LastTableRow)
+            ReDim SaveItems.Accel(LastTableRow)
+            ReDim SaveItems.Decel(LastTableRow)
+            ReDim SaveItems.JerkType(LastTableRow)
+            ReDim SaveItems.Jerk(LastTableRow)
+            ReDim SaveItems.ValidDuration(LastTableRow)
+            ReDim SaveItems.ValidDistance(LastTableRow)
+            ReDim SaveItems.ValidVelocity(LastTableRow)
+            ReDim SaveItems.ValidAccel(LastTableRow)
+            ReDim SaveItems.LockDuration(LastTableRow)
+            ReDim SaveItems.LockDistance(LastTableRow)
+            ReDim SaveItems.LockVelocity(LastTableRow)
+            ReDim SaveItems.LockAccel(LastTableRow)
 
             ' Row 0 only holds the start position. Its other array entries keep their defaults.
             SaveItems.Position(0) = Project.Profile.TableData(0).Position
-            For I As Integer = 1 To TempSize
+            For I As Integer = 1 To LastTableRow
                 SaveItems.Time(I) = Project.Profile.TableData(I).Time
                 SaveItems.Position(I) = Project.Profile.TableData(I).Position
                 SaveItems.Type(I) = Project.Profile.TableData(I).Type
@@ -120,13 +120,13 @@ Public Module XMLModule
                 SaveItems.LockVelocity(I) = Project.Profile.TableData(I).WizardValues(2)
                 SaveItems.LockAccel(I) = Project.Profile.TableData(I).WizardValues(3)
             Next
-        ElseIf (SaveItems.UsePathData = True) And (SetSize > 0) Then
+        ElseIf (SaveItems.UsePathData = True) And (LastPathRow > 0) Then
             'Instead load the pathdata plot data to the xml file.
-            ReDim SaveItems.Time(SetSize)
-            ReDim SaveItems.Position(SetSize)
+            ReDim SaveItems.Time(LastPathRow)
+            ReDim SaveItems.Position(LastPathRow)
             ' Table rows are not written in this mode, so a path-data project loads with only the
             ' blank table row.
-            For I As Integer = 0 To SetSize
+            For I As Integer = 0 To LastPathRow
                 SaveItems.Time(I) = Project.Profile.ProfileData(I).Time
                 SaveItems.Position(I) = Project.Profile.ProfileData(I).Position
             Next
@@ -164,9 +164,9 @@ Public Module XMLModule
     ''' </summary>
     Private Function GetSaveItems(ByRef SaveItems As SaveItemsClass)
         Dim Project As New ProjectClass
-        Dim TempSize As Integer
-        Dim SetSize As Integer
-        Dim Temp As Double
+        Dim LastTableRow As Integer
+        Dim LastPathRow As Integer
+        Dim PreviousVelocity As Double
         Dim ProfData As ProfileDataStruct
 
         Project.MechNumber = SaveItems.MechNumber
@@ -185,13 +185,13 @@ Public Module XMLModule
         ' Path data is only restored when the file also has a Time array. Otherwise ProfileData
         ' keeps the new project's contents.
         If Project.Profile.EnableCSV And Not IsNothing(SaveItems.Time) Then
-            SetSize = SaveItems.Time.Length - 1
+            LastPathRow = SaveItems.Time.Length - 1
 
             'clear out existing pathdata profiledata.
             Project.Profile.ProfileData.Clear()
 
             'Add pathdata profiledata
-            For I As Integer = 0 To SetSize
+            For I As Integer = 0 To LastPathRow
                 ProfData = New ProfileDataStruct
                 ProfData.Time = SaveItems.Time(I)
                 ' Position must be at least as long as Time, because both are indexed by I.
@@ -200,10 +200,10 @@ Public Module XMLModule
             Next
 
         ElseIf Not IsNothing(SaveItems.Time) Then
-            TempSize = SaveItems.Time.Length - 1
-            Temp = 0
+            LastTableRow = SaveItems.Time.Length - 1
+            PreviousVelocity = 0
 
-            For I As Integer = 0 To TempSize
+            For I As Integer = 0 To LastTableRow
                 ' Each entry of the parallel arrays becomes one table row. Every array indexed
                 ' here must be at least as long as Time.
                 Project.Profile.TableData.Add(New TableClass(SaveItems.Time(I), SaveItems.Position(I), SaveItems.Type(I), SaveItems.Torque(I)))
@@ -226,12 +226,12 @@ Public Module XMLModule
                         Project.Profile.TableData.Last.WizardValues.Valid(3) = SaveItems.ValidAccel(I)
                     End If
 
-                    ' Temp holds the velocity saved for the previous acceleration segment, or 0
+                    ' PreviousVelocity holds the velocity saved for the previous acceleration segment, or 0
                     ' before the first. Example: velocities 100 then 50 give starting velocities 0
-                    ' then 100. StartingVelocity must be set before Temp is overwritten.
+                    ' then 100. StartingVelocity must be set before PreviousVelocity is overwritten.
                     If (TypeOf Project.Profile.TableData.Last.WizardValues Is AccelerationClass) Then
-                        CType(Project.Profile.TableData.Last.WizardValues, AccelerationClass).StartingVelocity = Temp
-                        Temp = SaveItems.Velocity(I)
+                        CType(Project.Profile.TableData.Last.WizardValues, AccelerationClass).StartingVelocity = PreviousVelocity
+                        PreviousVelocity = SaveItems.Velocity(I)
                     End If
 
                     Project.Profile.TableData.Last.WizardValues.Duration = SaveItems.Duration(I)
