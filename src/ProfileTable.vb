@@ -570,15 +570,15 @@ Public Class ProfileTable
     ''' lines and lines with fewer than two fields.
     ''' </summary>
     Public Sub PlotCSV(ByVal CSVData As String)
-        Dim Seperator As Char = ","
+        Dim Separator As Char = ","
         Dim Lines = CSVData.Split(Chr(13))
-        Dim Words = Lines(0).Split(Seperator)
+        Dim Words = Lines(0).Split(Separator)
 
         If Words(0) = 0 Then _PlotData.Clear()
         Dim PDS As New ProfileDataStruct
 
         For i As Integer = 0 To Lines.Length - 2
-            Words = Lines(i).Split(Seperator)
+            Words = Lines(i).Split(Separator)
             If Words.Length >= 2 And Not String.IsNullOrWhiteSpace(Words(0)) Then
                 PDS.Time = Words(0)
                 PDS.Position = Words(1)

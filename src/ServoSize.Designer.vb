@@ -3,9 +3,9 @@ Partial Class ServoSize
     Inherits System.Windows.Forms.Form
 
     Public FrictionButton As StructuresModule.FrictionButtonStruct
-    Private SeriesIndex As String
+    Private LabelledSeriesName As String
     Private _Listener As System.Net.Sockets.TcpListener
-    Private _ConnectionMontior As Task
+    Private _ConnectionMonitor As Task
     Private RegenText As String
     Private FlipAxis As Boolean
     Private TemperatureControl As LinearTempUserControl
@@ -303,7 +303,7 @@ Partial Class ServoSize
         Me.SplitContainerRegen = New System.Windows.Forms.SplitContainer()
         Me.tlpRegen = New System.Windows.Forms.TableLayoutPanel()
         Me.lblRegenDrive = New System.Windows.Forms.Label()
-        Me.lvlBusVoltage = New System.Windows.Forms.Label()
+        Me.lblInputVoltage = New System.Windows.Forms.Label()
         Me.tbInputVoltage = New FensaTra.CustomTextBox()
         Me.rbRegNC = New System.Windows.Forms.RadioButton()
         Me.rbRegFC = New System.Windows.Forms.RadioButton()
@@ -3785,7 +3785,7 @@ Partial Class ServoSize
         Me.tlpRegen.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
         Me.tlpRegen.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
         Me.tlpRegen.Controls.Add(Me.lblRegenDrive, 0, 0)
-        Me.tlpRegen.Controls.Add(Me.lvlBusVoltage, 0, 1)
+        Me.tlpRegen.Controls.Add(Me.lblInputVoltage, 0, 1)
         Me.tlpRegen.Controls.Add(Me.tbInputVoltage, 1, 1)
         Me.tlpRegen.Controls.Add(Me.rbRegNC, 0, 2)
         Me.tlpRegen.Controls.Add(Me.rbRegFC, 1, 2)
@@ -3846,16 +3846,16 @@ Partial Class ServoSize
         Me.lblRegenDrive.Text = "Servopack:"
         Me.lblRegenDrive.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'lvlBusVoltage
+        'lblInputVoltage
         '
-        Me.lvlBusVoltage.AutoSize = True
-        Me.lvlBusVoltage.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.lvlBusVoltage.Location = New System.Drawing.Point(3, 3)
-        Me.lvlBusVoltage.Name = "lvlBusVoltage"
-        Me.lvlBusVoltage.Size = New System.Drawing.Size(100, 20)
-        Me.lvlBusVoltage.TabIndex = 1
-        Me.lvlBusVoltage.Text = "Input Voltage (V)"
-        Me.lvlBusVoltage.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.lblInputVoltage.AutoSize = True
+        Me.lblInputVoltage.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.lblInputVoltage.Location = New System.Drawing.Point(3, 3)
+        Me.lblInputVoltage.Name = "lblInputVoltage"
+        Me.lblInputVoltage.Size = New System.Drawing.Size(100, 20)
+        Me.lblInputVoltage.TabIndex = 1
+        Me.lblInputVoltage.Text = "Input Voltage (V)"
+        Me.lblInputVoltage.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'tbInputVoltage
         '
@@ -5167,7 +5167,7 @@ Partial Class ServoSize
     Friend WithEvents ExportCSVToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents lblMotorTitleInertia As System.Windows.Forms.Label
     Friend WithEvents lblAppVal17 As System.Windows.Forms.Label
-    Friend WithEvents lvlBusVoltage As System.Windows.Forms.Label
+    Friend WithEvents lblInputVoltage As System.Windows.Forms.Label
     Friend WithEvents tbInputVoltage As FensaTra.CustomTextBox
     Friend WithEvents Model_BusBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents Model_busTableAdapter As FensaTra.ServoSizeDBDataSetTableAdapters.model_busTableAdapter

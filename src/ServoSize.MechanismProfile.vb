@@ -496,28 +496,27 @@ Partial Public Class ServoSize
     End Sub
 
     Private Sub DoAcceptClient(ByVal result As IAsyncResult)
-        Dim monitor As MonitorInfo = _ConnectionMontior.AsyncState
+        Dim monitor As MonitorInfo = _ConnectionMonitor.AsyncState
         If monitor.Listener IsNot Nothing AndAlso monitor.Cancel = False Then
             Dim new_connection As ConnectionInfo = result.AsyncState
             new_connection.AcceptClient(result)
             monitor.Connections.Add(new_connection)
             ListenForClient(monitor)
             new_connection.AwaitData()
-            Dim d As New Action(AddressOf UpdateConnectionCountLabel)
-            Me.Invoke(d)
+            Me.Invoke(New Action(AddressOf UpdateConnectionCountLabel))
         End If
     End Sub
 
     Private Sub DoMonitorConnections()
         Dim doAppendOutputAction As New Action(Of String)(AddressOf AppendOutput)
         Dim doUpdateCountAction As New Action(AddressOf UpdateConnectionCountLabel)
-        Dim monitor As MonitorInfo = _ConnectionMontior.AsyncState
+        Dim monitor As MonitorInfo = _ConnectionMonitor.AsyncState
 
         Me.Invoke(doAppendOutputAction, "Monitor Started.")
 
         Dim disconnected As Integer
         Dim c As ConnectionInfo
-        Dim ms As List(Of Byte)
+        Dim receivedBytes As List(Of Byte)
         Dim b As Byte
 
         Do
@@ -528,15 +527,15 @@ Partial Public Class ServoSize
 
                 If c.Client.Connected Then
                     If c.DataQueue.Count > 0 Then
-                        ms = New List(Of Byte)
+                        receivedBytes = New List(Of Byte)
 
                         While c.DataQueue.Count > 0
                             If c.DataQueue.TryDequeue(b) Then
-                                ms.Add(b)
+                                receivedBytes.Add(b)
                             End If
                         End While
 
-                        Me.Invoke(doAppendOutputAction, System.Text.Encoding.ASCII.GetString(ms.ToArray))
+                        Me.Invoke(doAppendOutputAction, System.Text.Encoding.ASCII.GetString(receivedBytes.ToArray))
                     End If
                 Else
                     monitor.Connections.Remove(c)
@@ -548,7 +547,7 @@ Partial Public Class ServoSize
                 Me.Invoke(doUpdateCountAction)
             End If
 
-            _ConnectionMontior.Wait(1)
+            _ConnectionMonitor.Wait(1)
         Loop While monitor.Cancel = False
 
         For Each c In monitor.Connections
@@ -583,16 +582,16 @@ Partial Public Class ServoSize
     Private Sub btnCamtoolConnect_Click(sender As Object, e As EventArgs) Handles btnCamtoolConnect.Click
         _Listener = New TcpListener(IPAddress.Any, 30303)
         _Listener.Start()
-        Dim c As New MonitorInfo(_Listener, _Connections)
-        _ConnectionMontior = New Task(Sub() DoMonitorConnections(), c, TaskCreationOptions.LongRunning)
-        ListenForClient(c)
-        _ConnectionMontior.Start()
+        Dim monitor As New MonitorInfo(_Listener, _Connections)
+        _ConnectionMonitor = New Task(Sub() DoMonitorConnections(), monitor, TaskCreationOptions.LongRunning)
+        ListenForClient(monitor)
+        _ConnectionMonitor.Start()
         Me.btnCamtoolDisconnect.Enabled = True
         Me.btnCamtoolConnect.Enabled = False
     End Sub
 
     Private Sub btnCamtoolDisconnect_Click(sender As Object, e As EventArgs) Handles btnCamtoolDisconnect.Click
-        Dim monitor As MonitorInfo = _ConnectionMontior.AsyncState
+        Dim monitor As MonitorInfo = _ConnectionMonitor.AsyncState
         monitor.Cancel = True
         _Listener.Stop()
         _Listener = Nothing
@@ -610,9 +609,9 @@ Partial Public Class ServoSize
     '--------------------
     Private Sub ProfileChart_MouseMove(sender As Object, e As MouseEventArgs) Handles ProfileChart.MouseMove
 
-        If (DragIndex >= 0) Then
-            ProfileChart.Series(SeriesIndex).Points(DragIndex).Label = Nothing
-            DragIndex = -1
+        If (LabelledPointIndex >= 0) Then
+            ProfileChart.Series(LabelledSeriesName).Points(LabelledPointIndex).Label = Nothing
+            LabelledPointIndex = -1
         End If
 
         Dim ht As HitTestResult = ProfileChart.HitTest(e.X, e.Y)
@@ -621,11 +620,11 @@ Partial Public Class ServoSize
         Dim yValue = ""
 
         If (Not IsNothing(ht.Series)) Then
-            SeriesIndex = ht.Series.Name
-            DragIndex = ht.PointIndex
-            xValue = ProfileChart.Series(SeriesIndex).Points(DragIndex).XValue.ToString("G6")
-            yValue = ProfileChart.Series(SeriesIndex).Points(DragIndex).YValues(0).ToString("G6")
-            ProfileChart.Series(SeriesIndex).Points(DragIndex).Label = vbCrLf & "Time = " & xValue & vbCrLf & SeriesIndex & " = " & yValue & vbCrLf & " "
+            LabelledSeriesName = ht.Series.Name
+            LabelledPointIndex = ht.PointIndex
+            xValue = ProfileChart.Series(LabelledSeriesName).Points(LabelledPointIndex).XValue.ToString("G6")
+            yValue = ProfileChart.Series(LabelledSeriesName).Points(LabelledPointIndex).YValues(0).ToString("G6")
+            ProfileChart.Series(LabelledSeriesName).Points(LabelledPointIndex).Label = vbCrLf & "Time = " & xValue & vbCrLf & LabelledSeriesName & " = " & yValue & vbCrLf & " "
         End If
 
     End Sub

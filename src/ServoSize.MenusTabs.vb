@@ -126,7 +126,7 @@ Partial Public Class ServoSize
 
             ' Load combo boxes are keyed 1 to 12. Numbers with no entry are skipped.
             For a As Integer = 1 To 12
-                If LoadComboBoxs.TryGetValue(a, dropdown) Then
+                If LoadComboBoxes.TryGetValue(a, dropdown) Then
                     ' DefaultUnits is keyed by each combo box's BindingSource filter text, such as
                     ' "item_id = 2", and holds the index to select. A filter with no key throws
                     ' KeyNotFoundException.
@@ -145,13 +145,13 @@ Partial Public Class ServoSize
 
             ' Unit slots 1 to 4 of every inertia item share one default. Slots 5 and 6 take their
             ' own.
-            Dim m As Integer = DefaultUnits("item_id = 2")
+            Dim LengthUnit As Integer = DefaultUnits("item_id = 2")
             For Each inertia As SumInertiaClass In Project.InertiaVals
                 For Each item As InertiaClass In inertia.Items
-                    item.Unit(1) = m
-                    item.Unit(2) = m
-                    item.Unit(3) = m
-                    item.Unit(4) = m
+                    item.Unit(1) = LengthUnit
+                    item.Unit(2) = LengthUnit
+                    item.Unit(3) = LengthUnit
+                    item.Unit(4) = LengthUnit
                     item.Unit(5) = DefaultUnits("item_id = 12")
                     item.Unit(6) = DefaultUnits("item_id = 5")
                 Next
@@ -163,10 +163,10 @@ Partial Public Class ServoSize
                 trans.InertiaUnits = DefaultUnits("item_id = 7")
                 trans.TorqueUnits = DefaultUnits("item_id = 6")
                 For Each item As InertiaClass In trans.Inertia.Items
-                    item.Unit(1) = m
-                    item.Unit(2) = m
-                    item.Unit(3) = m
-                    item.Unit(4) = m
+                    item.Unit(1) = LengthUnit
+                    item.Unit(2) = LengthUnit
+                    item.Unit(3) = LengthUnit
+                    item.Unit(4) = LengthUnit
                     item.Unit(5) = DefaultUnits("item_id = 12")
                     item.Unit(6) = DefaultUnits("item_id = 5")
                 Next
@@ -264,9 +264,7 @@ Partial Public Class ServoSize
 #Region "Buttons"
     Private Sub btnFriction_Click(sender As Object, e As EventArgs) Handles btnFriction.Click
         ' FricForm is reused, so the dialog reopens with the previous selections.
-        Dim frmFric As DialogResult = FricForm.ShowDialog
-
-        If frmFric = DialogResult.OK Then
+        If FricForm.ShowDialog = DialogResult.OK Then
             FrictionButton.FrictionValue = CDbl(FricForm.lblCoFVal.Text)
             FrictionButton.MatAIndex = FricForm.cbMatA.SelectedIndex
             FrictionButton.MatBIndex = FricForm.cbMatB.SelectedIndex
@@ -384,7 +382,7 @@ Partial Public Class ServoSize
     End Sub
 #End Region
 
-    Private Sub TabControl1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabControlMain.SelectedIndexChanged
+    Private Sub TabControlMain_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabControlMain.SelectedIndexChanged
         Dim iMotorSPID As Integer
         ' Tabs 2 to 6 need a valid load and mechanism. Setting SelectedIndex back to 1 raises this
         ' handler again with index 1, which skips these checks, so the message box shows after
@@ -461,7 +459,7 @@ Partial Public Class ServoSize
     End Sub
 
     Private Sub CalcResultValues()
-        Dim tmpInertia As Double
+        Dim MotorInertia As Double
         ' Velocity does not depend on the motor, so it is computed once. Torque is recomputed
         ' below for each candidate motor's inertia.
         Project.Profile.CalculateVelocity()
@@ -470,17 +468,17 @@ Partial Public Class ServoSize
             ' N and m/s. Rows without a positive coil mass skip CalculateTorque, so the values
             ' assigned below are whatever Project.Profile last held.
             If Project.MechNumber = 5 Then
-                tmpInertia = row.coilmass
-                If tmpInertia > 0 Then Project.Profile.CalculateTorque(tmpInertia, Project, row.motorsp_id)
+                MotorInertia = row.coilmass
+                If MotorInertia > 0 Then Project.Profile.CalculateTorque(MotorInertia, Project, row.motorsp_id)
             Else
                 ' With the brake option checked, the brake's inertia is added to the rotor's. For
                 ' example, 2.5 + 0.5 = 3.0, then 3.0 / 10000 = 0.0003 is passed on.
                 If ckBrake.Checked Then
-                    tmpInertia = (row.inertia + row.brake) / 10000
+                    MotorInertia = (row.inertia + row.brake) / 10000
                 Else
-                    tmpInertia = (row.inertia) / 10000
+                    MotorInertia = (row.inertia) / 10000
                 End If
-                Project.Profile.CalculateTorque(tmpInertia, Project, row.motorsp_id)
+                Project.Profile.CalculateTorque(MotorInertia, Project, row.motorsp_id)
             End If
             row.trmsreq = Project.Profile.RMSTorque
             row.tmaxreq = Project.Profile.MaxTorque

@@ -119,10 +119,9 @@ Partial Public Class ServoSize
     ''' <summary> Refreshes both the options, drive and motor options, excluding already ordered motors and drives. </summary>
     Private Sub RefreshOptions()
 
-        Dim Selected_InnerSPID As Integer = DetailsMotorComboBox.SelectedValue
-        Dim selected_partno As String = DetailsMotorComboBox.Text
+        Dim SelectedMotorSpId As Integer = DetailsMotorComboBox.SelectedValue
         ' FindBy returns Nothing when there is no row, so the selected id must exist in motorspec.
-        Dim innerMotorId As Integer = ServoSizeDBDataSet.motorspec.FindBymotorsp_id(Selected_InnerSPID).motor_id
+        Dim SelectedMotorId As Integer = ServoSizeDBDataSet.motorspec.FindBymotorsp_id(SelectedMotorSpId).motor_id
 
         ' Drive Format "VoltageID IFID"
         Dim SqlStringVoltage As String = "voltage_id = 0"
@@ -161,17 +160,17 @@ Partial Public Class ServoSize
 
         ' Load options
         For Each motor_option As ServoSizeDBDataSet.motor_optionRow In ServoSizeDBDataSet.motor_option
-            If motor_option.motor_id = innerMotorId Then
+            If motor_option.motor_id = SelectedMotorId Then
                 SqlStringOption = SqlStringOption & " OR option_id = " & motor_option.option_id
             End If
         Next
         For Each motor_shaft As ServoSizeDBDataSet.motor_shaftRow In ServoSizeDBDataSet.motor_shaft
-            If motor_shaft.motor_id = innerMotorId Then
+            If motor_shaft.motor_id = SelectedMotorId Then
                 SqlStringShaft = SqlStringShaft & " OR shaft_id = " & motor_shaft.shaft_id
             End If
         Next
         For Each motor_encoder As ServoSizeDBDataSet.motor_encoderRow In ServoSizeDBDataSet.motor_encoder
-            If motor_encoder.motor_id = innerMotorId Then
+            If motor_encoder.motor_id = SelectedMotorId Then
                 SqlStringEncoder = SqlStringEncoder & " OR encoder_id = " & motor_encoder.encoder_id
             End If
         Next
@@ -237,12 +236,6 @@ Partial Public Class ServoSize
                     ' If several voltage rows match, the last one stays selected.
                     If CType(rowitem.Row, ServoSizeDBDataSet.model_voltageRow).voltage_id = drive.voltage_id Then DetailsOption4ComboBox.SelectedItem = rowitem
                 Next
-                Dim ifid As Integer
-                For Each row As ServoSizeDBDataSet.model_ifRow In ServoSizeDBDataSet.model_if
-                    If row.servo_id = drive.servo_id Then
-                        ifid = row.if_id
-                    End If
-                Next
 
 
                 Call RefreshTorqueCurve()
@@ -250,13 +243,13 @@ Partial Public Class ServoSize
         Else
 
             ' Save options
-            Dim servo_id As New List(Of Integer)
+            Dim MatchingServoIds As New List(Of Integer)
             ' The servo ids that share a control interface (model_if) with the drive selected now.
             Dim selected As ServoSizeDBDataSet.modelspecRow = ServoSizeDBDataSet.modelspec.FindByservosp_id(DetailsDriveComboBox.SelectedValue)
             For Each row As ServoSizeDBDataSet.model_ifRow In ServoSizeDBDataSet.model_if
                 If row.servo_id = selected.servo_id Then
                     For Each other As ServoSizeDBDataSet.model_ifRow In ServoSizeDBDataSet.model_if
-                        If other.if_id = row.if_id Then servo_id.Add(other.servo_id)
+                        If other.if_id = row.if_id Then MatchingServoIds.Add(other.servo_id)
                     Next
                 End If
             Next
@@ -269,7 +262,7 @@ Partial Public Class ServoSize
                 If DetailsOption4ComboBox.SelectedValue = drive.voltage_id Then
                     ' Wenn die Spannung gefunden wurde
                     ' unter den Spannungen, wird nach einer passenden Steuerung gesucht
-                    For Each ID As Integer In servo_id
+                    For Each ID As Integer In MatchingServoIds
                         If ID = drive.servo_id Then DetailsDriveComboBox.SelectedItem = rowitem
                     Next
                 End If
@@ -356,21 +349,21 @@ Partial Public Class ServoSize
 
             If thermal_Limit > 0 Then
 
-                ' CoolMethod stays -1 for any disp_id other than 100 to 103.
-                Dim CoolMethod As Integer = -1
-                Dim rth As Double = SelectedMotor.coil_resistance
+                ' CoilType stays -1 for any disp_id other than 100 to 103.
+                Dim CoilType As Integer = -1
+                Dim CoilResistance As Double = SelectedMotor.coil_resistance
                 Dim maxhsr As Double = SelectedMotor.max_hsr
                 Dim Ambient As Double = 1
 
                 ' Config Thermal
                 If SelectedMotor.disp_id = 100 Then
-                    CoolMethod = 0
+                    CoilType = 0
                 ElseIf SelectedMotor.disp_id = 101 Then
-                    CoolMethod = 3
+                    CoilType = 3
                 ElseIf SelectedMotor.disp_id = 102 Then
-                    CoolMethod = 2
+                    CoilType = 2
                 ElseIf SelectedMotor.disp_id = 103 Then
-                    CoolMethod = 1
+                    CoilType = 1
                 End If
 
                 ' Calculate average Velocity from profilData linear
@@ -401,14 +394,14 @@ Partial Public Class ServoSize
                 ' ###############################################
 
                 Dim ThermalFunction = ServoSizeDBDataSet.ThermalFunction.FindBymotorsp_idspeed(MotorSPID, CSng(AvgVelocity))
-                Dim Res1() As Double = {ThermalFunction.surface, ThermalFunction.coupling}
+                Dim SurfaceCoefs() As Double = {ThermalFunction.surface, ThermalFunction.coupling}
 
                 ' #################
                 ' Call ThermalClimb
                 ' #################
 
                 ' Load X and rth values
-                Dim Constants() As Double = {ThermalFunction.x2, ThermalFunction.x, ThermalFunction.rth0}
+                Dim RThermal() As Double = {ThermalFunction.x2, ThermalFunction.x, ThermalFunction.rth0}
 
                 ' ##############################################
                 ' Calculate Temperature raise from M- rms values
@@ -416,13 +409,13 @@ Partial Public Class ServoSize
 
                 ' Load Factor
                 Dim SelectedCoefficient = ServoSizeDBDataSet.CurrentFunction.FindBymotorsp_id(MotorSPID)
-                Dim VaryValues() As Double = {SelectedCoefficient.x2, SelectedCoefficient.x, SelectedCoefficient.c}
+                Dim CurrentCoefs() As Double = {SelectedCoefficient.x2, SelectedCoefficient.x, SelectedCoefficient.c}
 
-                Dim f As Double
+                Dim IRmsSquared As Double
                 ' Ambient is fixed at 1 here, so this is a quadratic in MaxTorque, scaled by
                 ' RMS/Max and squared. Example: x2 0.01, x 0.5, c 0.2, Max 10, RMS 5 gives (1 + 5
-                ' + 0.2) * 0.5 = 3.1, and f = 9.61. A MaxTorque of 0 divides by zero.
-                f = (((VaryValues(0) * (Ambient * Project.Profile.MaxTorque) ^ 2 + VaryValues(1) * (Ambient * Project.Profile.MaxTorque)) + VaryValues(2)) * (Project.Profile.RMSTorque / Project.Profile.MaxTorque)) ^ 2
+                ' + 0.2) * 0.5 = 3.1, and IRmsSquared = 9.61. A MaxTorque of 0 divides by zero.
+                IRmsSquared = (((CurrentCoefs(0) * (Ambient * Project.Profile.MaxTorque) ^ 2 + CurrentCoefs(1) * (Ambient * Project.Profile.MaxTorque)) + CurrentCoefs(2)) * (Project.Profile.RMSTorque / Project.Profile.MaxTorque)) ^ 2
 
                 ' #################
                 ' Call WindingRise
@@ -439,7 +432,7 @@ Partial Public Class ServoSize
                 ' ########################################
                 '   Send Data to Temperature Control
                 ' ########################################
-                TemperatureControl.SetValues(CoolMethod, Res1, Constants, VaryValues, f, rth, Coef1, Coef2, maxhsr, thermal_Limit)
+                TemperatureControl.SetValues(CoilType, SurfaceCoefs, RThermal, CurrentCoefs, IRmsSquared, CoilResistance, Coef1, Coef2, maxhsr, thermal_Limit)
             End If
         End If
     End Sub

@@ -20,20 +20,20 @@ Partial Public Class ServoSize
         Dim TorqueSeries As Series = RegenChart.Series("Torque")
         Dim VelSeries As Series = RegenChart.Series("Velocity")
         Dim BusSeries As Series = RegenChart.Series("Bus Level")
-        Dim BraSeries As Series = RegenChart.Series("RegenPower")
+        Dim RegenPowerSeries As Series = RegenChart.Series("RegenPower")
         Dim AESeries As Series = RegenChart.Series("Allowable Energy")
         'Selection of Servopack and allowable resistor
         If Project.MechNumber = 5 Then LinMult = 1 Else LinMult = 1 / 60 * 2 * Math.PI
 
-        Dim StartDecel, StartDecelArr(Project.Profile.ProfileData.Count - 1) As Double
+        Dim CoilLoss As Double
         TotalTime = Project.Profile.AngularData(Project.Profile.AngularData.Length - 1).Time
 
-        Dim AccelBraking, PrevBraking, IncrementTime, BreakEnergy As Double
-        Dim TotalBusEnergy, BusEnergy, TotalHeatLoss, BreakTime, TotalBrakeEnergy As Double
+        Dim BusStoredEnergy, BrakingPower, IncrementTime, ResistorEnergy As Double
+        Dim BusEnergy, TotalHeatLoss, AverageRegenPower, TotalBrakeEnergy As Double
 
         tbRegenEQ.Font = New Font("Arial", 12, FontStyle.Regular)
 
-        BraSeries.Points.Clear()
+        RegenPowerSeries.Points.Clear()
         BusSeries.Points.Clear()
         TorqueSeries.Points.Clear()
         VelSeries.Points.Clear()
@@ -72,42 +72,38 @@ Partial Public Class ServoSize
                 ' Coil heat loss at this torque is 3 × coil resistance × (torque / constant)². For
                 ' example, 1 N·m at 0.5 N·m/A in a 2 Ω coil gives 3×2×2² = 24 W. It is subtracted
                 ' from braking power, so it lowers what reaches the bus.
-                StartDecel = 3 * ResCoil * (TotalTorque / Ktn) ^ 2
+                CoilLoss = 3 * ResCoil * (TotalTorque / Ktn) ^ 2
                 ' This is positive only when torque opposes velocity. LinMult scales rev/min to
                 ' rad/s (3000 × 2π/60 ≈ 314), except for mechanism 5, where velocity is used
                 ' unscaled.
-                PrevBraking = -TotalTorque * CurVel * LinMult 'Power required to accel or decel the load
-                If PrevBraking > 0 Then 'If decelerating
-                    TotalBrakeEnergy += PrevBraking * IncrementTime
-                    TotalHeatLoss += StartDecel * IncrementTime
+                BrakingPower = -TotalTorque * CurVel * LinMult 'Power required to accel or decel the load
+                If BrakingPower > 0 Then 'If decelerating
+                    TotalBrakeEnergy += BrakingPower * IncrementTime
+                    TotalHeatLoss += CoilLoss * IncrementTime
 
                 End If
 
-                If TotalBusEnergy < TotalBrakeEnergy - TotalHeatLoss - AllowableEnergy Then
-                    TotalBusEnergy = TotalBrakeEnergy - TotalHeatLoss - AllowableEnergy
-                End If
-
-                ' AccelBraking is the energy held on the bus, kept between 0 and AllowableEnergy.
-                ' Anything above the limit is added to BreakEnergy as energy the resistor must
+                ' BusStoredEnergy is the energy held on the bus, kept between 0 and AllowableEnergy.
+                ' Anything above the limit is added to ResistorEnergy as energy the resistor must
                 ' absorb, and the store is reset to the limit. Energy drawn below zero is not
                 ' carried forward.
-                AccelBraking += (PrevBraking - StartDecel) * IncrementTime
+                BusStoredEnergy += (BrakingPower - CoilLoss) * IncrementTime
 
-                If AccelBraking > AllowableEnergy Then
-                    BreakEnergy += AccelBraking - AllowableEnergy
+                If BusStoredEnergy > AllowableEnergy Then
+                    ResistorEnergy += BusStoredEnergy - AllowableEnergy
                     ' Plots the net power at this sample, not the overflow energy.
-                    BraSeries.Points.AddXY(CurTime, PrevBraking - StartDecel)
-                    AccelBraking = AllowableEnergy
-                ElseIf AccelBraking < 0 Then
-                    AccelBraking = 0
-                    BraSeries.Points.AddXY(CurTime, 0)
+                    RegenPowerSeries.Points.AddXY(CurTime, BrakingPower - CoilLoss)
+                    BusStoredEnergy = AllowableEnergy
+                ElseIf BusStoredEnergy < 0 Then
+                    BusStoredEnergy = 0
+                    RegenPowerSeries.Points.AddXY(CurTime, 0)
                 Else
-                    BraSeries.Points.AddXY(CurTime, 0)
+                    RegenPowerSeries.Points.AddXY(CurTime, 0)
                 End If
 
                 TorqueSeries.Points.AddXY(CurTime, TotalTorque)
                 VelSeries.Points.AddXY(CurTime, CurVel)
-                BusSeries.Points.AddXY(CurTime, AccelBraking)
+                BusSeries.Points.AddXY(CurTime, BusStoredEnergy)
 
             Next
             AESeries.Points.AddXY(0, AllowableEnergy)
@@ -116,16 +112,16 @@ Partial Public Class ServoSize
             ' This is the average resistor power over the cycle. For example, 60 J over a 2 s
             ' profile gives 30 W. TotalTime is the last sample's time, so the profile is taken to
             ' start at 0.
-            BreakTime = BreakEnergy / TotalTime
+            AverageRegenPower = ResistorEnergy / TotalTime
 
             ' This divides by the derating: normal cooling multiplies by 5 (1/0.2) and forced air
             ' by 2 (1/0.5). For example, 30 W needs 150 W or 60 W of capacity. With neither option
             ' checked, RegenResult stays 0.
-            If rbRegNC.Checked Then RegenResult = BreakTime * 5 Else If rbRegFC.Checked Then RegenResult = BreakTime * 2
+            If rbRegNC.Checked Then RegenResult = AverageRegenPower * 5 Else If rbRegFC.Checked Then RegenResult = AverageRegenPower * 2
 
             ' This is the energy absorbed by the bus after coil losses and resistor energy,
             ' floored at 0 for display.
-            BusEnergy = TotalBrakeEnergy - TotalHeatLoss - BreakEnergy
+            BusEnergy = TotalBrakeEnergy - TotalHeatLoss - ResistorEnergy
 
             If BusEnergy < 0 Then BusEnergy = 0
 
@@ -136,7 +132,7 @@ Partial Public Class ServoSize
             ' consumes its placeholder. Running again on already-filled text would leave the
             ' previous run's values.
             tbRegenEQ.Text = Replace(RegenText, "Regen Energy", TotalBrakeEnergy.ToString("G3") & " J")
-            tbRegenEQ.Text = Replace(tbRegenEQ.Text, "Result Power", BreakTime.ToString("G3") & " W")
+            tbRegenEQ.Text = Replace(tbRegenEQ.Text, "Result Power", AverageRegenPower.ToString("G3") & " W")
             tbRegenEQ.Text = Replace(tbRegenEQ.Text, "Heat Loss", TotalHeatLoss.ToString("G3") & " J")
             tbRegenEQ.Text = Replace(tbRegenEQ.Text, "Internal Bus", BusEnergy.ToString("G3") & " J")
             tbRegenEQ.Text = Replace(tbRegenEQ.Text, "Internal Loss", ResistorPower.ToString("G3") & " W")
@@ -148,7 +144,7 @@ Partial Public Class ServoSize
             End If
 
             lblWarning.Text = "*The value given is the value after a 80% derating for normal cooling or a 50% derating for forced air cooling."
-            If BreakTime > ResistorPower Then
+            If AverageRegenPower > ResistorPower Then
 
                 lblRequired.Visible = True
                 lblRequired.Enabled = True
@@ -156,7 +152,7 @@ Partial Public Class ServoSize
 
                 lblRegenResReq.Text = MinRegenRes
 
-                tbRegenEQ.Text = Replace(tbRegenEQ.Text, "External Energy", BreakTime.ToString("G3") & " W")
+                tbRegenEQ.Text = Replace(tbRegenEQ.Text, "External Energy", AverageRegenPower.ToString("G3") & " W")
                 tbRegenEQ.Text = Replace(tbRegenEQ.Text, "Internal Energy", "External Resistor Required.")
                 tbRegenEQ.Text = Replace(tbRegenEQ.Text, "Inequality", "<")
                 lblRegenCapReq.Text = RegenResult.ToString("G3")
@@ -166,8 +162,8 @@ Partial Public Class ServoSize
 
                 lblRequired.Visible = False
                 lblRequired.Enabled = False
-                If BreakTime > 0 Then
-                    tbRegenEQ.Text = Replace(tbRegenEQ.Text, "Internal Energy", BreakTime.ToString("G3") & " W")
+                If AverageRegenPower > 0 Then
+                    tbRegenEQ.Text = Replace(tbRegenEQ.Text, "Internal Energy", AverageRegenPower.ToString("G3") & " W")
                 Else
                     tbRegenEQ.Text = Replace(tbRegenEQ.Text, "Internal Energy", "0 W")
                 End If
@@ -196,7 +192,7 @@ Partial Public Class ServoSize
             ''''''''''''''''''''''''''''''''''''''''''''''''''
             'Select a resistor
             ''''''''''''''''''''''''''''''''''''''''''''''''''
-            If BreakTime > ResistorPower Then
+            If AverageRegenPower > ResistorPower Then
                 ' Upper resistance bound from the supply voltage. For example, 200 V with
                 ' RegenResult 150 W gives (1.7×200)²/(2×150) = 340²/300 ≈ 385 Ω.
                 Dim MaxRes As Double = (1.7 * ServoSizeDBDataSet.model_voltage.FindByvoltage_id(Drive.voltage_id).voltage) ^ 2 / (2 * RegenResult)
@@ -221,7 +217,7 @@ Partial Public Class ServoSize
                     Dim ResistorArray() As ServoSizeDBDataSet.resistor_stockRow = ServoSizeDBDataSet.resistor_stock.Select("Resistance >= " & MinRegenRes & " AND Stock = 1 AND Part_No LIKE 'JUSP%'", "Resistance")
                     If ResistorArray.Length > 0 Then
                         lblRequired.Text = "No Internal Resistor." & vbNewLine & "External Resistor Required."
-                        If BreakTime > 0 Then
+                        If AverageRegenPower > 0 Then
                             lblRegenCapReq.Text = RegenResult.ToString("G3")
                         Else
                             lblRegenCapReq.Text = "Any"
@@ -274,11 +270,11 @@ Partial Public Class ServoSize
     End Sub
 
     Private Sub btnRegenHelp_Click(sender As Object, e As EventArgs) Handles btnRegenHelp.Click
-        Dim sigVer As New formWeb
-        sigVer.WebBrowser1.Url = New Uri("http://manuals.example/servo/regen-sizing.pdf")
-        sigVer.Text = "Regen Help"
-        sigVer.ShowDialog()
-        sigVer.Dispose()
+        Dim HelpForm As New formWeb
+        HelpForm.WebBrowser1.Url = New Uri("http://manuals.example/servo/regen-sizing.pdf")
+        HelpForm.Text = "Regen Help"
+        HelpForm.ShowDialog()
+        HelpForm.Dispose()
     End Sub
 
     Private Sub tbInputVoltage_TextChanged(sender As Object, e As EventArgs) Handles tbInputVoltage.TextChanged
@@ -550,23 +546,23 @@ Partial Public Class ServoSize
 
     Private Sub SetSeriesFilters(MotorSPID As Integer)
         Dim Motor As ServoSizeDBDataSet.motorspecRow = ServoSizeDBDataSet.motorspec.FindBymotorsp_id(MotorSPID)
-        Dim Ser As ServoSizeDBDataSet.motorRow = ServoSizeDBDataSet.motor.FindBymotor_id(Motor.motor_id)
+        Dim MotorSeries As ServoSizeDBDataSet.motorRow = ServoSizeDBDataSet.motor.FindBymotor_id(Motor.motor_id)
         ' Category 3 takes precedence. For category 0, only the listed series ids tick a box, and
         ' other categories change nothing.
-        If Ser.category_id = 3 Then
+        If MotorSeries.category_id = 3 Then
             ckDD.Checked = True
-        ElseIf Ser.category_id = 0 Then
-            If Ser.series_id = 7 Then
+        ElseIf MotorSeries.category_id = 0 Then
+            If MotorSeries.series_id = 7 Then
                 ckS7.Checked = True
-            ElseIf Ser.series_id = 5 Then
+            ElseIf MotorSeries.series_id = 5 Then
                 ckSV.Checked = True
-            ElseIf Ser.series_id = 3 Then
+            ElseIf MotorSeries.series_id = 3 Then
                 ckSIII.Checked = True
-            ElseIf Ser.series_id = 2 Then
+            ElseIf MotorSeries.series_id = 2 Then
                 ckSII.Checked = True
-            ElseIf Ser.series_id = 1 Then
+            ElseIf MotorSeries.series_id = 1 Then
                 ckSI.Checked = True
-            ElseIf Ser.series_id = 101 Then
+            ElseIf MotorSeries.series_id = 101 Then
                 ckSJ.Checked = True
 
             End If
@@ -590,7 +586,7 @@ Partial Public Class ServoSize
         ' The profile, filters and motor selection are restored only when the table has more than
         ' one row or CSV input is enabled.
         If Project.Profile.TableData.Count > 1 Or Project.Profile.EnableCSV Then
-            Dim templist As List(Of ProfileDataStruct) = Project.Profile.ProfileData
+            Dim SavedProfileData As List(Of ProfileDataStruct) = Project.Profile.ProfileData
             ProfileTable.PopulateTableValues(Project.Profile.TableData)
             If Project.Profile.EnableCSV Then
                 If Not IsNothing(Project.CSVpath) AndAlso Project.CSVpath.Length > 0 Then
@@ -598,11 +594,11 @@ Partial Public Class ServoSize
                     ' If the CSV file cannot be loaded, the profile points saved in the project
                     ' are plotted instead.
                     If Not LoadCSV(Project.CSVpath) Then
-                        ProfileTable.PlotCSV(templist)
+                        ProfileTable.PlotCSV(SavedProfileData)
                     End If
 
                 Else
-                    ProfileTable.PlotCSV(templist)
+                    ProfileTable.PlotCSV(SavedProfileData)
                 End If
             End If
             FillFilters()

@@ -118,8 +118,8 @@ Partial Public Class ServoSize
     Private Sub MotorResultDataTable_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles MotorResultDataTable.CellClick
         ' A row counts as selected only when its first-column cell is selected. Clicks in other
         ' columns deselect rows.
-        For Each i As DataGridViewRow In MotorResultDataTable.Rows
-            i.Selected = i.Cells.Item(0).Selected
+        For Each row As DataGridViewRow In MotorResultDataTable.Rows
+            row.Selected = row.Cells.Item(0).Selected
         Next
 
         ' RowIndex is -1 for the header, so only first-column clicks on data rows refresh the
@@ -316,10 +316,10 @@ Partial Public Class ServoSize
 
         Dim MinCost As Double = 10000000000 'ridiculously high value to start with
 
-        For Each i As DataGridViewRow In Me.MotorResultDataTable.Rows
+        For Each gridRow As DataGridViewRow In Me.MotorResultDataTable.Rows
             'cost is calculated automatically in the results table
-            If i.Cells(motorcostColumn.Name).Value < MinCost And i.Cells(motorcostColumn.Name).Value > 0 Then
-                MinCost = i.Cells(motorcostColumn.Name).Value
+            If gridRow.Cells(motorcostColumn.Name).Value < MinCost And gridRow.Cells(motorcostColumn.Name).Value > 0 Then
+                MinCost = gridRow.Cells(motorcostColumn.Name).Value
             End If
         Next
 
@@ -745,18 +745,17 @@ Partial Public Class ServoSize
 
         For i As Integer = 0 To (Me.ServoSizeDBDataSet.ModelMotor.Count() - 1)
             If Me.ServoSizeDBDataSet.ModelMotor(i).motorsp_id = DetailsMotorComboBox.SelectedValue Then
-                Dim SV As Integer = Me.ServoSizeDBDataSet.ModelMotor(i).servosp_id
-                DriveFilter = DriveFilter & " OR servosp_id = " & SV
+                DriveFilter = DriveFilter & " OR servosp_id = " & Me.ServoSizeDBDataSet.ModelMotor(i).servosp_id
             End If
         Next
 
-        Dim rotaryMotor As Boolean = False
+        Dim isLinearOrDirectDrive As Boolean = False
         If Not IsNothing(DetailsMotorComboBox.SelectedValue) Then
-            rotaryMotor = (Me.ServoSizeDBDataSet.motor.FindBymotor_id(Me.ServoSizeDBDataSet.motorspec.FindBymotorsp_id(DetailsMotorComboBox.SelectedValue).motor_id).category_id > 0)
+            isLinearOrDirectDrive = (Me.ServoSizeDBDataSet.motor.FindBymotor_id(Me.ServoSizeDBDataSet.motorspec.FindBymotorsp_id(DetailsMotorComboBox.SelectedValue).motor_id).category_id > 0)
         End If
 
         ' ModelFilter is added only when the motor's category_id is above 0.
-        If rotaryMotor Then
+        If isLinearOrDirectDrive Then
             DriveBindingSource.Filter = "(" & DriveFilter & ") AND (" & ModelFilter & ") AND mask = 1 "
         Else
             DriveBindingSource.Filter = "(" & DriveFilter & ") AND mask = 1 "
@@ -771,11 +770,11 @@ Partial Public Class ServoSize
             ' Mono leaves the bound combo unselected after its list changes; .NET shows the first voltage.
             If DetailsOption4ComboBox.SelectedIndex < 0 And DetailsOption4ComboBox.Items.Count > 0 Then DetailsOption4ComboBox.SelectedIndex = 0
 
-            For Each dRv As DataRowView In DetailsOption4ComboBox.Items
-                Dim OptionRow As ServoSizeDBDataSet.model_voltageRow = dRv.Row
+            For Each rowView As DataRowView In DetailsOption4ComboBox.Items
+                Dim OptionRow As ServoSizeDBDataSet.model_voltageRow = rowView.Row
                 If OptionRow.voltage_id = ModelVolKey Then
                     ' If several items share the voltage_id, the last one stays selected.
-                    DetailsOption4ComboBox.SelectedItem = dRv
+                    DetailsOption4ComboBox.SelectedItem = rowView
                 End If
             Next
 

@@ -13,9 +13,6 @@ Partial Public Class ServoSize
     Private Sub RefreshTorqueCurve()
         Dim MotorID As Integer = DetailsMotorComboBox.SelectedValue
         Dim VoltageID As Integer = DetailsOption4ComboBox.SelectedValue
-        Dim SeriesValue = ""
-        Dim motor = DetailsMotorComboBox.Text
-        Dim drive = DetailsDriveComboBox.Text
 
         TorqueProfileChart.Series("Velocity").Points.Clear()
         TorqueProfileChart.Series("Total").Points.Clear()
@@ -32,20 +29,20 @@ Partial Public Class ServoSize
         If Not IsNothing(Project.Profile.ProfileData) AndAlso Project.Profile.ProfileData.Count > 1 AndAlso MotorID > 0 Then
 
             ' fill the rotor value for the new series
-            Dim Motor2 As ServoSizeDBDataSet.motorspecRow = ServoSizeDBDataSet.motorspec.FindBymotorsp_id(MotorID)
+            Dim SelectedMotor As ServoSizeDBDataSet.motorspecRow = ServoSizeDBDataSet.motorspec.FindBymotorsp_id(MotorID)
 
             ' For the linear mechanism, JRotation holds the coil mass in kg rather than a rotor
             ' inertia.
             If Project.MechNumber = 5 Then  ' MEC005 (Linear)
-                Project.JRotation = Motor2.coil_mass 'kg
+                Project.JRotation = SelectedMotor.coil_mass 'kg
             Else
                 If ckBrake.Checked Then
                     ' With a brake, inertia_correct is added before scaling. For example, moment
                     ' 2.5 and correction 0.5 give 3.0 / 10000 = 0.0003, the unit that lblAppVal17
                     ' shows as kg*m².
-                    Project.JRotation = (Motor2.moment + Motor2.inertia_correct) / 10000
+                    Project.JRotation = (SelectedMotor.moment + SelectedMotor.inertia_correct) / 10000
                 Else
-                    Project.JRotation = Motor2.moment / 10000
+                    Project.JRotation = SelectedMotor.moment / 10000
                 End If
             End If
 
@@ -74,15 +71,15 @@ Partial Public Class ServoSize
 
                         ' oilseal_compensation is a percentage. For example, 90 gives 0.9, which
                         ' scales only the torque (X) of every derating point.
-                        Dim osr = Motor2.oilseal_compensation / 100
+                        Dim OilSealFactor = SelectedMotor.oilseal_compensation / 100
 
                         ' X is torque and Y is speed, the same axes as the RMS and peak points.
                         ' Each torque limit is multiplied by NumberOfMotors. For example, PKT 10
                         ' with 2 motors plots at 20.
-                        TorqueSpeedChart.Series("Intermittent").Points.AddXY(0, Motor2.max_velocity)
+                        TorqueSpeedChart.Series("Intermittent").Points.AddXY(0, SelectedMotor.max_velocity)
                         ' The intermittent envelope runs from max speed at zero torque, to PAT at
                         ' max speed, to the PKT/PKS knee, then down to PST at zero speed.
-                        TorqueSpeedChart.Series("Intermittent").Points.AddXY(ServoSizeDBDataSet.torque_data.Item(r).PAT * Project.MotorData(0).NumberOfMotors, Motor2.max_velocity)
+                        TorqueSpeedChart.Series("Intermittent").Points.AddXY(ServoSizeDBDataSet.torque_data.Item(r).PAT * Project.MotorData(0).NumberOfMotors, SelectedMotor.max_velocity)
                         TorqueSpeedChart.Series("Intermittent").Points.AddXY(ServoSizeDBDataSet.torque_data.Item(r).PKT * Project.MotorData(0).NumberOfMotors, ServoSizeDBDataSet.torque_data.Item(r).PKS)
                         TorqueSpeedChart.Series("Intermittent").Points.AddXY(ServoSizeDBDataSet.torque_data.Item(r).PST * Project.MotorData(0).NumberOfMotors, 0)
 
@@ -97,14 +94,14 @@ Partial Public Class ServoSize
                         ' through the continuous corners, then across and back down the
                         ' intermittent side. A line series joins them in this order, so the
                         ' sequence sets the drawn outline.
-                        TorqueSpeedChart.Series("Derating").Points.AddXY(osr * ServoSizeDBDataSet.torque_data.Item(r).RST * Project.MotorData(0).NumberOfMotors, 0)
-                        TorqueSpeedChart.Series("Derating").Points.AddXY(osr * ServoSizeDBDataSet.torque_data.Item(r).RKT * Project.MotorData(0).NumberOfMotors, ServoSizeDBDataSet.torque_data.Item(r).RKS)
+                        TorqueSpeedChart.Series("Derating").Points.AddXY(OilSealFactor * ServoSizeDBDataSet.torque_data.Item(r).RST * Project.MotorData(0).NumberOfMotors, 0)
+                        TorqueSpeedChart.Series("Derating").Points.AddXY(OilSealFactor * ServoSizeDBDataSet.torque_data.Item(r).RKT * Project.MotorData(0).NumberOfMotors, ServoSizeDBDataSet.torque_data.Item(r).RKS)
 
-                        TorqueSpeedChart.Series("Derating").Points.AddXY(osr * ServoSizeDBDataSet.torque_data.Item(r).RAT * Project.MotorData(0).NumberOfMotors, ServoSizeDBDataSet.torque_data.Item(r).MaxS)
-                        TorqueSpeedChart.Series("Derating").Points.AddXY(osr * ServoSizeDBDataSet.torque_data.Item(r).PAT * Project.MotorData(0).NumberOfMotors, ServoSizeDBDataSet.torque_data.Item(r).MaxS)
+                        TorqueSpeedChart.Series("Derating").Points.AddXY(OilSealFactor * ServoSizeDBDataSet.torque_data.Item(r).RAT * Project.MotorData(0).NumberOfMotors, ServoSizeDBDataSet.torque_data.Item(r).MaxS)
+                        TorqueSpeedChart.Series("Derating").Points.AddXY(OilSealFactor * ServoSizeDBDataSet.torque_data.Item(r).PAT * Project.MotorData(0).NumberOfMotors, ServoSizeDBDataSet.torque_data.Item(r).MaxS)
 
-                        TorqueSpeedChart.Series("Derating").Points.AddXY(osr * ServoSizeDBDataSet.torque_data.Item(r).PKT * Project.MotorData(0).NumberOfMotors, ServoSizeDBDataSet.torque_data.Item(r).PKS)
-                        TorqueSpeedChart.Series("Derating").Points.AddXY(osr * ServoSizeDBDataSet.torque_data.Item(r).PST * Project.MotorData(0).NumberOfMotors, 0)
+                        TorqueSpeedChart.Series("Derating").Points.AddXY(OilSealFactor * ServoSizeDBDataSet.torque_data.Item(r).PKT * Project.MotorData(0).NumberOfMotors, ServoSizeDBDataSet.torque_data.Item(r).PKS)
+                        TorqueSpeedChart.Series("Derating").Points.AddXY(OilSealFactor * ServoSizeDBDataSet.torque_data.Item(r).PST * Project.MotorData(0).NumberOfMotors, 0)
 
                         ' The "no data" label is hidden only when a matching torque row was found.
                         lblNoTData.Visible = False
@@ -210,24 +207,24 @@ Partial Public Class ServoSize
 
     End Sub
 
-    Private Sub SplitContainer7_Resize(sender As Object, e As System.EventArgs) Handles SplitContainerLoadBottom.Resize
+    Private Sub SplitContainerLoadBottom_Resize(sender As Object, e As System.EventArgs) Handles SplitContainerLoadBottom.Resize
         ' The panel image is held aside and restored unchanged after the fonts are rebuilt.
         Dim tempimg As Bitmap = Me.LoadPanel.BackgroundImage
         Me.LoadPanel.BackgroundImage = Nothing
-        Dim sizefactor As Single
+        Dim NewFontSize As Single
         ' The font size is the smaller of width/100 and height/30. For example, 500 x 120 gives 5
         ' and 4, so 4 is used.
         If Me.SplitContainerLoadBottom.Width / 100 < Me.SplitContainerLoadBottom.Height / 30 Then
-            sizefactor = Me.SplitContainerLoadBottom.Width / 100
+            NewFontSize = Me.SplitContainerLoadBottom.Width / 100
 
         Else
-            sizefactor = Me.SplitContainerLoadBottom.Height / 30
+            NewFontSize = Me.SplitContainerLoadBottom.Height / 30
         End If
-        Me.SplitContainerLoadBottom.Font = New Font(Me.SplitContainerLoadBottom.Font.FontFamily, sizefactor)
-        Me.lblLoadProp.Font = New Font(Me.SplitContainerLoadBottom.Font.FontFamily, sizefactor, System.Drawing.FontStyle.Bold)
-        Me.lblMechProp.Font = New Font(Me.SplitContainerLoadBottom.Font.FontFamily, sizefactor, System.Drawing.FontStyle.Bold)
-        Me.lblTranProp.Font = New Font(Me.SplitContainerLoadBottom.Font.FontFamily, sizefactor, System.Drawing.FontStyle.Bold)
-        Me.lblCounterProp.Font = New Font(Me.SplitContainerLoadBottom.Font.FontFamily, sizefactor, System.Drawing.FontStyle.Bold)
+        Me.SplitContainerLoadBottom.Font = New Font(Me.SplitContainerLoadBottom.Font.FontFamily, NewFontSize)
+        Me.lblLoadProp.Font = New Font(Me.SplitContainerLoadBottom.Font.FontFamily, NewFontSize, System.Drawing.FontStyle.Bold)
+        Me.lblMechProp.Font = New Font(Me.SplitContainerLoadBottom.Font.FontFamily, NewFontSize, System.Drawing.FontStyle.Bold)
+        Me.lblTranProp.Font = New Font(Me.SplitContainerLoadBottom.Font.FontFamily, NewFontSize, System.Drawing.FontStyle.Bold)
+        Me.lblCounterProp.Font = New Font(Me.SplitContainerLoadBottom.Font.FontFamily, NewFontSize, System.Drawing.FontStyle.Bold)
         Me.LoadPanel.BackgroundImage = tempimg
     End Sub
 

@@ -16,8 +16,8 @@ Partial Public Class ServoSize
     Dim TransForm As New Transmission
     Dim MagForm As New MagWayTable
 
-    'keeps track of which motors to raise up to the top
-    Dim DragIndex As Integer = -1
+    'the profile chart point whose value label is shown, or -1
+    Dim LabelledPointIndex As Integer = -1
 
     'Table filtering flags
     'used to filter based on stock or not based on usage status
@@ -100,8 +100,8 @@ Partial Public Class ServoSize
     Dim IsLoading As Boolean = False
 
     'used to add error checking to combo and textboxes
-    Dim LoadComboBoxs As New Generic.Dictionary(Of Integer, System.Windows.Forms.ComboBox)
-    Dim LoadTextBoxs As New Generic.Dictionary(Of Integer, CustomTextBox)
+    Dim LoadComboBoxes As New Generic.Dictionary(Of Integer, System.Windows.Forms.ComboBox)
+    Dim LoadTextBoxes As New Generic.Dictionary(Of Integer, CustomTextBox)
     Dim LoadLabels As New Generic.Dictionary(Of Integer, WinForms.Label)
 
     'Used to render properly
@@ -125,13 +125,13 @@ Partial Public Class ServoSize
         AddProjectEventHandlers()
 
         InitializeTable()
-        ' SetDictionary must come before SetTextBoxes, which walks LoadTextBoxs.
+        ' SetDictionary must come before SetTextBoxToolTips, which walks LoadTextBoxes.
         SetDictionary()
         SetFormSize()
 
         Me.FilterModels()
 
-        Call Me.SetTextBoxes()
+        Call Me.SetTextBoxToolTips()
         ' Captures the text tbRegenEQ holds at startup, before any project is opened.
         Me.RegenText = Me.tbRegenEQ.Text
 
@@ -202,7 +202,7 @@ Partial Public Class ServoSize
         For Each displayRow As ServoSizeDBDataSet.DisplayTableRow In Me.ServoSizeDBDataSet.DisplayTable
             For Each stockRow As ServoSizeDBDataSet.motor_stockRow In Me.ServoSizeDBDataSet.motor_stock
                 If stockRow.motorsp_id = displayRow.motorsp_id Then
-                    If Double.TryParse(CStr(stockRow.Cost), cost) Then
+                    If Double.TryParse(stockRow.Cost, cost) Then
                         ' A motorcost of 0 counts as unset, so the first parseable cost is taken
                         ' even if it is lower than zero.
                         If displayRow.motorcost = 0 Then
@@ -276,11 +276,11 @@ Partial Public Class ServoSize
         ApplyFilters()
     End Sub
 
-    Private Sub SetTextBoxes()
-        ' Looping from 1 to Count only works because LoadTextBoxs keys run from 1 to 12 without
+    Private Sub SetTextBoxToolTips()
+        ' Looping from 1 to Count only works because LoadTextBoxes keys run from 1 to 12 without
         ' gaps. This requires SetDictionary to have run first.
-        For i As Integer = 1 To Me.LoadTextBoxs.Count
-            Me.ToolTip.SetToolTip(Me.LoadTextBoxs(i), Me.LoadTextBoxs(i).TooltipText)
+        For i As Integer = 1 To Me.LoadTextBoxes.Count
+            Me.ToolTip.SetToolTip(Me.LoadTextBoxes(i), Me.LoadTextBoxes(i).TooltipText)
         Next
     End Sub
 
@@ -309,29 +309,29 @@ Partial Public Class ServoSize
     Private Sub SetDictionary()
         ' Keys 8, 9 and 12 are absent because those fields have no unit combo. Lookups must check
         ' that a key exists.
-        Me.LoadComboBoxs.Add(1, Me.cbLoad1)
-        Me.LoadComboBoxs.Add(2, Me.cbLoad2)
-        Me.LoadComboBoxs.Add(3, Me.cbLoad3)
-        Me.LoadComboBoxs.Add(4, Me.cbLoad4)
-        Me.LoadComboBoxs.Add(5, Me.cbLoad5)
-        Me.LoadComboBoxs.Add(6, Me.cbLoad6)
-        Me.LoadComboBoxs.Add(7, Me.cbLoad7)
-        Me.LoadComboBoxs.Add(10, Me.cbLoad10)
-        Me.LoadComboBoxs.Add(11, Me.cbLoad11)
+        Me.LoadComboBoxes.Add(1, Me.cbLoad1)
+        Me.LoadComboBoxes.Add(2, Me.cbLoad2)
+        Me.LoadComboBoxes.Add(3, Me.cbLoad3)
+        Me.LoadComboBoxes.Add(4, Me.cbLoad4)
+        Me.LoadComboBoxes.Add(5, Me.cbLoad5)
+        Me.LoadComboBoxes.Add(6, Me.cbLoad6)
+        Me.LoadComboBoxes.Add(7, Me.cbLoad7)
+        Me.LoadComboBoxes.Add(10, Me.cbLoad10)
+        Me.LoadComboBoxes.Add(11, Me.cbLoad11)
 
         ' Keys are field numbers. Key 3 maps to tbLoad3a, the coefficient box, not to tbLoad3b.
-        Me.LoadTextBoxs.Add(1, Me.tbLoad1)
-        Me.LoadTextBoxs.Add(2, Me.tbLoad2)
-        Me.LoadTextBoxs.Add(3, Me.tbLoad3a)
-        Me.LoadTextBoxs.Add(4, Me.tbLoad4)
-        Me.LoadTextBoxs.Add(5, Me.tbLoad5)
-        Me.LoadTextBoxs.Add(6, Me.tbLoad6)
-        Me.LoadTextBoxs.Add(7, Me.tbLoad7)
-        Me.LoadTextBoxs.Add(8, Me.tbLoad8)
-        Me.LoadTextBoxs.Add(9, Me.tbLoad9)
-        Me.LoadTextBoxs.Add(10, Me.tbLoad10)
-        Me.LoadTextBoxs.Add(11, Me.tbLoad11)
-        Me.LoadTextBoxs.Add(12, Me.tbLoad12)
+        Me.LoadTextBoxes.Add(1, Me.tbLoad1)
+        Me.LoadTextBoxes.Add(2, Me.tbLoad2)
+        Me.LoadTextBoxes.Add(3, Me.tbLoad3a)
+        Me.LoadTextBoxes.Add(4, Me.tbLoad4)
+        Me.LoadTextBoxes.Add(5, Me.tbLoad5)
+        Me.LoadTextBoxes.Add(6, Me.tbLoad6)
+        Me.LoadTextBoxes.Add(7, Me.tbLoad7)
+        Me.LoadTextBoxes.Add(8, Me.tbLoad8)
+        Me.LoadTextBoxes.Add(9, Me.tbLoad9)
+        Me.LoadTextBoxes.Add(10, Me.tbLoad10)
+        Me.LoadTextBoxes.Add(11, Me.tbLoad11)
+        Me.LoadTextBoxes.Add(12, Me.tbLoad12)
 
         ' There is no key 3 label, because field 3 has two labels: lblLoad3a and lblLoad3b.
         Me.LoadLabels.Add(1, Me.lblLoad1)
@@ -403,8 +403,8 @@ Partial Public Class ServoSize
                 newDisp.iratiorat = row.inertia_allowable
                 newDisp.inertia = row.moment
                 newDisp.brake = row.inertia_correct
-                newDisp.voltage = CStr(row.voltage_id)
-                newDisp.motorid = CStr(row.motor_id)
+                newDisp.voltage = row.voltage_id
+                newDisp.motorid = row.motor_id
                 newDisp.seal = row.oilseal_compensation
                 Me.ServoSizeDBDataSet.DisplayTable.AddDisplayTableRow(newDisp)
             End If
@@ -507,7 +507,6 @@ Partial Public Class ServoSize
     Private Sub CheckCW()
         'Remove the background image for load or mechanism
         Me.LoadPanel.BackgroundImage = Nothing
-        Dim splitter_open As Boolean = Me.SplitContainerLoadCounter.Panel2Collapsed
         ' The counterweight panel opens for any incline other than exactly 0.0, including negative
         ' values.
         Me.SplitContainerLoadCounter.Panel2Collapsed = (Me.Project.Load.Incline = 0.0)
