@@ -166,7 +166,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Private _minimum As Double = Double.NaN
         Private _maximum As Double = Double.NaN
         ' Range and tick step in use, and the pixels of its two ends (set by Chart.Arrange)
-        Friend Lo, Hi, Stp, P0, P1 As Double
+        Friend Lo, Hi, TickStep, P0, P1 As Double
 
         Public Property Title As String
             Get
@@ -215,22 +215,22 @@ Namespace System.Windows.Forms.DataVisualization.Charting
                 If Double.IsNaN(Maximum) Then Hi = Lo + 1 Else Lo = Hi - 1
             End If
             If Interval > 0 AndAlso (Hi - Lo) / Interval <= 50 Then
-                Stp = Interval
+                TickStep = Interval
             Else
                 Dim m As Double = 10 ^ Math.Floor(Math.Log10((Hi - Lo) / 5))
                 Dim f As Double = (Hi - Lo) / 5 / m
-                Stp = m * If(f < 1.5, 1, If(f < 3.5, 2, If(f < 7.5, 5, 10)))
+                TickStep = m * If(f < 1.5, 1, If(f < 3.5, 2, If(f < 7.5, 5, 10)))
             End If
-            If Double.IsNaN(Minimum) Then Lo = Math.Floor(Lo / Stp) * Stp
-            If Double.IsNaN(Maximum) Then Hi = Math.Ceiling(Hi / Stp) * Stp
+            If Double.IsNaN(Minimum) Then Lo = Math.Floor(Lo / TickStep) * TickStep
+            If Double.IsNaN(Maximum) Then Hi = Math.Ceiling(Hi / TickStep) * TickStep
         End Sub
 
         Friend Function Ticks() As List(Of Double)
             Dim list As New List(Of Double)
-            Dim t As Double = Math.Ceiling(Lo / Stp - 0.000001) * Stp
-            Do While t <= Hi + Stp * 0.000001
-                list.Add(If(Math.Abs(t) < Stp * 0.000001, 0, t))
-                t += Stp
+            Dim t As Double = Math.Ceiling(Lo / TickStep - 0.000001) * TickStep
+            Do While t <= Hi + TickStep * 0.000001
+                list.Add(If(Math.Abs(t) < TickStep * 0.000001, 0, t))
+                t += TickStep
             Loop
             Return list
         End Function

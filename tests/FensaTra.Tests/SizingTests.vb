@@ -33,9 +33,9 @@ Public Class SizingTests
     Public Sub TorqueSpeedAndInertiaRatioPerMechanism(Mech As Integer, F1 As Double, F2 As Double, F3 As Double, J As Double,
                                                       Rms As Double, Peak As Double, Speed As Double, IRatio As Double)
         Dim P = Sized(Mech, F1, F2, F3, J)
-        Assert.Equal(Rms, CDbl(P.Profile.RMSTorque), Rms * 0.00001)
-        Assert.Equal(Peak, CDbl(P.Profile.MaxTorque), Peak * 0.00001)
-        Assert.Equal(Speed, CDbl(P.Profile.MaxVel), Speed * 0.00001)
+        Assert.Equal(Rms, P.Profile.RMSTorque, Rms * 0.00001)
+        Assert.Equal(Peak, P.Profile.MaxTorque, Peak * 0.00001)
+        Assert.Equal(Speed, P.Profile.MaxVel, Speed * 0.00001)
         Assert.Equal(IRatio, P.Profile.IRatio(Mech = 7), IRatio * 0.00001)
     End Sub
 
