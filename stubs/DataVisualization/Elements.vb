@@ -211,7 +211,8 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             Dim data = values.DefaultIfEmpty(0)
             Lo = If(Double.IsNaN(Minimum), data.Min, Minimum)
             Hi = If(Double.IsNaN(Maximum), data.Max, Maximum)
-            If Not Hi > Lo Then
+            ' A range lost in rounding (a flat series with noise) counts as flat: its ticks could not advance.
+            If Not Hi - Lo > Math.Max(Math.Abs(Lo), Math.Abs(Hi)) * 0.000000001 Then
                 If Double.IsNaN(Maximum) Then Hi = Lo + 1 Else Lo = Hi - 1
             End If
             If Interval > 0 AndAlso (Hi - Lo) / Interval <= 50 Then
