@@ -45,7 +45,7 @@ Public Module StructuresModule
 
     Public Structure CrankStruct
         Dim CrankRadius As Double
-        Dim ConrodRadius As Double
+        Dim ConrodLength As Double
         Dim CrankInertia As Double
         Dim Efficiency As Double
     End Structure
