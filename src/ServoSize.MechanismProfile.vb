@@ -378,6 +378,8 @@ Partial Public Class ServoSize
             SwitchCSV(ProfileTable.UseCSV)
         End If
 
+        ' Both branches below clear the chart's points, the labelled one with them.
+        LabelledPointIndex = -1
         If ProfileTable.PlotData.Count > 0 Then
             Project.Profile.ProfileData = ProfileTable.PlotData
             Project.Profile.TableData = ProfileTable.TableData
@@ -619,7 +621,8 @@ Partial Public Class ServoSize
         Dim xValue = ""
         Dim yValue = ""
 
-        If (Not IsNothing(ht.Series)) Then
+        ' A legend item's hit also names its series, but no point.
+        If ht.ChartElementType = ChartElementType.DataPoint Then
             LabelledSeriesName = ht.Series.Name
             LabelledPointIndex = ht.PointIndex
             xValue = ProfileChart.Series(LabelledSeriesName).Points(LabelledPointIndex).XValue.ToString("G6")

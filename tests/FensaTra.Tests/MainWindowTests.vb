@@ -166,6 +166,10 @@ Public Class MainWindowTests
         Tab(f, 2)
         Assert.True(f.ProfileChart.Series("Position").Points.Count > 10)
         Assert.Equal(100, f.ProfileChart.Series("Position").Points.Last.YValues(0), 6)
+        ' A legend item is hovered, then a point past the CSV's four, which the replot below takes away.
+        Dim spots = Enumerable.Range(0, 100).SelectMany(Function(x) Enumerable.Range(0, 100).Select(Function(y) New MouseEventArgs(MouseButtons.None, 0, x * 8, y * 8, 0)))
+        Raise(f.ProfileChart, "OnMouseMove", spots.First(Function(m) f.ProfileChart.HitTest(m.X, m.Y).ChartElementType = DataVisualization.Charting.ChartElementType.LegendItem))
+        Raise(f.ProfileChart, "OnMouseMove", spots.First(Function(m) f.ProfileChart.HitTest(m.X, m.Y).PointIndex > 4))
         Dim path = IO.Path.GetTempFileName()
         IO.File.WriteAllText(path, "0,0" & vbCr & "0.1,1" & vbCr & "0.2,4" & vbCr & "0.3,9" & vbCr)
         f.ImportProfileToolStripMenuItem.PerformClick()
@@ -173,6 +177,7 @@ Public Class MainWindowTests
         f.tbCSVFile.Text = path
         f.btnUseCSV.PerformClick()
         Assert.Equal(4, f.ProfileChart.Series("Position").Points.Count)
+        Raise(f.ProfileChart, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 0, 0, 0))
         f.btnRemoveCSV.PerformClick()
         Assert.Equal(0, f.ProfileChart.Series("Position").Points.Count)
         Close(f)
