@@ -723,6 +723,13 @@ Partial Public Class ServoSize
         End If
         ProfileTable.TorqueUnit = cbProfileTorque.Text
     End Sub
+
+    ' After a message box Mono leaves the focus nowhere, and a click on a combo does not bring it
+    ' back: the combo takes it here, so a pick with the mouse counts as the user's.
+    Private Sub UserCombo_MouseDown(sender As Object, e As MouseEventArgs) Handles cbProfileLength.MouseDown, cbProfileTorque.MouseDown, cbProfileTime.MouseDown,
+        DetailsDriveComboBox.MouseDown, DetailsOption4ComboBox.MouseDown
+        If Not sender.Focused Then sender.Focus()
+    End Sub
     '----- END OF PROFILE PLOT MICROSOFT CODE -----
 #End Region
 

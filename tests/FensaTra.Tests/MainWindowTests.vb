@@ -180,6 +180,16 @@ Public Class MainWindowTests
         Raise(f.ProfileChart, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 0, 0, 0))
         f.btnRemoveCSV.PerformClick()
         Assert.Equal(0, f.ProfileChart.Series("Position").Points.Count)
+        ' Units picked with the mouse after the message box of a Use with no file are the project's.
+        f.tbCSVFile.Text = ""
+        f.btnUseCSV.PerformClick()
+        For Each unit In {f.cbProfileLength, f.cbProfileTorque, f.cbProfileTime}
+            Raise(unit, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+            unit.SelectedIndex = 2
+            Pump()
+        Next
+        Dim profile = CType(GetType(ServoSize).GetField("Project", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), ProjectClass).Profile
+        Assert.Equal({2, 2, 2}, {profile.LUnitIndex, profile.TUnitIndex, profile.SUnitIndex})
         Close(f)
     End Sub
 
@@ -238,14 +248,18 @@ Public Class MainWindowTests
         Assert.Equal("200 VAC", f.DetailsOption4ComboBox.Text)
         Assert.Equal("D3-04-A", f.DetailsDriveComboBox.Text)
         Dim project = CType(GetType(ServoSize).GetField("Project", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), ProjectClass)
+        ' Picks with the mouse; the drive's own voltage follows a drive picked in its turn.
         For Each pick In {"400 VAC|D5-08-D", "200 VAC|D3-04-A"}
-            f.DetailsOption4ComboBox.Focus()
-            Pump()
+            Raise(f.DetailsOption4ComboBox, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
             f.DetailsOption4ComboBox.SelectedIndex = f.DetailsOption4ComboBox.FindStringExact(pick.Split("|"c)(0))
             Pump()
             Assert.Equal(pick.Split("|"c)(1), f.DetailsDriveComboBox.Text)
             Assert.Equal(pick.Split("|"c)(1), project.DrivePartNo)
         Next
+        Raise(f.DetailsDriveComboBox, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+        f.DetailsDriveComboBox.SelectedIndex = f.DetailsDriveComboBox.FindStringExact("D5-08-D")
+        Pump()
+        Assert.Equal("400 VAC", f.DetailsOption4ComboBox.Text)
         Close(f)
     End Sub
 
