@@ -310,6 +310,9 @@ Partial Public Class ServoSize
                 End If
             Else
                 tbInputVoltage.Enabled = False
+                ' The drive's own voltage is shown and stored: a previous drive's bus limits no longer apply.
+                tbInputVoltage.MinimumValue = Double.MinValue
+                tbInputVoltage.MaximumValue = Double.MaxValue
                 Dim ModelVoltage As ServoSizeDBDataSet.model_voltageRow = ServoSizeDBDataSet.model_voltage.FindByvoltage_id(Drive.voltage_id)
                 If Not IsNothing(ModelVoltage) Then
                     tbInputVoltage.Text = ModelVoltage.voltage.ToString

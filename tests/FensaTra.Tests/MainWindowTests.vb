@@ -255,11 +255,16 @@ Public Class MainWindowTests
             Pump()
             Assert.Equal(pick.Split("|"c)(1), f.DetailsDriveComboBox.Text)
             Assert.Equal(pick.Split("|"c)(1), project.DrivePartNo)
+            Tab(f, 5)
+            Tab(f, 4)
         Next
         Raise(f.DetailsDriveComboBox, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
         f.DetailsDriveComboBox.SelectedIndex = f.DetailsDriveComboBox.FindStringExact("D5-08-D")
         Pump()
         Assert.Equal("400 VAC", f.DetailsOption4ComboBox.Text)
+        ' Back from a drive without bus data, Regeneration takes a voltage in the bus range again.
+        Tab(f, 5)
+        Assert.Equal({"400", "64.9"}, {f.tbInputVoltage.Text, f.lblRegenAllow.Text})
         Close(f)
     End Sub
 
